@@ -1,0 +1,73 @@
+Option Strict Off
+Option Explicit On
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dbcNappy As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UltraLabel78 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents uccNappyTo As Infragistics.Win.UltraWinSchedule.UltraCalendarCombo
+    Friend WithEvents uccNappyFrom As Infragistics.Win.UltraWinSchedule.UltraCalendarCombo
+    Friend WithEvents UltraLabel79 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnEditNappy As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel80 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents ugNappy As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents btnNewNappy As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnNappyDelete As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents DsNappy2 As BabyMonitor.dsNappy
+    Friend WithEvents UltraLabel81 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel84 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel89 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents ugSleep As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DsSleep1 As BabyMonitor.dsSleep
+    Friend WithEvents lblSleepTimePeriod As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel31 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents DsSleepChart1 As BabyMonitor.dsSleepChart
+    Friend WithEvents DaytimeNapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ugSleepFooter As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraLabel77 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel86 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents ugNappyMonthFooter As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ugsleepLeft As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ugSleepRight As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents OleDbSelectCommand12 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand7 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand7 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand8 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daSleep As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents lblSleepMonth As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblSleepForwardMonth As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblSleepBackMonth As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblNappyMonthForward As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblNappyMonthBack As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblNappyMonth As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnFullCharts As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblNextFeedHeader As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblDailyCharts As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblPeriod As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblInstanceCharts As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents ucePeriod As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents ucFrontChart As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents btnEdit As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnNew As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnDelete As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents lblAccumulativeCharts As Infragistics.Win.Misc.UltraLabel
+    Private WithEvents ucAccumulated As Infragistics.Win.UltraWinChart.UltraChart
+    Friend WithEvents OleDbSelectCommand13 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daAccumulative As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DsAccumulative1 As BabyMonitor.dsAccumulative
+    Friend WithEvents lblSolidFeedSum As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblHomeMyAge As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents OleDbSelectCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand8 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand8 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daSolids As System.Data.OleDb.OleDbDataAdapter
+End Class

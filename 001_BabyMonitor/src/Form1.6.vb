@@ -1,0 +1,535 @@
+Imports System.Security.Cryptography
+Imports System.Environment
+Imports Microsoft.Win32
+Imports Infragistics.Win.UltraWinEditors
+Imports Infragistics.Shared
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+        Dim ValueListItem13 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        Dim ValueListItem14 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        Dim ValueListItem15 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        Dim ValueListItem16 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        Dim ValueListItem17 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        Dim ValueListItem18 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        Dim ValueListItem19 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem
+        '
+        'ucFeedChartComposite
+        '
+        Me.ucFeedChartComposite.Axis.Z2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeedChartComposite.Axis.Z2.LineThickness = 1
+        Me.ucFeedChartComposite.Axis.Z2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeedChartComposite.Axis.Z2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucFeedChartComposite.Axis.Z2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeedChartComposite.Axis.Z2.MajorGridLines.Visible = True
+        Me.ucFeedChartComposite.Axis.Z2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeedChartComposite.Axis.Z2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeedChartComposite.Axis.Z2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeedChartComposite.Axis.Z2.MinorGridLines.Visible = False
+        Me.ucFeedChartComposite.Axis.Z2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeedChartComposite.Axis.Z2.Visible = False
+        Me.ucFeedChartComposite.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.ucFeedChartComposite.ColorModel.AlphaLevel = CType(255, Byte)
+        Me.ucFeedChartComposite.ColorModel.ColorBegin = System.Drawing.Color.DarkKhaki
+        Me.ucFeedChartComposite.ColorModel.ColorEnd = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(127, Byte), Integer), CType(CType(199, Byte), Integer))
+        Me.ucFeedChartComposite.ColorModel.ModelStyle = Infragistics.UltraChart.Shared.Styles.ColorModels.CustomLinear
+        Me.ucFeedChartComposite.ColorModel.Scaling = Infragistics.UltraChart.Shared.Styles.ColorScaling.Normal
+        Dim PaintElement1 As Infragistics.UltraChart.Resources.Appearance.PaintElement = New Infragistics.UltraChart.Resources.Appearance.PaintElement
+        PaintElement1.Fill = System.Drawing.Color.Orange
+        PaintElement1.FillOpacity = CType(250, Byte)
+        PaintElement1.Stroke = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        PaintElement1.StrokeOpacity = CType(150, Byte)
+        PaintElement1.StrokeWidth = 2
+        Me.ucFeedChartComposite.ColorModel.Skin.PEs.AddRange(New Infragistics.UltraChart.Resources.Appearance.PaintElement() {PaintElement1})
+        Me.ucFeedChartComposite.Data.SwapRowsAndColumns = True
+        Me.ucFeedChartComposite.Dock = System.Windows.Forms.DockStyle.Fill
+        Dim GradientEffect1 As Infragistics.UltraChart.Resources.Appearance.GradientEffect = New Infragistics.UltraChart.Resources.Appearance.GradientEffect
+        Me.ucFeedChartComposite.Effects.Effects.Add(GradientEffect1)
+        Me.ucFeedChartComposite.Location = New System.Drawing.Point(0, 0)
+        Me.ucFeedChartComposite.Name = "ucFeedChartComposite"
+        Me.ucFeedChartComposite.Size = New System.Drawing.Size(1062, 346)
+        Me.ucFeedChartComposite.TabIndex = 0
+        Me.ucFeedChartComposite.Tooltips.HighlightFillColor = System.Drawing.Color.DimGray
+        Me.ucFeedChartComposite.Tooltips.HighlightOutlineColor = System.Drawing.Color.DarkGray
+        '
+        'UltraTabPageControl11
+        '
+        Me.UltraTabPageControl11.Controls.Add(Me.ucChartByInstance)
+        Me.UltraTabPageControl11.Location = New System.Drawing.Point(-10000, -10000)
+        Me.UltraTabPageControl11.Name = "UltraTabPageControl11"
+        Me.UltraTabPageControl11.Size = New System.Drawing.Size(1062, 346)
+        '
+        'ucChartByInstance
+        '
+        Me.ucChartByInstance.Axis.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(220, Byte), Integer))
+        Dim PaintElement2 As Infragistics.UltraChart.Resources.Appearance.PaintElement = New Infragistics.UltraChart.Resources.Appearance.PaintElement
+        PaintElement2.ElementType = Infragistics.UltraChart.Shared.Styles.PaintElementType.None
+        PaintElement2.Fill = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(220, Byte), Integer))
+        Me.ucChartByInstance.Axis.PE = PaintElement2
+        Me.ucChartByInstance.Axis.X.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.X.Labels.FontColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ucChartByInstance.Axis.X.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucChartByInstance.Axis.X.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucChartByInstance.Axis.X.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.X.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucChartByInstance.Axis.X.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.X.Labels.SeriesLabels.FontColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ucChartByInstance.Axis.X.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.X.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.X.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.X.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.X.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.X.LineThickness = 1
+        Me.ucChartByInstance.Axis.X.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.X.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucChartByInstance.Axis.X.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.X.MajorGridLines.Visible = True
+        Me.ucChartByInstance.Axis.X.Margin.Far.Value = 5
+        Me.ucChartByInstance.Axis.X.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.X.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucChartByInstance.Axis.X.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.X.MinorGridLines.Visible = False
+        Me.ucChartByInstance.Axis.X.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucChartByInstance.Axis.X.Visible = True
+        Me.ucChartByInstance.Axis.X2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.X2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucChartByInstance.Axis.X2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Far
+        Me.ucChartByInstance.Axis.X2.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucChartByInstance.Axis.X2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.X2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.X2.Labels.SeriesLabels.Visible = False
+        Me.ucChartByInstance.Axis.X2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.X2.LineThickness = 1
+        Me.ucChartByInstance.Axis.X2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.X2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucChartByInstance.Axis.X2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.X2.MajorGridLines.Visible = True
+        Me.ucChartByInstance.Axis.X2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.X2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucChartByInstance.Axis.X2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.X2.MinorGridLines.Visible = False
+        Me.ucChartByInstance.Axis.X2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucChartByInstance.Axis.X2.Visible = False
+        Me.ucChartByInstance.Axis.Y.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Y.Labels.FontColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ucChartByInstance.Axis.Y.Labels.HorizontalAlign = System.Drawing.StringAlignment.Far
+        Me.ucChartByInstance.Axis.Y.Labels.ItemFormatString = "<DATA_VALUE:00.##>"
+        Me.ucChartByInstance.Axis.Y.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Y.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.Y.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Y.Labels.SeriesLabels.FontColor = System.Drawing.Color.DimGray
+        Me.ucChartByInstance.Axis.Y.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Y.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Y.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucChartByInstance.Axis.Y.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Y.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Y.LineThickness = 1
+        Me.ucChartByInstance.Axis.Y.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Y.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucChartByInstance.Axis.Y.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Y.MajorGridLines.Visible = True
+        Me.ucChartByInstance.Axis.Y.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Y.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucChartByInstance.Axis.Y.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Y.MinorGridLines.Visible = False
+        Me.ucChartByInstance.Axis.Y.TickmarkInterval = 20
+        Me.ucChartByInstance.Axis.Y.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucChartByInstance.Axis.Y.Visible = True
+        Me.ucChartByInstance.Axis.Y2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Y2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucChartByInstance.Axis.Y2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucChartByInstance.Axis.Y2.Labels.ItemFormatString = "<DATA_VALUE:00.##>"
+        Me.ucChartByInstance.Axis.Y2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Y2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.Y2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Y2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucChartByInstance.Axis.Y2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Y2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Y2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucChartByInstance.Axis.Y2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Y2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Y2.LineThickness = 1
+        Me.ucChartByInstance.Axis.Y2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Y2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucChartByInstance.Axis.Y2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Y2.MajorGridLines.Visible = True
+        Me.ucChartByInstance.Axis.Y2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Y2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucChartByInstance.Axis.Y2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Y2.MinorGridLines.Visible = False
+        Me.ucChartByInstance.Axis.Y2.TickmarkInterval = 20
+        Me.ucChartByInstance.Axis.Y2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucChartByInstance.Axis.Y2.Visible = False
+        Me.ucChartByInstance.Axis.Z.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Z.Labels.FontColor = System.Drawing.Color.DimGray
+        Me.ucChartByInstance.Axis.Z.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucChartByInstance.Axis.Z.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucChartByInstance.Axis.Z.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Z.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.Z.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Z.Labels.SeriesLabels.FontColor = System.Drawing.Color.DimGray
+        Me.ucChartByInstance.Axis.Z.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Z.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Z.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.Z.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Z.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Z.LineThickness = 1
+        Me.ucChartByInstance.Axis.Z.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Z.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucChartByInstance.Axis.Z.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Z.MajorGridLines.Visible = True
+        Me.ucChartByInstance.Axis.Z.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Z.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucChartByInstance.Axis.Z.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Z.MinorGridLines.Visible = False
+        Me.ucChartByInstance.Axis.Z.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucChartByInstance.Axis.Z.Visible = True
+        Me.ucChartByInstance.Axis.Z2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Z2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucChartByInstance.Axis.Z2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucChartByInstance.Axis.Z2.Labels.ItemFormatString = ""
+        Me.ucChartByInstance.Axis.Z2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Z2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.Z2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucChartByInstance.Axis.Z2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucChartByInstance.Axis.Z2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Z2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucChartByInstance.Axis.Z2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucChartByInstance.Axis.Z2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Z2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucChartByInstance.Axis.Z2.LineThickness = 1
+        Me.ucChartByInstance.Axis.Z2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Z2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucChartByInstance.Axis.Z2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Z2.MajorGridLines.Visible = True
+        Me.ucChartByInstance.Axis.Z2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucChartByInstance.Axis.Z2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucChartByInstance.Axis.Z2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucChartByInstance.Axis.Z2.MinorGridLines.Visible = False
+        Me.ucChartByInstance.Axis.Z2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucChartByInstance.Axis.Z2.Visible = False
+        Me.ucChartByInstance.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.ucChartByInstance.ColorModel.AlphaLevel = CType(200, Byte)
+        Me.ucChartByInstance.ColorModel.ColorBegin = System.Drawing.Color.Gold
+        Me.ucChartByInstance.ColorModel.ColorEnd = System.Drawing.Color.CornflowerBlue
+        Me.ucChartByInstance.ColorModel.ModelStyle = Infragistics.UltraChart.Shared.Styles.ColorModels.CustomLinear
+        Me.ucChartByInstance.ColorModel.Scaling = Infragistics.UltraChart.Shared.Styles.ColorScaling.Normal
+        Me.ucChartByInstance.Data.SwapRowsAndColumns = True
+        Me.ucChartByInstance.Data.UseRowLabelsColumn = True
+        Me.ucChartByInstance.Dock = System.Windows.Forms.DockStyle.Fill
+        Dim GradientEffect2 As Infragistics.UltraChart.Resources.Appearance.GradientEffect = New Infragistics.UltraChart.Resources.Appearance.GradientEffect
+        Me.ucChartByInstance.Effects.Effects.Add(GradientEffect2)
+        Me.ucChartByInstance.Location = New System.Drawing.Point(0, 0)
+        Me.ucChartByInstance.Name = "ucChartByInstance"
+        Me.ucChartByInstance.Size = New System.Drawing.Size(1062, 346)
+        Me.ucChartByInstance.TabIndex = 3
+        Me.ucChartByInstance.Tooltips.HighlightFillColor = System.Drawing.Color.DimGray
+        Me.ucChartByInstance.Tooltips.HighlightOutlineColor = System.Drawing.Color.DarkGray
+        '
+        'UltraTabPageControl8
+        '
+        Me.UltraTabPageControl8.Controls.Add(Me.Panel3)
+        Me.UltraTabPageControl8.Location = New System.Drawing.Point(-10000, -10000)
+        Me.UltraTabPageControl8.Name = "UltraTabPageControl8"
+        Me.UltraTabPageControl8.Size = New System.Drawing.Size(1062, 346)
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.White
+        Me.Panel3.Controls.Add(Me.ucFeed)
+        Me.Panel3.Controls.Add(Me.uceDateFilter)
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel3.Location = New System.Drawing.Point(0, 0)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(1062, 346)
+        Me.Panel3.TabIndex = 0
+        '
+        'ucFeed
+        '
+        Me.ucFeed.Axis.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(220, Byte), Integer))
+        Dim PaintElement3 As Infragistics.UltraChart.Resources.Appearance.PaintElement = New Infragistics.UltraChart.Resources.Appearance.PaintElement
+        PaintElement3.ElementType = Infragistics.UltraChart.Shared.Styles.PaintElementType.None
+        PaintElement3.Fill = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(220, Byte), Integer))
+        Me.ucFeed.Axis.PE = PaintElement3
+        Me.ucFeed.Axis.X.Extent = 20
+        Me.ucFeed.Axis.X.Labels.Font = New System.Drawing.Font("Calibri", 7.5!, System.Drawing.FontStyle.Bold)
+        Me.ucFeed.Axis.X.Labels.FontColor = System.Drawing.Color.FromArgb(CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer))
+        Me.ucFeed.Axis.X.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.X.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucFeed.Axis.X.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.X.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.X.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.X.Labels.SeriesLabels.FontColor = System.Drawing.Color.DimGray
+        Me.ucFeed.Axis.X.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.X.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.X.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.X.Labels.SeriesLabels.Visible = False
+        Me.ucFeed.Axis.X.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.X.LineColor = System.Drawing.Color.FromArgb(CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer))
+        Me.ucFeed.Axis.X.LineThickness = 1
+        Me.ucFeed.Axis.X.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.X.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucFeed.Axis.X.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.X.MajorGridLines.Visible = False
+        Me.ucFeed.Axis.X.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.X.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeed.Axis.X.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.X.MinorGridLines.Visible = False
+        Me.ucFeed.Axis.X.TickmarkIntervalType = Infragistics.UltraChart.Shared.Styles.AxisIntervalType.Seconds
+        Me.ucFeed.Axis.X.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeed.Axis.X.Visible = True
+        Me.ucFeed.Axis.X2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.X2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucFeed.Axis.X2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.X2.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucFeed.Axis.X2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.X2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucFeed.Axis.X2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.X2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucFeed.Axis.X2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.X2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.X2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.X2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.X2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.X2.LineThickness = 1
+        Me.ucFeed.Axis.X2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.X2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucFeed.Axis.X2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.X2.MajorGridLines.Visible = True
+        Me.ucFeed.Axis.X2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.X2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeed.Axis.X2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.X2.MinorGridLines.Visible = False
+        Me.ucFeed.Axis.X2.TickmarkIntervalType = Infragistics.UltraChart.Shared.Styles.AxisIntervalType.Minutes
+        Me.ucFeed.Axis.X2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeed.Axis.X2.Visible = False
+        Me.ucFeed.Axis.Y.Extent = 20
+        Me.ucFeed.Axis.Y.Labels.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.ucFeed.Axis.Y.Labels.FontColor = System.Drawing.Color.FromArgb(CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer))
+        Me.ucFeed.Axis.Y.Labels.HorizontalAlign = System.Drawing.StringAlignment.Far
+        Me.ucFeed.Axis.Y.Labels.ItemFormatString = "<DATA_VALUE:00.##>"
+        Me.ucFeed.Axis.Y.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Y.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.FontColor = System.Drawing.Color.DimGray
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.FormatString = ""
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Far
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucFeed.Axis.Y.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Y.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Y.LineColor = System.Drawing.Color.FromArgb(CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer))
+        Me.ucFeed.Axis.Y.LineThickness = 1
+        Me.ucFeed.Axis.Y.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Y.MajorGridLines.Color = System.Drawing.Color.FromArgb(CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer))
+        Me.ucFeed.Axis.Y.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Y.MajorGridLines.Visible = True
+        Me.ucFeed.Axis.Y.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Y.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeed.Axis.Y.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Y.MinorGridLines.Visible = False
+        Me.ucFeed.Axis.Y.TickmarkInterval = 40
+        Me.ucFeed.Axis.Y.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeed.Axis.Y.Visible = True
+        Me.ucFeed.Axis.Y2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Y2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucFeed.Axis.Y2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.Y2.Labels.ItemFormatString = "<DATA_VALUE:00.##>"
+        Me.ucFeed.Axis.Y2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Y2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.FormatString = ""
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucFeed.Axis.Y2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Y2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Y2.LineThickness = 1
+        Me.ucFeed.Axis.Y2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Y2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucFeed.Axis.Y2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Y2.MajorGridLines.Visible = True
+        Me.ucFeed.Axis.Y2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Y2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeed.Axis.Y2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Y2.MinorGridLines.Visible = False
+        Me.ucFeed.Axis.Y2.TickmarkInterval = 40
+        Me.ucFeed.Axis.Y2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeed.Axis.Y2.Visible = False
+        Me.ucFeed.Axis.Z.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Z.Labels.FontColor = System.Drawing.Color.DimGray
+        Me.ucFeed.Axis.Z.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.Z.Labels.ItemFormatString = ""
+        Me.ucFeed.Axis.Z.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Z.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.Z.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Z.Labels.SeriesLabels.FontColor = System.Drawing.Color.DimGray
+        Me.ucFeed.Axis.Z.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.Z.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Z.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.Z.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Z.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Z.LineThickness = 1
+        Me.ucFeed.Axis.Z.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Z.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucFeed.Axis.Z.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Z.MajorGridLines.Visible = True
+        Me.ucFeed.Axis.Z.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Z.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeed.Axis.Z.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Z.MinorGridLines.Visible = False
+        Me.ucFeed.Axis.Z.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeed.Axis.Z.Visible = False
+        Me.ucFeed.Axis.Z2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Z2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucFeed.Axis.Z2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.Z2.Labels.ItemFormatString = ""
+        Me.ucFeed.Axis.Z2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Z2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.Z2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucFeed.Axis.Z2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucFeed.Axis.Z2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucFeed.Axis.Z2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucFeed.Axis.Z2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.VerticalLeftFacing
+        Me.ucFeed.Axis.Z2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Z2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Axis.Z2.LineThickness = 1
+        Me.ucFeed.Axis.Z2.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Z2.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucFeed.Axis.Z2.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Z2.MajorGridLines.Visible = True
+        Me.ucFeed.Axis.Z2.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.Axis.Z2.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucFeed.Axis.Z2.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucFeed.Axis.Z2.MinorGridLines.Visible = False
+        Me.ucFeed.Axis.Z2.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucFeed.Axis.Z2.Visible = False
+        Me.ucFeed.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.ucFeed.Border.Color = System.Drawing.Color.FromArgb(CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer))
+        Me.ucFeed.Border.CornerRadius = 10
+        Me.ucFeed.ColorModel.AlphaLevel = CType(255, Byte)
+        Me.ucFeed.ColorModel.ColorBegin = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(150, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.ucFeed.ColorModel.ModelStyle = Infragistics.UltraChart.Shared.Styles.ColorModels.CustomSkin
+        Me.ucFeed.ColorModel.Skin.ApplyRowWise = False
+        Dim PaintElement4 As Infragistics.UltraChart.Resources.Appearance.PaintElement = New Infragistics.UltraChart.Resources.Appearance.PaintElement
+        PaintElement4.Fill = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(129, Byte), Integer), CType(CType(189, Byte), Integer))
+        PaintElement4.FillGradientStyle = Infragistics.UltraChart.Shared.Styles.GradientStyle.Vertical
+        PaintElement4.FillStopColor = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(82, Byte), Integer), CType(CType(145, Byte), Integer))
+        PaintElement4.Stroke = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(129, Byte), Integer), CType(CType(189, Byte), Integer))
+        Me.ucFeed.ColorModel.Skin.PEs.AddRange(New Infragistics.UltraChart.Resources.Appearance.PaintElement() {PaintElement4})
+        Me.ucFeed.Data.SwapRowsAndColumns = True
+        Me.ucFeed.Data.ZeroAligned = True
+        Me.ucFeed.Dock = System.Windows.Forms.DockStyle.Fill
+        Dim StrokeEffect1 As Infragistics.UltraChart.Resources.Appearance.StrokeEffect = New Infragistics.UltraChart.Resources.Appearance.StrokeEffect
+        StrokeEffect1.StrokeColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(106, Byte), Integer), CType(CType(44, Byte), Integer))
+        StrokeEffect1.StrokeOpacity = CType(255, Byte)
+        Me.ucFeed.Effects.Effects.Add(StrokeEffect1)
+        Dim ShadowEffect1 As Infragistics.UltraChart.Resources.Appearance.ShadowEffect = New Infragistics.UltraChart.Resources.Appearance.ShadowEffect
+        ShadowEffect1.Angle = 45
+        Me.ucFeed.Effects.Effects.Add(ShadowEffect1)
+        Me.ucFeed.Legend.BackgroundColor = System.Drawing.Color.Transparent
+        Me.ucFeed.Legend.BorderThickness = 0
+        Me.ucFeed.Legend.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.ucFeed.Legend.FontColor = System.Drawing.Color.FromArgb(CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer))
+        Me.ucFeed.Location = New System.Drawing.Point(0, 0)
+        Me.ucFeed.Name = "ucFeed"
+        Me.ucFeed.Size = New System.Drawing.Size(1062, 346)
+        Me.ucFeed.TabIndex = 1127
+        Me.ucFeed.TitleBottom.Font = New System.Drawing.Font("Lucida Console", 10.2!)
+        Me.ucFeed.TitleBottom.FontColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ucFeed.TitleBottom.Text = "Copyright Infragistics Inc."
+        Me.ucFeed.TitleBottom.Visible = False
+        Me.ucFeed.TitleRight.FontColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ucFeed.TitleRight.Text = "UltraChart for .NET is #1 !"
+        Me.ucFeed.TitleTop.Font = New System.Drawing.Font("Lucida Console", 10.2!)
+        Me.ucFeed.TitleTop.FontColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ucFeed.TitleTop.HorizontalAlign = System.Drawing.StringAlignment.Center
+        Me.ucFeed.Tooltips.FontColor = System.Drawing.Color.Navy
+        '
+        'uceDateFilter
+        '
+        Me.uceDateFilter.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.WindowsVista
+        Me.uceDateFilter.DropDownStyle = Infragistics.Win.DropDownStyle.DropDownList
+        ValueListItem13.DataValue = "Selected dates"
+        ValueListItem14.DataValue = "Today"
+        ValueListItem15.DataValue = "Last three days"
+        ValueListItem16.DataValue = "Last week"
+        ValueListItem17.DataValue = "Last two weeks"
+        ValueListItem18.DataValue = "Last 30 days"
+        ValueListItem19.DataValue = "All records"
+        Me.uceDateFilter.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem13, ValueListItem14, ValueListItem15, ValueListItem16, ValueListItem17, ValueListItem18, ValueListItem19})
+        Me.uceDateFilter.Location = New System.Drawing.Point(166, 5)
+        Me.uceDateFilter.Name = "uceDateFilter"
+        Me.uceDateFilter.Size = New System.Drawing.Size(176, 21)
+        Me.uceDateFilter.TabIndex = 1085
+        Me.uceDateFilter.Visible = False
+        '
+        'UltraTabPageControl13
+        '
+        Me.UltraTabPageControl13.Controls.Add(Me.ucAccumulated)
+        Me.UltraTabPageControl13.Location = New System.Drawing.Point(-10000, -10000)
+        Me.UltraTabPageControl13.Name = "UltraTabPageControl13"
+        Me.UltraTabPageControl13.Size = New System.Drawing.Size(1062, 346)
+        '
+        'ucAccumulated
+        '
+        Me.ucAccumulated.ChartType = Infragistics.UltraChart.Shared.Styles.ChartType.StackAreaChart
+        Me.ucAccumulated.Axis.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(220, Byte), Integer))
+        Dim PaintElement5 As Infragistics.UltraChart.Resources.Appearance.PaintElement = New Infragistics.UltraChart.Resources.Appearance.PaintElement
+        PaintElement5.ElementType = Infragistics.UltraChart.Shared.Styles.PaintElementType.None
+        PaintElement5.Fill = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(220, Byte), Integer))
+        Me.ucAccumulated.Axis.PE = PaintElement5
+        Me.ucAccumulated.Axis.X.Extent = 40
+        Me.ucAccumulated.Axis.X.Labels.Font = New System.Drawing.Font("Calibri", 7.5!, System.Drawing.FontStyle.Bold)
+        Me.ucAccumulated.Axis.X.Labels.FontColor = System.Drawing.Color.FromArgb(CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(89, Byte), Integer))
+        Me.ucAccumulated.Axis.X.Labels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucAccumulated.Axis.X.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucAccumulated.Axis.X.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucAccumulated.Axis.X.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.FontColor = System.Drawing.Color.DimGray
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.FormatString = ""
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Near
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucAccumulated.Axis.X.Labels.SeriesLabels.Visible = False
+        Me.ucAccumulated.Axis.X.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucAccumulated.Axis.X.LineColor = System.Drawing.Color.FromArgb(CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer), CType(CType(134, Byte), Integer))
+        Me.ucAccumulated.Axis.X.LineThickness = 1
+        Me.ucAccumulated.Axis.X.MajorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucAccumulated.Axis.X.MajorGridLines.Color = System.Drawing.Color.Gainsboro
+        Me.ucAccumulated.Axis.X.MajorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucAccumulated.Axis.X.MajorGridLines.Visible = False
+        Me.ucAccumulated.Axis.X.MinorGridLines.AlphaLevel = CType(255, Byte)
+        Me.ucAccumulated.Axis.X.MinorGridLines.Color = System.Drawing.Color.LightGray
+        Me.ucAccumulated.Axis.X.MinorGridLines.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Dot
+        Me.ucAccumulated.Axis.X.MinorGridLines.Visible = False
+        Me.ucAccumulated.Axis.X.TickmarkIntervalType = Infragistics.UltraChart.Shared.Styles.AxisIntervalType.Seconds
+        Me.ucAccumulated.Axis.X.TickmarkStyle = Infragistics.UltraChart.Shared.Styles.AxisTickStyle.Smart
+        Me.ucAccumulated.Axis.X.Visible = True
+        Me.ucAccumulated.Axis.X2.Labels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucAccumulated.Axis.X2.Labels.FontColor = System.Drawing.Color.Gray
+        Me.ucAccumulated.Axis.X2.Labels.HorizontalAlign = System.Drawing.StringAlignment.Far
+        Me.ucAccumulated.Axis.X2.Labels.ItemFormatString = "<ITEM_LABEL>"
+        Me.ucAccumulated.Axis.X2.Labels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucAccumulated.Axis.X2.Labels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.Font = New System.Drawing.Font("Verdana", 7.0!)
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.FontColor = System.Drawing.Color.Gray
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.FormatString = ""
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.HorizontalAlign = System.Drawing.StringAlignment.Far
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.Layout.Behavior = Infragistics.UltraChart.Shared.Styles.AxisLabelLayoutBehaviors.Auto
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.Orientation = Infragistics.UltraChart.Shared.Styles.TextOrientation.Horizontal
+        Me.ucAccumulated.Axis.X2.Labels.SeriesLabels.VerticalAlign = System.Drawing.StringAlignment.Center
+        Me.ucAccumulated.Axis.X2.Labels.VerticalAlign = System.Drawing.StringAlignment.Center
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class dsSummary
+
+
+End Class
