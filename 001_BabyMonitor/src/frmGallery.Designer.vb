@@ -1050,7 +1050,7 @@ Partial Class frmGallery
         '
         Me.acVids.Location = New System.Drawing.Point(3, 4)
         Me.acVids.Name = "acVids"
-        Me.acVids.OcxState = CType(resources.GetObject("acVids.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.acVids.OcxState = resources.GetObject("acVids.OcxState")
         Me.acVids.Size = New System.Drawing.Size(438, 332)
         Me.acVids.TabIndex = 1197
         Me.acVids.Visible = False

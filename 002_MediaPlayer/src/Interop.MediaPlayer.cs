@@ -1,3 +1,5 @@
+#pragma warning disable 0108
+
 using System;
 using System.Collections;
 using System.Runtime.CompilerServices;
@@ -152,7 +154,7 @@ namespace MediaPlayer
 								// With no sinks left, the connection point is released and both
 								// fields are cleared, returning the provider to its state before
 								// the first add.
-								Marshal.ReleaseComObject(m_ConnectionPoint);
+								if (Marshal.IsComObject(m_ConnectionPoint)) Marshal.ReleaseComObject(m_ConnectionPoint);
 								m_ConnectionPoint = null;
 								m_aEventSinkHelpers = null;
 							}
@@ -316,6 +318,205 @@ namespace MediaPlayer
 	public interface IMediaPlayer
 	{
 		/// <summary>
+		/// Properties with the DispIds, types and order that 004's AxMediaPlayer wrapper uses for them.
+		/// </summary>
+		[DispId(1027)]
+		double CurrentPosition { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1027)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1027)] set; }
+		[DispId(1003)]
+		double Duration { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1003)] get; }
+		[DispId(1001)]
+		int ImageSourceWidth { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1001)] get; }
+		[DispId(1002)]
+		int ImageSourceHeight { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1002)] get; }
+		[DispId(1010)]
+		int MarkerCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1010)] get; }
+		[DispId(1011)]
+		bool CanScan { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1011)] get; }
+		[DispId(1012)]
+		bool CanSeek { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1012)] get; }
+		[DispId(1047)]
+		bool CanSeekToMarkers { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1047)] get; }
+		[DispId(1029)]
+		int CurrentMarker { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1029)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1029)] set; }
+		[DispId(1026)]
+		string FileName { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1026)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1026)] set; }
+		[DispId(1009)]
+		string SourceLink { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1009)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1036)]
+		DateTime CreationDate { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1036)] get; }
+		[DispId(1038)]
+		string ErrorCorrection { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1038)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1037)]
+		int Bandwidth { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1037)] get; }
+		[DispId(1060)]
+		int SourceProtocol { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1060)] get; }
+		[DispId(1039)]
+		int ReceivedPackets { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1039)] get; }
+		[DispId(1040)]
+		int RecoveredPackets { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1040)] get; }
+		[DispId(1041)]
+		int LostPackets { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1041)] get; }
+		[DispId(1042)]
+		int ReceptionQuality { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1042)] get; }
+		[DispId(1043)]
+		int BufferingCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1043)] get; }
+		[DispId(1058)]
+		bool IsBroadcast { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1058)] get; }
+		[DispId(1080)]
+		int BufferingProgress { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1080)] get; }
+		[DispId(1050)]
+		string ChannelName { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1050)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1051)]
+		string ChannelDescription { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1051)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1052)]
+		string ChannelURL { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1052)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1053)]
+		string ContactAddress { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1053)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1054)]
+		string ContactPhone { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1054)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1055)]
+		string ContactEmail { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1055)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1070)]
+		double BufferingTime { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1070)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1070)] set; }
+		[DispId(1017)]
+		bool AutoStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1017)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1017)] set; }
+		[DispId(1018)]
+		bool AutoRewind { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1018)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1018)] set; }
+		[DispId(1028)]
+		double Rate { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1028)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1028)] set; }
+		[DispId(1013)]
+		bool SendKeyboardEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1013)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1013)] set; }
+		[DispId(1014)]
+		bool SendMouseClickEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1014)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1014)] set; }
+		[DispId(1015)]
+		bool SendMouseMoveEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1015)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1015)] set; }
+		[DispId(1030)]
+		int PlayCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1030)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1030)] set; }
+		[DispId(1025)]
+		bool ClickToPlay { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1025)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1025)] set; }
+		[DispId(1035)]
+		bool AllowScan { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1035)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1035)] set; }
+		[DispId(1021)]
+		bool EnableContextMenu { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1021)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1021)] set; }
+		[DispId(1044)]
+		int CursorType { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1044)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1044)] set; }
+		[DispId(1057)]
+		int CodecCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1057)] get; }
+		[DispId(1056)]
+		bool AllowChangeDisplaySize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1056)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1056)] set; }
+		[DispId(1059)]
+		bool IsDurationValid { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1059)] get; }
+		[DispId(1061)]
+		int OpenState { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1061)] get; }
+		[DispId(1062)]
+		bool SendOpenStateChangeEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1062)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1062)] set; }
+		[DispId(1063)]
+		bool SendWarningEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1063)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1063)] set; }
+		[DispId(1064)]
+		bool SendErrorEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1064)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1064)] set; }
+		[DispId(1068)]
+		MPPlayStateConstants PlayState { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1068)] get; }
+		[DispId(1069)]
+		bool SendPlayStateChangeEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1069)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1069)] set; }
+		[DispId(1032)]
+		MPDisplaySizeConstants DisplaySize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1032)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1032)] set; }
+		[DispId(1020)]
+		bool InvokeURLs { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1020)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1020)] set; }
+		[DispId(1082)]
+		string BaseURL { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1082)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1082)] set; }
+		[DispId(1083)]
+		string DefaultFrame { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1083)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1083)] set; }
+		[DispId(1065)]
+		bool HasError { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1065)] get; }
+		[DispId(1066)]
+		string ErrorDescription { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1066)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1067)]
+		int ErrorCode { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1067)] get; }
+		[DispId(1045)]
+		bool AnimationAtStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1045)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1045)] set; }
+		[DispId(1022)]
+		bool TransparentAtStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1022)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1022)] set; }
+		[DispId(19)]
+		int Volume { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(19)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(19)] set; }
+		[DispId(20)]
+		int Balance { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(20)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(20)] set; }
+		[DispId(-525)]
+		MPReadyStateConstants ReadyState { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(-525)] get; }
+		[DispId(15)]
+		double SelectionStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(15)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(15)] set; }
+		[DispId(16)]
+		double SelectionEnd { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(16)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(16)] set; }
+		[DispId(22)]
+		bool ShowDisplay { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(22)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(22)] set; }
+		[DispId(23)]
+		bool ShowControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(23)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(23)] set; }
+		[DispId(24)]
+		bool ShowPositionControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(24)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(24)] set; }
+		[DispId(26)]
+		bool ShowTracker { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(26)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(26)] set; }
+		[DispId(27)]
+		bool EnablePositionControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(27)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(27)] set; }
+		[DispId(29)]
+		bool EnableTracker { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(29)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(29)] set; }
+		[DispId(-514)]
+		bool Enabled { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(-514)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(-514)] set; }
+		[DispId(36)]
+		uint DisplayForeColor { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(36)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(36)] set; }
+		[DispId(37)]
+		uint DisplayBackColor { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(37)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(37)] set; }
+		[DispId(32)]
+		MPDisplayModeConstants DisplayMode { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(32)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(32)] set; }
+		[DispId(1103)]
+		bool VideoBorder3D { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1103)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1103)] set; }
+		[DispId(1101)]
+		int VideoBorderWidth { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1101)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1101)] set; }
+		[DispId(1102)]
+		uint VideoBorderColor { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1102)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1102)] set; }
+		[DispId(1088)]
+		bool ShowGotoBar { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1088)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1088)] set; }
+		[DispId(1086)]
+		bool ShowStatusBar { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1086)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1086)] set; }
+		[DispId(1084)]
+		bool ShowCaptioning { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1084)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1084)] set; }
+		[DispId(1107)]
+		bool ShowAudioControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1107)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1107)] set; }
+		[DispId(1085)]
+		string CaptioningID { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1085)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1085)] set; }
+		[DispId(1089)]
+		bool Mute { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1089)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1089)] set; }
+		[DispId(1093)]
+		bool CanPreview { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1093)] get; }
+		[DispId(1091)]
+		bool PreviewMode { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1091)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1091)] set; }
+		[DispId(1094)]
+		bool HasMultipleItems { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1094)] get; }
+		[DispId(1095)]
+		int Language { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1095)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1095)] set; }
+		[DispId(1096)]
+		int AudioStream { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1096)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1096)] set; }
+		[DispId(1097)]
+		string SAMIStyle { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1097)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1097)] set; }
+		[DispId(1098)]
+		string SAMILang { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1098)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1098)] set; }
+		[DispId(1099)]
+		string SAMIFileName { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1099)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1099)] set; }
+		[DispId(1100)]
+		int StreamCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1100)] get; }
+		[DispId(1106)]
+		string ClientId { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1106)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1113)]
+		int ConnectionSpeed { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1113)] get; }
+		[DispId(-500)]
+		bool AutoSize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(-500)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(-500)] set; }
+		[DispId(1108)]
+		bool EnableFullScreenControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1108)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1108)] set; }
+		[DispId(1109)]
+		object ActiveMovie { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1109)] get; }
+		[DispId(1110)]
+		object NSPlay { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1110)] get; }
+		[DispId(1112)]
+		bool WindowlessVideo { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1112)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1112)] set; }
+		/// <summary>
 		/// Dispatch IDs must match the component's own. Declaration order must also match the
 		/// component's vtable, so neither may be reordered or renumbered.
 		/// </summary>
@@ -401,6 +602,202 @@ namespace MediaPlayer
 	[ComImport]
 	public interface IMediaPlayer2 : IMediaPlayer
 	{
+		[DispId(1027)]
+		double CurrentPosition { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1027)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1027)] set; }
+		[DispId(1003)]
+		double Duration { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1003)] get; }
+		[DispId(1001)]
+		int ImageSourceWidth { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1001)] get; }
+		[DispId(1002)]
+		int ImageSourceHeight { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1002)] get; }
+		[DispId(1010)]
+		int MarkerCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1010)] get; }
+		[DispId(1011)]
+		bool CanScan { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1011)] get; }
+		[DispId(1012)]
+		bool CanSeek { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1012)] get; }
+		[DispId(1047)]
+		bool CanSeekToMarkers { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1047)] get; }
+		[DispId(1029)]
+		int CurrentMarker { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1029)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1029)] set; }
+		[DispId(1026)]
+		string FileName { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1026)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1026)] set; }
+		[DispId(1009)]
+		string SourceLink { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1009)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1036)]
+		DateTime CreationDate { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1036)] get; }
+		[DispId(1038)]
+		string ErrorCorrection { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1038)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1037)]
+		int Bandwidth { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1037)] get; }
+		[DispId(1060)]
+		int SourceProtocol { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1060)] get; }
+		[DispId(1039)]
+		int ReceivedPackets { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1039)] get; }
+		[DispId(1040)]
+		int RecoveredPackets { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1040)] get; }
+		[DispId(1041)]
+		int LostPackets { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1041)] get; }
+		[DispId(1042)]
+		int ReceptionQuality { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1042)] get; }
+		[DispId(1043)]
+		int BufferingCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1043)] get; }
+		[DispId(1058)]
+		bool IsBroadcast { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1058)] get; }
+		[DispId(1080)]
+		int BufferingProgress { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1080)] get; }
+		[DispId(1050)]
+		string ChannelName { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1050)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1051)]
+		string ChannelDescription { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1051)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1052)]
+		string ChannelURL { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1052)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1053)]
+		string ContactAddress { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1053)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1054)]
+		string ContactPhone { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1054)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1055)]
+		string ContactEmail { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1055)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1070)]
+		double BufferingTime { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1070)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1070)] set; }
+		[DispId(1017)]
+		bool AutoStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1017)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1017)] set; }
+		[DispId(1018)]
+		bool AutoRewind { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1018)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1018)] set; }
+		[DispId(1028)]
+		double Rate { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1028)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1028)] set; }
+		[DispId(1013)]
+		bool SendKeyboardEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1013)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1013)] set; }
+		[DispId(1014)]
+		bool SendMouseClickEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1014)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1014)] set; }
+		[DispId(1015)]
+		bool SendMouseMoveEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1015)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1015)] set; }
+		[DispId(1030)]
+		int PlayCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1030)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1030)] set; }
+		[DispId(1025)]
+		bool ClickToPlay { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1025)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1025)] set; }
+		[DispId(1035)]
+		bool AllowScan { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1035)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1035)] set; }
+		[DispId(1021)]
+		bool EnableContextMenu { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1021)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1021)] set; }
+		[DispId(1044)]
+		int CursorType { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1044)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1044)] set; }
+		[DispId(1057)]
+		int CodecCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1057)] get; }
+		[DispId(1056)]
+		bool AllowChangeDisplaySize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1056)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1056)] set; }
+		[DispId(1059)]
+		bool IsDurationValid { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1059)] get; }
+		[DispId(1061)]
+		int OpenState { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1061)] get; }
+		[DispId(1062)]
+		bool SendOpenStateChangeEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1062)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1062)] set; }
+		[DispId(1063)]
+		bool SendWarningEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1063)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1063)] set; }
+		[DispId(1064)]
+		bool SendErrorEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1064)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1064)] set; }
+		[DispId(1068)]
+		MPPlayStateConstants PlayState { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1068)] get; }
+		[DispId(1069)]
+		bool SendPlayStateChangeEvents { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1069)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1069)] set; }
+		[DispId(1032)]
+		MPDisplaySizeConstants DisplaySize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1032)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1032)] set; }
+		[DispId(1020)]
+		bool InvokeURLs { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1020)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1020)] set; }
+		[DispId(1082)]
+		string BaseURL { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1082)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1082)] set; }
+		[DispId(1083)]
+		string DefaultFrame { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1083)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1083)] set; }
+		[DispId(1065)]
+		bool HasError { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1065)] get; }
+		[DispId(1066)]
+		string ErrorDescription { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1066)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1067)]
+		int ErrorCode { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1067)] get; }
+		[DispId(1045)]
+		bool AnimationAtStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1045)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1045)] set; }
+		[DispId(1022)]
+		bool TransparentAtStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1022)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1022)] set; }
+		[DispId(19)]
+		int Volume { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(19)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(19)] set; }
+		[DispId(20)]
+		int Balance { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(20)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(20)] set; }
+		[DispId(-525)]
+		MPReadyStateConstants ReadyState { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(-525)] get; }
+		[DispId(15)]
+		double SelectionStart { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(15)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(15)] set; }
+		[DispId(16)]
+		double SelectionEnd { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(16)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(16)] set; }
+		[DispId(22)]
+		bool ShowDisplay { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(22)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(22)] set; }
+		[DispId(23)]
+		bool ShowControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(23)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(23)] set; }
+		[DispId(24)]
+		bool ShowPositionControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(24)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(24)] set; }
+		[DispId(26)]
+		bool ShowTracker { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(26)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(26)] set; }
+		[DispId(27)]
+		bool EnablePositionControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(27)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(27)] set; }
+		[DispId(29)]
+		bool EnableTracker { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(29)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(29)] set; }
+		[DispId(-514)]
+		bool Enabled { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(-514)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(-514)] set; }
+		[DispId(36)]
+		uint DisplayForeColor { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(36)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(36)] set; }
+		[DispId(37)]
+		uint DisplayBackColor { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(37)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(37)] set; }
+		[DispId(32)]
+		MPDisplayModeConstants DisplayMode { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(32)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(32)] set; }
+		[DispId(1103)]
+		bool VideoBorder3D { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1103)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1103)] set; }
+		[DispId(1101)]
+		int VideoBorderWidth { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1101)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1101)] set; }
+		[DispId(1102)]
+		uint VideoBorderColor { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1102)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1102)] set; }
+		[DispId(1088)]
+		bool ShowGotoBar { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1088)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1088)] set; }
+		[DispId(1086)]
+		bool ShowStatusBar { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1086)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1086)] set; }
+		[DispId(1084)]
+		bool ShowCaptioning { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1084)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1084)] set; }
+		[DispId(1107)]
+		bool ShowAudioControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1107)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1107)] set; }
+		[DispId(1085)]
+		string CaptioningID { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1085)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1085)] set; }
+		[DispId(1089)]
+		bool Mute { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1089)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1089)] set; }
+		[DispId(1093)]
+		bool CanPreview { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1093)] get; }
+		[DispId(1091)]
+		bool PreviewMode { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1091)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1091)] set; }
+		[DispId(1094)]
+		bool HasMultipleItems { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1094)] get; }
+		[DispId(1095)]
+		int Language { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1095)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1095)] set; }
+		[DispId(1096)]
+		int AudioStream { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1096)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1096)] set; }
+		[DispId(1097)]
+		string SAMIStyle { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1097)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1097)] set; }
+		[DispId(1098)]
+		string SAMILang { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1098)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1098)] set; }
+		[DispId(1099)]
+		string SAMIFileName { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1099)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [param: MarshalAs(UnmanagedType.BStr)] [DispId(1099)] set; }
+		[DispId(1100)]
+		int StreamCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1100)] get; }
+		[DispId(1106)]
+		string ClientId { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1106)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1113)]
+		int ConnectionSpeed { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1113)] get; }
+		[DispId(-500)]
+		bool AutoSize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(-500)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(-500)] set; }
+		[DispId(1108)]
+		bool EnableFullScreenControls { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1108)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1108)] set; }
+		[DispId(1109)]
+		object ActiveMovie { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1109)] get; }
+		[DispId(1110)]
+		object NSPlay { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1110)] get; }
+		[DispId(1112)]
+		bool WindowlessVideo { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1112)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1112)] set; }
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(2001)]
 		void Play();
@@ -477,6 +874,8 @@ namespace MediaPlayer
 		/// The members from here on are the ones added beyond IMediaPlayer. They must stay after
 		/// the redeclared base members.
 		/// </summary>
+		[DispId(1500)]
+		IMediaPlayerDvd DVD { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1500)] get; }
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(2028)]
 		[return: MarshalAs(UnmanagedType.BStr)]
@@ -485,6 +884,8 @@ namespace MediaPlayer
 		[DispId(2029)]
 		[return: MarshalAs(UnmanagedType.BStr)]
 		string GetMediaParameterName([In] int EntryNum, [In] int Index);
+		[DispId(2030)]
+		int EntryCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(2030)] get; }
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(2031)]
 		int GetCurrentEntry();

@@ -15,6 +15,7 @@ namespace MediaPlayer
     [ComSourceInterfaces("MediaPlayer._IRadioPlayerEvents\0\0")]
     public class RadioServerClass : IRadioPlayer, RadioServer, _IRadioPlayerEvents_Event, IRadioServerControl, IMediaPlayerListener
     {
+        public virtual extern event _IRadioPlayerEvents_StateChangeEventHandler StateChange;
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
         [DispId(17)]
         public virtual extern void BindRadioMemory();
@@ -119,6 +120,7 @@ namespace MediaPlayer
     [ComSourceInterfaces("MediaPlayer._IRadioPlayerEvents\0\0")]
     public class RadioPlayerClass : IRadioPlayer, RadioPlayer, _IRadioPlayerEvents_Event, IRadioServer
     {
+        public virtual extern event _IRadioPlayerEvents_StateChangeEventHandler StateChange;
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
         [DispId(17)]
         public virtual extern void BindRadioMemory();

@@ -11,7 +11,7 @@ namespace NSPlay
     [ComImport()]
     [TypeLibType(((short)(4176)))]
     [Guid("265EC141-AE62-11D1-8500-00A0C91F9CA0")]
-    public interface INSPlay1 : NSPlay.INSPlay
+    public interface INSPlay1 : INSPlay
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(((int)(2001)))]

@@ -1206,91 +1206,115 @@ namespace NSPlay
         [return: MarshalAs(UnmanagedType.BStr)]
         extern string INSOPlay.GetMarkerName([In] int MarkerNum);
 
+        // DNSPlayEvents_Event: the events share their names with the DNSOPlayEvents methods, so those
+        // are implemented explicitly below.
+
+        public virtual extern event DNSPlayEvents_KeyDownEventHandler KeyDown;
+        public virtual extern event DNSPlayEvents_KeyUpEventHandler KeyUp;
+        public virtual extern event DNSPlayEvents_KeyPressEventHandler KeyPress;
+        public virtual extern event DNSPlayEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event DNSPlayEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event DNSPlayEvents_ClickEventHandler Click;
+        public virtual extern event DNSPlayEvents_DblClickEventHandler DblClick;
+        public virtual extern event DNSPlayEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event DNSPlayEvents_ScriptCommandEventHandler ScriptCommand;
+        public virtual extern event DNSPlayEvents_EndOfStreamEventHandler EndOfStream;
+        public virtual extern event DNSPlayEvents_BufferingEventHandler Buffering;
+        public virtual extern event DNSPlayEvents_DisconnectEventHandler Disconnect;
+        public virtual extern event DNSPlayEvents_StateChangeEventHandler StateChange;
+        public virtual extern event DNSPlayEvents_MarkerHitEventHandler MarkerHit;
+        public virtual extern event DNSPlayEvents_AutoStartFailureEventHandler AutoStartFailure;
+        public virtual extern event DNSPlayEvents_NewStreamEventHandler NewStream;
+        public virtual extern event DNSPlayEvents_WarningEventHandler Warning;
+        public virtual extern event DNSPlayEvents_ErrorEventHandler Error;
+        public virtual extern event DNSPlayEvents_OpenStateChangeEventHandler OpenStateChange;
+        public virtual extern event DNSPlayEvents_PlayStateChangeEventHandler PlayStateChange;
+
         // DNSOPlayEvents
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void KeyDown([In] short KeyCode, [In] short ShiftState);
+        extern void DNSOPlayEvents.KeyDown([In] short KeyCode, [In] short ShiftState);
 
         /// <summary>
         /// PreserveSig stops the runtime from turning a failing HRESULT into an exception for these
         /// event members. The signature is used exactly as declared.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void KeyUp([In] short KeyCode, [In] short ShiftState);
+        extern void DNSOPlayEvents.KeyUp([In] short KeyCode, [In] short ShiftState);
 
         /// <summary>
         /// CharacterCode is a short that holds the character value the component delivers for the
         /// key press.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void KeyPress([In] short CharacterCode);
+        extern void DNSOPlayEvents.KeyPress([In] short CharacterCode);
 
         /// <summary>
         /// The ComAliasName attributes mark x and y as pixel coordinates from the stdole type
         /// library. The values still marshal as plain ints.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void MouseDown([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
+        extern void DNSOPlayEvents.MouseDown([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void MouseUp([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
+        extern void DNSOPlayEvents.MouseUp([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
         /// <summary>
         /// Button and ShiftState are short bit masks passed through from the component. More than
         /// one bit can be set at the same time.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void Click([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
+        extern void DNSOPlayEvents.Click([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void DblClick([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
+        extern void DNSOPlayEvents.DblClick([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void MouseMove([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
+        extern void DNSOPlayEvents.MouseMove([In] short Button, [In] short ShiftState, [In] [ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [In] [ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
         /// <summary>
         /// Both script-command strings arrive as BSTRs. Either one can be null if the component
         /// sends a null BSTR.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void ScriptCommand([In] [MarshalAs(UnmanagedType.BStr)] string bstrType, [In] [MarshalAs(UnmanagedType.BStr)] string bstrParam);
+        extern void DNSOPlayEvents.ScriptCommand([In] [MarshalAs(UnmanagedType.BStr)] string bstrType, [In] [MarshalAs(UnmanagedType.BStr)] string bstrParam);
 
         /// <summary>
         /// Result is the integer status code that the component reports for the end of the stream.
         /// It is forwarded unchanged.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void EndOfStream([In] int Result);
+        extern void DNSOPlayEvents.EndOfStream([In] int Result);
 
         /// <summary>
         /// Start is true when buffering begins and false when it ends. Expect the two calls to come
         /// in pairs.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void Buffering([In] bool Start);
+        extern void DNSOPlayEvents.Buffering([In] bool Start);
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void Disconnect([In] int Result);
+        extern void DNSOPlayEvents.Disconnect([In] int Result);
 
         /// <summary>
         /// OldState and NewState use the same integer codes as CurrentState, so they can be
         /// compared with it directly.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void StateChange([In] int OldState, [In] int NewState);
+        extern void DNSOPlayEvents.StateChange([In] int OldState, [In] int NewState);
 
         /// <summary>
         /// MarkerNum uses the same numbering as GetMarkerTime and GetMarkerName and can be passed
         /// straight to them.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void MarkerHit([In] int MarkerNum);
+        extern void DNSOPlayEvents.MarkerHit([In] int MarkerNum);
 
         /// <summary>
         /// Result is the status code the component reports when playback does not start
         /// automatically. It is forwarded without interpretation.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public virtual extern void AutoStartFailure([In] int Result);
+        extern void DNSOPlayEvents.AutoStartFailure([In] int Result);
     }
 }
