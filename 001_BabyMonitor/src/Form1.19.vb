@@ -505,8 +505,8 @@ Partial Public Class Form1
 		Catch e As Exception
 			' The fallback image is default.gif in the startup folder. If that file cannot be
 			' loaded either, the exception is not caught here.
-			imgHomePic.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\default.gif")
-			imgDefPic.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\default.gif")
+			imgHomePic.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "default.gif"))
+			imgDefPic.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "default.gif"))
 		End Try
 	End Sub
 

@@ -238,12 +238,15 @@ Partial Public Class Form1
 
 
         ' The value range runs from the lowest P1 to the highest P99 in the period. Readings
-        ' outside the curves fall outside the axis. If no curve rows were returned, DefaultView(0)
-        ' throws.
-        dsWeight.Tables(0).DefaultView.Sort = "P99 DESC"
-        Dim high As Double = dsWeight.Tables(0).DefaultView(0).Item("P99")
-        dsWeight.Tables(0).DefaultView.Sort = "P1 ASC"
-        Dim low As Double = dsWeight.Tables(0).DefaultView(0).Item("P1")
+        ' outside the curves fall outside the axis. With no curve rows both stay 0.
+        Dim high As Double
+        Dim low As Double
+        If dsWeight.Tables(0).DefaultView.Count > 0 Then
+            dsWeight.Tables(0).DefaultView.Sort = "P99 DESC"
+            high = dsWeight.Tables(0).DefaultView(0).Item("P99")
+            dsWeight.Tables(0).DefaultView.Sort = "P1 ASC"
+            low = dsWeight.Tables(0).DefaultView(0).Item("P1")
+        End If
 
         ' Column names in a sort expression are matched without regard to case, so "Day" finds the
         ' "day" column.

@@ -17,6 +17,21 @@ Namespace Infragistics.Win.UltraWinEditors
             If IsNull(a) OrElse IsNull(b) Then Return IsNull(a) AndAlso IsNull(b)
             Return a.Equals(b) OrElse String.Equals(a.ToString(), b.ToString())
         End Function
+
+        ' Mono's EndCurrentEdit does not pull bound values, so a value set from code is written through its
+        ' "Value" binding here when it differs from the row's (a date by its day, an empty text as null).
+        Friend Sub PushValue(ByVal c As Control, ByVal v As Object)
+            For Each b As Binding In c.DataBindings
+                If b.PropertyName = "Value" AndAlso b.BindingManagerBase IsNot Nothing AndAlso b.BindingManagerBase.Position >= 0 Then
+                    Dim row As System.Data.DataRowView = TryCast(b.BindingManagerBase.Current, System.Data.DataRowView)
+                    If row Is Nothing Then Continue For
+                    Dim old As Object = row(b.BindingMemberInfo.BindingField)
+                    If IsNull(old) AndAlso (IsNull(v) OrElse v.ToString() = "") Then Continue For
+                    If TypeOf old Is Date AndAlso TypeOf v Is Date AndAlso CDate(old).Date = CDate(v).Date Then Continue For
+                    If Not SameValue(old, v) Then b.WriteValue()
+                End If
+            Next
+        End Sub
     End Module
 
     ' A TextBox whose Value (the bound property) and Text stay in step.
@@ -41,6 +56,7 @@ Namespace Infragistics.Win.UltraWinEditors
                 mSetting = False
                 mValue = v
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                PushValue(Me, Value)
             End Set
         End Property
 
@@ -48,6 +64,7 @@ Namespace Infragistics.Win.UltraWinEditors
             If Not mSetting Then
                 mValue = Nothing
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                PushValue(Me, Value)
             End If
             MyBase.OnTextChanged(e)
         End Sub
@@ -127,6 +144,7 @@ Namespace Infragistics.Win.UltraWinEditors
                 End If
                 mSetting = False
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                PushValue(Me, Value)
             End Set
         End Property
 
@@ -135,6 +153,7 @@ Namespace Infragistics.Win.UltraWinEditors
             If Not mSetting Then
                 mValue = Nothing
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                PushValue(Me, Value)
             End If
         End Sub
 
@@ -143,6 +162,7 @@ Namespace Infragistics.Win.UltraWinEditors
             If Not mSetting AndAlso SelectedIndex < 0 Then
                 mValue = Nothing
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                PushValue(Me, Value)
             End If
         End Sub
 
@@ -237,6 +257,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            PushValue(Me, Value)
         End Sub
 
         Private Sub StepBy(ByVal sign As Integer)

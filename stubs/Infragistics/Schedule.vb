@@ -77,6 +77,7 @@ Namespace Infragistics.Win.UltraWinSchedule
             If mSetting Then Return
             mIsNull = False
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            UltraWinEditors.EditorValues.PushValue(Me, Value)
             OnTextChanged(EventArgs.Empty)
         End Sub
 
@@ -95,6 +96,7 @@ Namespace Infragistics.Win.UltraWinSchedule
                 End If
                 mSetting = False
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                UltraWinEditors.EditorValues.PushValue(Me, Value)
                 OnTextChanged(EventArgs.Empty)
             End Set
         End Property

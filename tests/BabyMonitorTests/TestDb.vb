@@ -1,0 +1,43 @@
+' Test helpers: a fresh Default.mdb from the shipped schema where the program looks for it, and reads of it.
+Imports System.IO
+Imports System.Windows.Forms
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module TestDb
+
+    Public ReadOnly Property DbPath As String
+        Get
+            Return Path.Combine(Application.StartupPath, "Default.mdb")
+        End Get
+    End Property
+
+    ' Makes Default.mdb (and BabyGallery, default.gif) afresh in the program's startup folder from Default.sql.
+    Public Sub FreshDatabase()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        SqliteConnection.ClearAllPools()
+        If File.Exists(DbPath) Then File.Delete(DbPath)
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "BabyGallery"))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.gif"), Path.Combine(Application.StartupPath, "default.gif"), True)
+        Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Default.sql")))
+    End Sub
+
+    Public Sub Execute(ByVal sql As String)
+        Using cn As New SqliteConnection("Data Source=" & DbPath)
+            cn.Open()
+            Using cmd As New SqliteCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Function Query(ByVal sql As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqliteDataAdapter(sql, "Data Source=" & DbPath)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+End Module
