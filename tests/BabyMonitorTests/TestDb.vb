@@ -1,5 +1,6 @@
 ' Test helpers: a fresh Default.mdb from the shipped schema where the program looks for it, and reads of it.
 Imports System.IO
+Imports System.Linq
 Imports System.Windows.Forms
 Imports Mono.Data.Sqlite
 
@@ -29,6 +30,26 @@ Public Module TestDb
             Using cmd As New SqliteCommand(sql, cn)
                 cmd.ExecuteNonQuery()
             End Using
+        End Using
+    End Sub
+
+    ' Raises a control's Click as a user's click does (buttons, labels, check boxes).
+    Public Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' Runs action; each form that opens meanwhile (a dialog or a message box) is handed once to answer,
+    ' from a timer that the modal loops keep running.
+    Public Sub Answering(ByVal answer As Action(Of Form), ByVal action As Action)
+        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Visible AndAlso seen.Add(f) Then answer(f)
+                                   Next
+                               End Sub
+            t.Start()
+            action()
         End Using
     End Sub
 
