@@ -92,11 +92,14 @@ Partial Public Class Form1
                 whereClause = whereClause & " feed_type LIKE 'Bottle%'"
             Case "Breast"
                 whereClause = whereClause & " feed_type LIKE 'Breast%'"
+            Case Else
+                whereClause = whereClause & " feed_type LIKE '%'"
         End Select
         Dim TotalSum As Double = 0
         ' Grouping on the yyyy/mm/dd text gives one row per day, and that text sorts in date
         ' order.
         daAccumulative.SelectCommand.CommandText = " SELECT Format(feed_time,""yyyy/mm/dd"") as feed_time ,sum(amount) as amount FROM tblBaby WHERE " & whereClause & " GROUP BY Format(feed_time,""yyyy/mm/dd"") ORDER BY Format(feed_time,""yyyy/mm/dd"")"
+        DsAccumulative1.Clear()
         daAccumulative.Fill(DsAccumulative1)
         dt.Columns.Add("feed_time", GetType(System.String))
         dt.Columns.Add("amount", GetType(System.Double))

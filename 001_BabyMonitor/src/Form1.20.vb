@@ -261,12 +261,14 @@ Partial Public Class Form1
         ' runs only after the database write.
         daDiary.Update(DsDiary1)
         DsDiary1.AcceptChanges()
+        GetDiaryEntries()
         Dim MyForm As New frmSave()
         MyForm.ShowDialog()
     End Sub
 
     Private Sub btnCancelDiary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelDiary.Click
         ' This discards every unsaved diary change, including rows added with btnNewDiary.
+        Me.BindingContext(DsDiary1, "tblDaily").CancelCurrentEdit()
         Me.DsDiary1.RejectChanges()
     End Sub
 

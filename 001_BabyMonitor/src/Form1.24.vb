@@ -62,8 +62,8 @@ Partial Public Class Form1
 
         ' The table is named after the Tag, and every later lookup uses that same Tag string.
         daRawChart.Tables.Add(ucFrontChart.SelectedItem.Tag)
-        ' The day is stored as text, not as a number.
-        dcDay = New DataColumn("day", System.Type.GetType("System.String"))
+        ' The day is stored as a number, so the readings sort by day below.
+        dcDay = New DataColumn("day", System.Type.GetType("System.Int32"))
         dcLength = New DataColumn("length", System.Type.GetType("System.Double"))
 
         daRawChart.Tables(ucFrontChart.SelectedItem.Tag).Columns.Add(dcDay)

@@ -357,7 +357,7 @@ Partial Public Class Form1
         ' cause the active row to take the place of the deleted row in
         ' the grid
         If ugNappy.ActiveRow IsNot Nothing AndAlso Not IsDBNull(ugNappy.ActiveRow) Then
-            ' Marks the row as deleted in DsNappy1. The change only reaches the database through
+            ' Marks the row as deleted in DsNappy2. The change only reaches the database through
             ' daNappy.Update below.
             ugNappy.ActiveRow.Delete()
         Else
@@ -370,7 +370,7 @@ Partial Public Class Form1
             bmSub = Me.BindingContext(DsNappy1, "tblNappy")
             bmSub.EndCurrentEdit()
 
-            daNappy.Update(DsNappy1.Tables("tblNappy"))
+            daNappy.Update(DsNappy2.Tables("tblNappy"))
 
             DsNappy1.AcceptChanges()
             GetNappyDetails()

@@ -267,7 +267,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        ugSleep.Selected.Rows.Clear()
+        ugSleep.Selected.Cells.Clear()
     End Sub
 
     Private Sub Panel13_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel13.Paint
@@ -407,7 +407,7 @@ Partial Public Class Form1
     Private Sub UltraButton8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton8.Click
         UltraTabControl1.Tabs("internet").Selected = True
         lblTitle.Text = "Internet Resources"
-        WebBrowser1.Url = New System.Uri("http:\\www.northwind.example")
+        WebBrowser1.Url = New System.Uri("http://www.northwind.example")
     End Sub
 
     Private Sub utFeedCharts_SelectedTabChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles utFeedCharts.SelectedTabChanged

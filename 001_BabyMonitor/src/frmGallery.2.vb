@@ -41,9 +41,10 @@ Partial Public Class frmGallery
         Dim lMediaCount As Integer = FileView1.ItemCount
         Dim i As Integer = 1
         pub_Album = -1
+        pub_ImportMedia = False
         Dim frmI As New frmImportWhere
         frmI.ShowDialog()
-        ' pub_Album is reset to -1 above so a value from an earlier import is not reused.
+        ' pub_Album and pub_ImportMedia are reset above so a choice from an earlier import is not reused.
         ' pub_ImportMedia is read after the dialog closes.
         If pub_ImportMedia = False Then MsgBox("You must assign an album to import into") : Exit Sub
         Try

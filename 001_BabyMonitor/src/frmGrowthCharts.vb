@@ -61,7 +61,7 @@ Public Class frmGrowthCharts
 
     'Draws the percentile curves as lines and the child's readings as dots, over the whole table's days.
     Private Sub pnlChart_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlChart.Paint
-        If dtCurves Is Nothing OrElse dtCurves.Rows.Count = 0 Then Exit Sub
+        If dtCurves Is Nothing OrElse dtCurves.Rows.Count + dtReadings.Rows.Count = 0 Then Exit Sub
         Dim g As Graphics = e.Graphics
         Dim area As New Rectangle(60, 20, pnlChart.ClientSize.Width - 120, pnlChart.ClientSize.Height - 60)
         If area.Width < 10 OrElse area.Height < 10 Then Exit Sub

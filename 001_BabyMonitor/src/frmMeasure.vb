@@ -55,6 +55,7 @@ Public Class frmMeasure
         bndMsr.EndCurrentEdit()
         daMeasure.Update(DsMeasure1)
         DsMeasure1.AcceptChanges()
+        FillMeasureData()
         LockControls()
         ugMeasure.DisplayLayout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.CellSelect
     End Sub

@@ -48,7 +48,8 @@ Namespace Infragistics.Win.UltraWinSchedule
         Inherits CancelEventArgs
     End Class
 
-    ' A date picker whose Value is a date without its time (callers add the hour and minute themselves).
+    ' A date picker whose Value is a date without its time (callers add the hour and minute themselves),
+    ' unless its Format shows the time ("f", the child's birth).
     Public Class UltraCalendarCombo
         Inherits Control
         Implements ISupportInitialize
@@ -84,6 +85,7 @@ Namespace Infragistics.Win.UltraWinSchedule
         Public Property Value As Object
             Get
                 If mIsNull Then Return mNullValue
+                If mFormat = "f" Then Return mPicker.Value
                 Return mPicker.Value.Date
             End Get
             Set(ByVal v As Object)
@@ -92,7 +94,7 @@ Namespace Infragistics.Win.UltraWinSchedule
                 If mIsNull Then
                     mNullValue = v
                 Else
-                    mPicker.Value = CDate(v).Date
+                    mPicker.Value = CDate(v)
                 End If
                 mSetting = False
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
@@ -105,7 +107,7 @@ Namespace Infragistics.Win.UltraWinSchedule
         Public Overrides Property Text As String
             Get
                 If mIsNull OrElse mPicker Is Nothing Then Return ""
-                Return mPicker.Value.Date.ToString(If(mFormat = "", "d", mFormat))
+                Return CDate(Value).ToString(If(mFormat = "", "d", mFormat))
             End Get
             Set(ByVal v As String)
                 If mPicker IsNot Nothing Then Value = v
@@ -124,7 +126,7 @@ Namespace Infragistics.Win.UltraWinSchedule
                     mPicker.Format = DateTimePickerFormat.Long
                 Else
                     mPicker.Format = DateTimePickerFormat.Custom
-                    mPicker.CustomFormat = mFormat
+                    mPicker.CustomFormat = If(mFormat.Length = 1, CultureInfo.CurrentCulture.DateTimeFormat.GetAllDateTimePatterns(mFormat(0))(0), mFormat)
                 End If
             End Set
         End Property

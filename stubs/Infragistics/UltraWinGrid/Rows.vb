@@ -240,6 +240,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 Else
                     mValue = value
                     mHasValue = True
+                    ' As for a bound cell's change, the row is initialized again (not while its handler runs).
+                    If mRow.Initialized Then mRow.Grid.RaiseInitializeRow(mRow, True)
                 End If
                 mRow.Grid.CellValueChanged(Me)
             End Set
@@ -329,8 +331,11 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
+        ' Unselects the selected rows only; selected cells stay selected.
         Public Sub Clear()
-            mGrid.View.ClearSelection()
+            For Each r As UltraGridRow In mList
+                r.Selected = False
+            Next
             mList.Clear()
         End Sub
 

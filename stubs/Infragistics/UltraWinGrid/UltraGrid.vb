@@ -72,6 +72,8 @@ Namespace Infragistics.Win.UltraWinGrid
             AddHandler View.MouseUp, Sub(s As Object, e As MouseEventArgs) OnMouseUp(e)
             AddHandler View.Click, Sub(s As Object, e As EventArgs) OnClick(e)
             AddHandler View.DoubleClick, Sub(s As Object, e As EventArgs) OnDoubleClick(e)
+            ' Leaving the grid commits a row added by AddNew to its table, as the real grid's update on lost focus does.
+            AddHandler View.Leave, Sub(s As Object, e As EventArgs) If mManager IsNot Nothing Then mManager.EndCurrentEdit()
             mLayout.Grid = Me
             ApplySettings()
         End Sub
@@ -125,6 +127,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Get
                 EnsureBound()
                 If mActiveRow IsNot Nothing AndAlso Not RowList.Contains(mActiveRow) Then mActiveRow = Nothing
+                ' Until a row is activated, the active row is the one at the binding manager's position.
+                If mActiveRow Is Nothing AndAlso mManager IsNot Nothing AndAlso mManager.Position >= 0 AndAlso mManager.Position < RowList.Count Then Return RowList(mManager.Position)
                 Return mActiveRow
             End Get
             Set(ByVal value As UltraGridRow)
