@@ -375,18 +375,12 @@ Namespace Infragistics.Win.UltraWinSchedule
         End Function
     End Module
 
-    ' One month as a grid of day cells, each with its notes and appointments written in it.
-    Public Class UltraMonthViewSingle
+    ' What the month and day views share: the calendar info they show (repainted when it changes) and the look.
+    Public MustInherit Class CalendarView
         Inherits Control
         Implements ISupportInitialize
 
-        Private mInfo As UltraCalendarInfo
-        Private mMonth As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
-        Private ReadOnly mDayRects As New List(Of KeyValuePair(Of Rectangle, Date))
-        Private ReadOnly mEntryRects As New List(Of KeyValuePair(Of Rectangle, CalendarEntry))
-        Private mEditor As TextBox
-
-        Public Event BeforeNoteEdit As EventHandler(Of BeforeNoteEditEventArgs)
+        Protected mInfo As UltraCalendarInfo
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
@@ -410,6 +404,24 @@ Namespace Infragistics.Win.UltraWinSchedule
         End Sub
 
         Public Property CalendarLook As UltraCalendarLook
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ' One month as a grid of day cells, each with its notes and appointments written in it.
+    Public Class UltraMonthViewSingle
+        Inherits CalendarView
+
+        Private mMonth As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
+        Private ReadOnly mDayRects As New List(Of KeyValuePair(Of Rectangle, Date))
+        Private ReadOnly mEntryRects As New List(Of KeyValuePair(Of Rectangle, CalendarEntry))
+        Private mEditor As TextBox
+
+        Public Event BeforeNoteEdit As EventHandler(Of BeforeNoteEditEventArgs)
 
         ' Kept as set.
         Public Property AutoAppointmentDialog As Boolean
@@ -526,20 +538,13 @@ Namespace Infragistics.Win.UltraWinSchedule
             editor.SelectAll()
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     ' MonthDimensions months side by side, days with notes or appointments marked; the arrows in
     ' the first and last month headers scroll a month unless BeforeMonthScroll cancels.
     Public Class UltraMonthViewMulti
-        Inherits Control
-        Implements ISupportInitialize
+        Inherits CalendarView
 
-        Private mInfo As UltraCalendarInfo
         Private mFirstMonth As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
         Private ReadOnly mAppearance As AppearanceLink
         Private ReadOnly mDayRects As New List(Of KeyValuePair(Of Rectangle, Date))
@@ -548,28 +553,9 @@ Namespace Infragistics.Win.UltraWinSchedule
         Public Event BeforeMonthScroll As EventHandler(Of BeforeMonthScrollEventArgs)
 
         Public Sub New()
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
-            BackColor = SystemColors.Window
             mAppearance = New AppearanceLink(Me, ContentAlignment.MiddleCenter, Nothing)
         End Sub
 
-        Public Property CalendarInfo As UltraCalendarInfo
-            Get
-                Return mInfo
-            End Get
-            Set(ByVal value As UltraCalendarInfo)
-                If mInfo IsNot Nothing Then RemoveHandler mInfo.Changed, AddressOf InfoChanged
-                mInfo = value
-                If mInfo IsNot Nothing Then AddHandler mInfo.Changed, AddressOf InfoChanged
-                Invalidate()
-            End Set
-        End Property
-
-        Private Sub InfoChanged(ByVal sender As Object, ByVal e As EventArgs)
-            Invalidate()
-        End Sub
-
-        Public Property CalendarLook As UltraCalendarLook
         Public Property MonthDimensions As Size = New Size(1, 1)
 
         Public Property Appearance As Appearance
@@ -647,20 +633,13 @@ Namespace Infragistics.Win.UltraWinSchedule
             MyBase.OnMouseDown(e)
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     ' The active day as rows of time slots, with the notes above them and each appointment in the
     ' slot of its start. Up and Down move the selected slot unless BeforePerformAction cancels.
     Public Class UltraDayView
-        Inherits Control
-        Implements ISupportInitialize
+        Inherits CalendarView
 
-        Private mInfo As UltraCalendarInfo
         Private ReadOnly mAppearance As AppearanceLink
         Private mFirstSlot As Integer = 8
         Private mSelectedSlot As Integer = 8
@@ -668,28 +647,10 @@ Namespace Infragistics.Win.UltraWinSchedule
         Public Event BeforePerformAction As EventHandler(Of BeforeDayViewPerformActionEventArgs)
 
         Public Sub New()
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.Selectable, True)
-            BackColor = SystemColors.Window
+            SetStyle(ControlStyles.Selectable, True)
             mAppearance = New AppearanceLink(Me, ContentAlignment.MiddleLeft, Nothing)
         End Sub
 
-        Public Property CalendarInfo As UltraCalendarInfo
-            Get
-                Return mInfo
-            End Get
-            Set(ByVal value As UltraCalendarInfo)
-                If mInfo IsNot Nothing Then RemoveHandler mInfo.Changed, AddressOf InfoChanged
-                mInfo = value
-                If mInfo IsNot Nothing Then AddHandler mInfo.Changed, AddressOf InfoChanged
-                Invalidate()
-            End Set
-        End Property
-
-        Private Sub InfoChanged(ByVal sender As Object, ByVal e As EventArgs)
-            Invalidate()
-        End Sub
-
-        Public Property CalendarLook As UltraCalendarLook
         Public Property DayTextFormat As String = "D"
         Public Property TimeSlotInterval As TimeSlotInterval = TimeSlotInterval.SixtyMinutes
 
@@ -783,11 +744,6 @@ Namespace Infragistics.Win.UltraWinSchedule
             MyBase.OnMouseDown(e)
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
 End Namespace

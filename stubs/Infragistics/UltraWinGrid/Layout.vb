@@ -446,12 +446,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property CellAppearance As New Appearance()
     End Class
 
-    Public Class GroupsCollection
+    ' A designer-filled list of groups or summaries, read by index.
+    Public Class ItemsCollection(Of T)
         Implements IEnumerable
-        Private ReadOnly mList As New List(Of UltraGridGroup)
+        Private ReadOnly mList As New List(Of T)
 
-        Public Sub AddRange(ByVal groups() As UltraGridGroup)
-            mList.AddRange(groups)
+        Public Sub AddRange(ByVal items() As T)
+            mList.AddRange(items)
         End Sub
 
         Public ReadOnly Property Count As Integer
@@ -460,7 +461,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As UltraGridGroup
+        Default Public ReadOnly Property Item(ByVal index As Integer) As T
             Get
                 Return mList(index)
             End Get
@@ -469,6 +470,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return mList.GetEnumerator()
         End Function
+    End Class
+
+    Public Class GroupsCollection
+        Inherits ItemsCollection(Of UltraGridGroup)
     End Class
 
     ' A total shown under the grid: the sum of one column's values, written with DisplayFormat.
@@ -497,28 +502,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class SummariesCollection
-        Implements IEnumerable
-        Private ReadOnly mList As New List(Of SummarySettings)
-
-        Public Sub AddRange(ByVal summaries() As SummarySettings)
-            mList.AddRange(summaries)
-        End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return mList.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As SummarySettings
-            Get
-                Return mList(index)
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return mList.GetEnumerator()
-        End Function
+        Inherits ItemsCollection(Of SummarySettings)
     End Class
 
 End Namespace
