@@ -115,17 +115,24 @@ Public Class HomeTests
                         shown.Insert(0, t)
                         Assert.True(t.Visible)
                         Assert.Equal(Today, CDate(t.uccDate.Value))
+                        t.txtTask.Text = "Bath"
+                        t.uccDate.Value = #12/22/2026#
+                        t.uneHour.Value = 19
+                        t.uneMin.Value = 0
+                        Handing(AddressOf Ok, Sub() Click(t.UltraButton1))
                         t.txtTask.Text = "Not saved"
                         t.btnCancel.PerformClick()
                     End Sub, Sub() f.btnNewTask.PerformClick())
             Assert.Equal(2, shown.Count)
             Assert.False(shown(0).Visible)
-            Dim dt As DataTable = Query("SELECT description, due_date FROM tblTasks")
-            Assert.Equal(1, dt.Rows.Count)
+            Dim dt As DataTable = Query("SELECT description, due_date FROM tblTasks ORDER BY ID")
+            Assert.Equal(2, dt.Rows.Count)
             Assert.Equal("Feed", dt.Rows(0)("description"))
             Assert.Equal(#12/21/2026 7:05:00 AM#, dt.Rows(0)("due_date"))
+            Assert.Equal("Bath", dt.Rows(1)("description"))
+            Assert.Equal(#12/22/2026 7:00:00 PM#, dt.Rows(1)("due_date"))
             Handing(Sub(d) CType(d, frmTask).UltraButton10.PerformClick(), Sub() f.btnNewTask.PerformClick())
-            Assert.Equal(1, Query("SELECT ID FROM tblTasks").Rows.Count)
+            Assert.Equal(2, Query("SELECT ID FROM tblTasks").Rows.Count)
         End Using
     End Sub
 
