@@ -1,9 +1,11 @@
-' The measurement jobs: the full-size growth charts (frmGrowthCharts, the "^" button beside the home page's chart).
+' The measurement jobs: frmMeasure (the MEASUREMENTS button), the home page's growth chart and the full-size growth
+' charts (frmGrowthCharts, the "^" button beside the home page's chart).
 ' The percentile tables ship empty; the tests put a few made-up rows in them.
 Imports System.Drawing
 Imports System.Linq
 Imports System.Windows.Forms
 Imports BabyMonitor
+Imports Infragistics.UltraChart.Resources.Appearance
 
 Public Class MeasureTests
 
@@ -31,6 +33,104 @@ Public Class MeasureTests
                       End Try
                   End Sub, open)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ' The home page's growth chart (private on Form1).
+    Private Shared Function HomeChart(ByVal f As Form1) As Infragistics.Win.UltraWinChart.UltraChart
+        Return GetType(Form1).GetProperty("ucMeasure", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    ' The readings on the home chart, as "day:value".
+    Private Shared Function Readings(ByVal f As Form1) As String()
+        Dim xy As XYSeries = HomeChart(f).CompositeChart.Series.OfType(Of XYSeries)().Single()
+        Return CType(xy.Data.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) $"{r("day")}:{r("length")}").ToArray()
+    End Function
+
+    ' Types a new reading into frmMeasure as New does it, and saves it.
+    Private Shared Sub NewMeasure(ByVal m As frmMeasure, ByVal taken As Date, ByVal length As Double, ByVal weight As Double, ByVal head As Double)
+        m.btnNewCont.PerformClick()
+        m.ugMeasure.ActiveRow.Cells("date_of_measure").Value = taken
+        m.ugMeasure.ActiveRow.Cells("length").Value = length
+        m.ugMeasure.ActiveRow.Cells("weight").Value = weight
+        m.ugMeasure.ActiveRow.Cells("head").Value = head
+        m.btnSave.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub NewMeasurementsAreSavedAndTheHomeChartIsRedrawnWhenFrmMeasureCloses()
+        FreshDatabase()
+        Using f As New Form1
+            f.Show()
+            Assert.Empty(Readings(f))
+            Dim listed As Integer
+            OnDialog(Sub(d)
+                         Dim m As frmMeasure = DirectCast(d, frmMeasure)
+                         NewMeasure(m, #2/1/2026 10:00:00 AM#, 55.5, 4.2, 36)
+                         NewMeasure(m, #3/3/2026 10:00:00 AM#, 58, 5, 38)
+                         Assert.True(m.btnNewCont.Visible And Not m.btnSave.Visible)
+                         listed = m.ugMeasure.Rows.Count
+                         m.UltraButton10.PerformClick()
+                     End Sub, Sub() f.UltraButton12.PerformClick())
+            Assert.Equal(2, listed)
+            Dim dt As DataTable = Query("SELECT length, weight, head, date_of_measure FROM tblMeasure ORDER BY ID")
+            Assert.Equal({"55.5|4.2|36|01/02/2026 10:00:00", "58|5|38|03/03/2026 10:00:00"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
+            Assert.Equal({"31:55.5", "61:58"}, Readings(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditThenCancelKeepsTheReadingEditThenSaveChangesItAndDeleteAsksFirst()
+        FreshDatabase()
+        AddMeasure(31, 55, 4, 36)
+        Using f As New Form1
+            f.Show()
+            Dim asked As New List(Of String)
+            OnDialog(Sub(d)
+                         Dim m As frmMeasure = DirectCast(d, frmMeasure)
+                         NewMeasure(m, #3/3/2026 10:00:00 AM#, 58, 5, 38)
+                         m.ugMeasure.ActiveRow = m.ugMeasure.Rows(0)
+                         m.btnEditCont.PerformClick()
+                         m.ugMeasure.ActiveRow.Cells("length").Value = 99
+                         m.btnCancel.PerformClick()
+                         m.btnEditCont.PerformClick()
+                         m.ugMeasure.ActiveRow.Cells("weight").Value = 4.5
+                         m.btnSave.PerformClick()
+                         m.ugMeasure.ActiveRow = m.ugMeasure.Rows(1)
+                         For Each answer As String In {"No", "Yes"}
+                             OnDialog(Sub(b)
+                                          asked.Add(b.Text)
+                                          Click(b.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c})).First(Function(c) c.Text = answer))
+                                      End Sub, Sub() m.btnDelCont.PerformClick())
+                             asked.Add(m.ugMeasure.Rows.Count.ToString())
+                         Next
+                         m.UltraButton1.PerformClick()
+                     End Sub, Sub() f.UltraButton12.PerformClick())
+            Assert.Equal({"Warning", "2", "Warning", "1"}, asked)
+            Dim dt As DataTable = Query("SELECT length, weight, head FROM tblMeasure")
+            Assert.Equal({"55|4.5|36"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
+            Assert.Equal({"31:55"}, Readings(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheHomeChartShowsTheChosenMeasureForThePeriodFromTheTablesOfTheChildsSex()
+        FreshDatabase()
+        AddCurves("tblDailyWeightGirl", 10)
+        AddCurves("tblDailyWeightBoy", 20)
+        AddMeasure(100, 60, 6.5, 40)
+        Execute("UPDATE tblMyDetails SET sex = 'Female'")
+        Using f As New Form1
+            f.Show()
+            f.ucFrontChart.SelectedIndex = 1
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.ucFrontChart, New Object() {EventArgs.Empty})
+            f.ucePeriod.SelectedIndex = 1
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.ucePeriod, New Object() {EventArgs.Empty})
+            Dim chart As Infragistics.Win.UltraWinChart.UltraChart = HomeChart(f)
+            Assert.Equal("Weight (Kilograms)", chart.TitleLeft.Text)
+            Dim p50 As NumericSeries = chart.CompositeChart.Series.OfType(Of NumericSeries)().Single(Function(x) x.Label = "50th Percentile")
+            Assert.Equal({"0:10", "100:11", "200:12"}, CType(p50.Data.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) $"{r("Day")}:{r("P50")}"))
+            Assert.Equal({"100:6.5"}, Readings(f))
+        End Using
     End Sub
 
     <Fact>
