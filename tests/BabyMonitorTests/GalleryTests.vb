@@ -45,17 +45,17 @@ Public Class GalleryTests
                       Click(g.btnSelectNone)
                       Assert.False(g.FileView1.GetListItem(1).Checked OrElse g.FileView1.GetListItem(2).Checked)
                       Click(g.btnSelectAll)
-                      Answering(Guarded(Sub(d)
-                                            If TypeOf d Is frmImportWhere Then
-                                                Dim w As frmImportWhere = d
-                                                Answering(Guarded(AddressOf SaveHolidayAlbum), Sub() Click(w.btnNewAlbum))
-                                                chosen = w.uceAlbum.Text
-                                                ' Posted: under Mono a dialog closed in the same tick as a nested dialog stays open.
-                                                w.BeginInvoke(Sub() Click(w.btnSave))
-                                            ElseIf Not TypeOf d Is frmAlbum Then
-                                                boxes.Add(Answer(d, DialogResult.OK))
-                                            End If
-                                        End Sub), Sub() Click(g.btnImportMedia))
+                      Answering(Sub(d)
+                                    If TypeOf d Is frmImportWhere Then
+                                        Dim w As frmImportWhere = d
+                                        Answering(AddressOf SaveHolidayAlbum, Sub() Click(w.btnNewAlbum))
+                                        chosen = w.uceAlbum.Text
+                                        ' Posted: under Mono a dialog closed in the same tick as a nested dialog stays open.
+                                        w.BeginInvoke(Sub() Click(w.btnSave))
+                                    ElseIf Not TypeOf d Is frmAlbum Then
+                                        boxes.Add(Answer(d, DialogResult.OK))
+                                    End If
+                                End Sub, Sub() Click(g.btnImportMedia))
                       Click(g.btnGallery)
                       Assert.Equal("2 media items in the current selection", g.lblMediaCount.Text)
                   End Sub)
@@ -132,7 +132,7 @@ Public Class GalleryTests
         AddMedia(3, ".jpg", "Park", Nothing)
         InGallery(Sub(g)
                       Choose(g, "2.jpg")
-                      Answering(Guarded(Sub(d) Answer(d, DialogResult.Yes)), Sub() Click(g.btnDeleteMedia))
+                      Answering(Sub(d) Answer(d, DialogResult.Yes), Sub() Click(g.btnDeleteMedia))
                       Assert.Equal("1 media items in the current selection", g.lblMediaCount.Text)
                   End Sub)
         Assert.Equal("3", String.Join(",", Query("SELECT ID FROM tblGallery").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
@@ -145,16 +145,16 @@ Public Class GalleryTests
         FreshGallery()
         Dim shown As String = ""
         InGallery(Sub(g)
-                      Answering(Guarded(AddressOf SaveHolidayAlbum), Sub() Click(g.lblNewAlbum))
+                      Answering(AddressOf SaveHolidayAlbum, Sub() Click(g.lblNewAlbum))
                       Assert.Equal({"All", "Holiday"}, g.uceAlbum.Items.Cast(Of Infragistics.Win.ValueListItem).Select(Function(i) i.DisplayText))
-                      Answering(Guarded(Sub(d) Click(CType(d, frmAlbum).btnCancel)), Sub() Click(g.lblNewAlbum))
+                      Answering(Sub(d) Click(CType(d, frmAlbum).btnCancel), Sub() Click(g.lblNewAlbum))
                       Pick(g.uceAlbum, "Holiday")
-                      Answering(Guarded(Sub(d)
-                                            Dim a As frmAlbum = d
-                                            shown = a.UltraTextEditor2.Text
-                                            a.UltraTextEditor1.Value = "Summer holiday"
-                                            Click(a.btnSave)
-                                        End Sub), Sub() Click(g.lblEditAlbum))
+                      Answering(Sub(d)
+                                    Dim a As frmAlbum = d
+                                    shown = a.UltraTextEditor2.Text
+                                    a.UltraTextEditor1.Value = "Summer holiday"
+                                    Click(a.btnSave)
+                                End Sub, Sub() Click(g.lblEditAlbum))
                   End Sub)
         Assert.Equal("Cornwall", shown)
         Assert.Equal("Summer holiday|Cornwall", String.Join(",", Query("SELECT item || '|' || location FROM tblAlbum").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
@@ -165,16 +165,16 @@ Public Class GalleryTests
         FreshGallery()
         Dim tags As String = ""
         InGallery(Sub(g)
-                      Answering(Guarded(Sub(d)
-                                            Dim t As frmTags = d
-                                            Click(t.btnNew)
-                                            t.UltraGrid1.ActiveRow.Cells("tag").Value = "bath"
-                                            Click(t.btnSave)
-                                            Click(t.btnNew)
-                                            t.UltraGrid1.ActiveRow.Cells("tag").Value = "oops"
-                                            Click(t.UltraButton1)
-                                            Click(t.btnReturn)
-                                        End Sub), Sub() Click(g.btnNewTags))
+                      Answering(Sub(d)
+                                    Dim t As frmTags = d
+                                    Click(t.btnNew)
+                                    t.UltraGrid1.ActiveRow.Cells("tag").Value = "bath"
+                                    Click(t.btnSave)
+                                    Click(t.btnNew)
+                                    t.UltraGrid1.ActiveRow.Cells("tag").Value = "oops"
+                                    Click(t.UltraButton1)
+                                    Click(t.btnReturn)
+                                End Sub, Sub() Click(g.btnNewTags))
                       tags = Ticks(g.ugTags)
                   End Sub)
         Assert.Equal("bath False", tags)
@@ -193,21 +193,21 @@ Public Class GalleryTests
         Picture(Path.Combine(source, "beach.jpg"))
         Dim boxes As New List(Of String)
         InGallery(Sub(g)
-                      Dim ok As Action(Of Form) = Guarded(Sub(d) boxes.Add(Answer(d, DialogResult.OK)))
+                      Dim ok As Action(Of Form) = Sub(d) boxes.Add(Answer(d, DialogResult.OK))
                       Answering(ok, Sub() Click(g.btnDeleteMedia))
                       Choose(g, "2.jpg")
-                      Answering(Guarded(Sub(d) boxes.Add(Answer(d, DialogResult.No))), Sub() Click(g.btnDeleteMedia))
+                      Answering(Sub(d) boxes.Add(Answer(d, DialogResult.No)), Sub() Click(g.btnDeleteMedia))
                       Answering(ok, Sub() Click(g.lblEditAlbum))
                       g.FolderView1.RootFolder = source
                       Click(g.btnSelectAll)
                       For Each button As String In {"btnSave", "UltraButton1", "UltraButton10"}
-                          Answering(Guarded(Sub(d)
-                                                If TypeOf d Is frmImportWhere Then
-                                                    Click(CType(d.GetType().GetField("_" & button, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(d), Control))
-                                                Else
-                                                    boxes.Add(Answer(d, DialogResult.OK))
-                                                End If
-                                            End Sub), Sub() Click(g.btnImportMedia))
+                          Answering(Sub(d)
+                                        If TypeOf d Is frmImportWhere Then
+                                            Click(CType(d.GetType().GetField("_" & button, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(d), Control))
+                                        Else
+                                            boxes.Add(Answer(d, DialogResult.OK))
+                                        End If
+                                    End Sub, Sub() Click(g.btnImportMedia))
                       Next
                   End Sub)
         Assert.Equal({"No items selected for deletion. Please select a media item and try again.",
@@ -251,37 +251,16 @@ Public Class GalleryTests
 
     ' Opens frmGallery from Form1's MEDIA button, runs the action on it, then closes it.
     Private Sub InGallery(ByVal action As Action(Of frmGallery))
-        failure = Nothing
         Using f As New Form1
             f.Show()
             Answering(Sub(d)
                           Dim g As frmGallery = TryCast(d, frmGallery)
                           If g Is Nothing Then Return
-                          Try
-                              action(g)
-                          Catch ex As Exception
-                              If failure Is Nothing Then failure = ex
-                          Finally
-                              Click(g.UltraButton1)
-                          End Try
+                          action(g)
+                          Click(g.UltraButton1)
                       End Sub, Sub() Click(f.UltraButton14))
         End Using
-        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
-
-    ' The first failure inside a dialog's answer; the dialog is closed so that the test goes on and reports it.
-    Private failure As Exception
-
-    Private Function Guarded(ByVal answer As Action(Of Form)) As Action(Of Form)
-        Return Sub(d)
-                   Try
-                       answer(d)
-                   Catch ex As Exception
-                       If failure Is Nothing Then failure = ex
-                       d.Close()
-                   End Try
-               End Sub
-    End Function
 
     ' Selects the gallery item named and clicks it, as a user does.
     Private Sub Choose(ByVal g As frmGallery, ByVal name As String)

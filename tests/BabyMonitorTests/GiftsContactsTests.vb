@@ -9,18 +9,12 @@ Public Class GiftsContactsTests
     ' Clicks opener and hands the form of type T that it shows to job; the form is closed afterwards if
     ' job left it open, and an error in job is thrown here.
     Private Shared Sub Opening(Of T As Form)(ByVal opener As Action, ByVal job As Action(Of T))
-        Dim err As Exception = Nothing
         Answering(Sub(frm As Form)
                       Dim x As T = TryCast(frm, T)
                       If x Is Nothing Then Return
-                      Try
-                          job(x)
-                      Catch ex As Exception
-                          err = ex
-                      End Try
+                      job(x)
                       If Not x.IsDisposed AndAlso x.Visible Then x.Close()
                   End Sub, opener)
-        If err IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, err)
     End Sub
 
     ' Opens frmGifts from Form1's GIFTS button.

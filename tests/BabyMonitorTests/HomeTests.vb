@@ -20,21 +20,6 @@ Public Class HomeTests
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view, New Object() {New DataGridViewCellEventArgs(0, row.Index)})
     End Sub
 
-    ' Answering, where a failed check inside a dialog closes it and fails the test afterwards.
-    Private Shared Sub Handing(ByVal answer As Action(Of Form), ByVal action As Action)
-        Dim failure As Exception = Nothing
-        Answering(Sub(d)
-                      If failure IsNot Nothing Then d.Close() : Return
-                      Try
-                          answer(d)
-                      Catch ex As Exception
-                          failure = ex
-                          d.Close()
-                      End Try
-                  End Sub, action)
-        If failure IsNot Nothing Then Throw New Exception("In a dialog: " & failure.Message, failure)
-    End Sub
-
     ' Answers a message box with its OK button; gives the form's type name.
     Private Shared Function Ok(ByVal d As Form) As String
         Dim all As New List(Of Control)({d})
@@ -79,7 +64,7 @@ Public Class HomeTests
         FreshDatabase()
         Using f As New Form1
             f.Show()
-            Handing(Sub(d)
+            Answering(Sub(d)
                           Dim t As frmTask = CType(d, frmTask)
                           t.txtTask.Text = "Buy nappies"
                           t.uccDate.Value = #12/20/2026#
@@ -102,27 +87,27 @@ Public Class HomeTests
         Using f As New Form1
             f.Show()
             Dim shown As New List(Of Form)
-            Handing(Sub(d)
-                        Dim t As frmTask = CType(d, frmTask)
-                        t.txtTask.Text = "Feed"
-                        t.uccDate.Value = #12/21/2026#
-                        t.uneHour.Value = 7
-                        t.uneMin.Value = 5
-                        Handing(Sub(m)
-                                    shown.Add(m)
-                                    Ok(m)
-                                End Sub, Sub() Click(t.UltraButton1))
-                        shown.Insert(0, t)
-                        Assert.True(t.Visible)
-                        Assert.Equal(Today, CDate(t.uccDate.Value))
-                        t.txtTask.Text = "Bath"
-                        t.uccDate.Value = #12/22/2026#
-                        t.uneHour.Value = 19
-                        t.uneMin.Value = 0
-                        Handing(AddressOf Ok, Sub() Click(t.UltraButton1))
-                        t.txtTask.Text = "Not saved"
-                        t.btnCancel.PerformClick()
-                    End Sub, Sub() f.btnNewTask.PerformClick())
+            Answering(Sub(d)
+                          Dim t As frmTask = CType(d, frmTask)
+                          t.txtTask.Text = "Feed"
+                          t.uccDate.Value = #12/21/2026#
+                          t.uneHour.Value = 7
+                          t.uneMin.Value = 5
+                          Answering(Sub(m)
+                                        shown.Add(m)
+                                        Ok(m)
+                                    End Sub, Sub() Click(t.UltraButton1))
+                          shown.Insert(0, t)
+                          Assert.True(t.Visible)
+                          Assert.Equal(Today, CDate(t.uccDate.Value))
+                          t.txtTask.Text = "Bath"
+                          t.uccDate.Value = #12/22/2026#
+                          t.uneHour.Value = 19
+                          t.uneMin.Value = 0
+                          Answering(AddressOf Ok, Sub() Click(t.UltraButton1))
+                          t.txtTask.Text = "Not saved"
+                          t.btnCancel.PerformClick()
+                      End Sub, Sub() f.btnNewTask.PerformClick())
             Assert.Equal(2, shown.Count)
             Assert.False(shown(0).Visible)
             Dim dt As DataTable = Query("SELECT description, due_date FROM tblTasks ORDER BY ID")
@@ -131,7 +116,7 @@ Public Class HomeTests
             Assert.Equal(#12/21/2026 7:05:00 AM#, dt.Rows(0)("due_date"))
             Assert.Equal("Bath", dt.Rows(1)("description"))
             Assert.Equal(#12/22/2026 7:00:00 PM#, dt.Rows(1)("due_date"))
-            Handing(Sub(d) CType(d, frmTask).UltraButton10.PerformClick(), Sub() f.btnNewTask.PerformClick())
+            Answering(Sub(d) CType(d, frmTask).UltraButton10.PerformClick(), Sub() f.btnNewTask.PerformClick())
             Assert.Equal(2, Query("SELECT ID FROM tblTasks").Rows.Count)
         End Using
     End Sub
@@ -143,7 +128,7 @@ Public Class HomeTests
         Using f As New Form1
             f.Show()
             f.ugTasks.ActiveRow = TaskRow(f, "Bath")
-            Handing(Sub(d)
+            Answering(Sub(d)
                           Dim t As frmTask = CType(d, frmTask)
                           Assert.Equal("Bath", t.txtTask.Text)
                           Assert.Equal(18, CInt(t.uneHour.Value))
@@ -153,7 +138,7 @@ Public Class HomeTests
                           t.btnSave.PerformClick()
                       End Sub, Sub() f.btnEditTask.PerformClick())
             Assert.Equal(#12/22/2026 7:15:00 PM#, Query("SELECT due_date FROM tblTasks WHERE description = 'Evening bath'").Rows(0)(0))
-            Handing(Sub(d)
+            Answering(Sub(d)
                           Dim t As frmTask = CType(d, frmTask)
                           Assert.Equal("Evening bath", t.txtTask.Text)
                           t.uccDate.Value = #12/23/2026#
@@ -196,7 +181,7 @@ Public Class HomeTests
                 " INSERT INTO tblTasks (description, due_date, medical_id) VALUES ('Gripe water', '2026-12-22 08:00:00', 5)")
         Using f As New Form1
             f.Show()
-            Handing(Sub(d)
+            Answering(Sub(d)
                           Dim t As frmTask = CType(d, frmTask)
                           Assert.Equal("Med", t.TaskType)
                           Assert.True(t.uceMedicine.Visible)
@@ -209,7 +194,7 @@ Public Class HomeTests
             Assert.Equal(5, CInt(dt.Rows(0)("medical_id")))
             Dim calpol As UltraGridRow = f.ugMedicine.Rows.Cast(Of UltraGridRow)().First(Function(r) r.Cells("description").Value.ToString() = "Calpol")
             Dim opened As String = Nothing
-            Handing(Sub(d)
+            Answering(Sub(d)
                           opened = CType(d, frmMedicine).Med
                           d.BeginInvoke(New MethodInvoker(AddressOf d.Close))
                       End Sub, Sub() DoubleClickRow(f.ugMedicine, calpol))
@@ -226,28 +211,28 @@ Public Class HomeTests
             f.UltraCalendarInfo1.ActiveDay = f.UltraCalendarInfo1.GetDay(#1/14/2027#, True)
             Dim month As String = Format(Today, "MMMM yyyy")
             Dim seen As New List(Of String)
-            Handing(Sub(d)
-                        Dim c As frmCalendar = CType(d, frmCalendar)
-                        Assert.Equal(#1/14/2027#, c.UltraCalendarInfo1.ActiveDay.Date)
-                        Assert.Equal(New Object() {"Clinic"}, c.DsScheduler1.Tables("tblTasks").Rows.Cast(Of DataRow)().Select(Function(r) r("description")).ToArray())
-                        Assert.Equal(month, c.lblSleepMonth.Text)
-                        Click(c.lblSleepForwardMonth)
-                        seen.Add(c.lblSleepMonth.Text)
-                        Click(c.lblSleepBackMonth)
-                        Click(c.lblSleepBackMonth)
-                        seen.Add(c.lblSleepMonth.Text)
-                        Handing(Sub(n)
-                                    Dim t As frmTask = CType(n, frmTask)
-                                    seen.Add(t.myTask.ToString())
-                                    t.txtTask.Text = "From calendar"
-                                    t.btnSave.PerformClick()
-                                End Sub, Sub() Raise(c.UltraDayView1, "OnDoubleClick"))
-                        c.UltraButton10.PerformClick()
-                    End Sub, Sub() Raise(f.UltraMonthViewMulti1, "OnDoubleClick"))
+            Answering(Sub(d)
+                          Dim c As frmCalendar = CType(d, frmCalendar)
+                          Assert.Equal(#1/14/2027#, c.UltraCalendarInfo1.ActiveDay.Date)
+                          Assert.Equal(New Object() {"Clinic"}, c.DsScheduler1.Tables("tblTasks").Rows.Cast(Of DataRow)().Select(Function(r) r("description")).ToArray())
+                          Assert.Equal(month, c.lblSleepMonth.Text)
+                          Click(c.lblSleepForwardMonth)
+                          seen.Add(c.lblSleepMonth.Text)
+                          Click(c.lblSleepBackMonth)
+                          Click(c.lblSleepBackMonth)
+                          seen.Add(c.lblSleepMonth.Text)
+                          Answering(Sub(n)
+                                        Dim t As frmTask = CType(n, frmTask)
+                                        seen.Add(t.myTask.ToString())
+                                        t.txtTask.Text = "From calendar"
+                                        t.btnSave.PerformClick()
+                                    End Sub, Sub() Raise(c.UltraDayView1, "OnDoubleClick"))
+                          c.UltraButton10.PerformClick()
+                      End Sub, Sub() Raise(f.UltraMonthViewMulti1, "OnDoubleClick"))
             Assert.Equal({Format(Today.AddMonths(1), "MMMM yyyy"), Format(Today.AddMonths(-1), "MMMM yyyy"), "-1"}, seen.ToArray())
             Assert.Equal(1, Query("SELECT ID FROM tblTasks WHERE description = 'From calendar'").Rows.Count)
             Dim day As Date = Nothing
-            Handing(Sub(d)
+            Answering(Sub(d)
                           day = CType(d, frmCalendar).UltraCalendarInfo1.ActiveDay.Date
                           d.Close()
                       End Sub, Sub() f.UltraButton18.PerformClick())
@@ -270,7 +255,7 @@ Public Class HomeTests
             Assert.Equal("12.*;11.*;10.*;9.*;8.*;7.*;6.*;5.*;4.*;3.*", f.FileView2.FilePattern)
             For Each b As Control In {f.btnGallery, f.UltraButton14}
                 Dim opened As Form = Nothing
-                Handing(Sub(d)
+                Answering(Sub(d)
                               opened = d
                               d.BeginInvoke(New MethodInvoker(AddressOf d.Close))
                           End Sub, Sub() CType(b, Object).PerformClick())
@@ -291,7 +276,7 @@ Public Class HomeTests
         Using f As New Form1
             f.Show()
             Dim said As New List(Of String)
-            Handing(Sub(d) said.Add(Ok(d)), Sub() f.btnEditTask.PerformClick())
+            Answering(Sub(d) said.Add(Ok(d)), Sub() f.btnEditTask.PerformClick())
             Assert.Equal(1, said.Count)
             Assert.NotEqual("frmTask", said(0))
             f.btnDeleteTask.PerformClick()

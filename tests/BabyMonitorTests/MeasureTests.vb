@@ -22,19 +22,6 @@ Public Class MeasureTests
         Execute("INSERT INTO tblMeasure (length, weight, head, date_of_measure, comment) VALUES (" & length & ", " & weight & ", " & head & ", '" & New Date(2026, 1, 1, 10, 0, 0).AddDays(day).ToString("yyyy-MM-dd HH:mm:ss") & "', '')")
     End Sub
 
-    Private Shared Sub OnDialog(ByVal work As Action(Of Form), ByVal open As Action)
-        Dim failure As Exception = Nothing
-        Answering(Sub(d)
-                      Try
-                          work(d)
-                      Catch ex As Exception
-                          failure = ex
-                          d.Close()
-                      End Try
-                  End Sub, open)
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
-    End Sub
-
     ' The home page's growth chart (private on Form1).
     Private Shared Function HomeChart(ByVal f As Form1) As Infragistics.Win.UltraWinChart.UltraChart
         Return GetType(Form1).GetProperty("ucMeasure", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
@@ -63,14 +50,14 @@ Public Class MeasureTests
             f.Show()
             Assert.Empty(Readings(f))
             Dim listed As Integer
-            OnDialog(Sub(d)
-                         Dim m As frmMeasure = DirectCast(d, frmMeasure)
-                         NewMeasure(m, #2/1/2026 10:00:00 AM#, 55.5, 4.2, 36)
-                         NewMeasure(m, #3/3/2026 10:00:00 AM#, 58, 5, 38)
-                         Assert.True(m.btnNewCont.Visible And Not m.btnSave.Visible)
-                         listed = m.ugMeasure.Rows.Count
-                         m.UltraButton10.PerformClick()
-                     End Sub, Sub() f.UltraButton12.PerformClick())
+            Answering(Sub(d)
+                          Dim m As frmMeasure = DirectCast(d, frmMeasure)
+                          NewMeasure(m, #2/1/2026 10:00:00 AM#, 55.5, 4.2, 36)
+                          NewMeasure(m, #3/3/2026 10:00:00 AM#, 58, 5, 38)
+                          Assert.True(m.btnNewCont.Visible And Not m.btnSave.Visible)
+                          listed = m.ugMeasure.Rows.Count
+                          m.UltraButton10.PerformClick()
+                      End Sub, Sub() f.UltraButton12.PerformClick())
             Assert.Equal(2, listed)
             Dim dt As DataTable = Query("SELECT length, weight, head, date_of_measure FROM tblMeasure ORDER BY ID")
             Assert.Equal({"55.5|4.2|36|01/02/2026 10:00:00", "58|5|38|03/03/2026 10:00:00"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
@@ -85,26 +72,26 @@ Public Class MeasureTests
         Using f As New Form1
             f.Show()
             Dim asked As New List(Of String)
-            OnDialog(Sub(d)
-                         Dim m As frmMeasure = DirectCast(d, frmMeasure)
-                         NewMeasure(m, #3/3/2026 10:00:00 AM#, 58, 5, 38)
-                         m.ugMeasure.ActiveRow = m.ugMeasure.Rows(0)
-                         m.btnEditCont.PerformClick()
-                         m.ugMeasure.ActiveRow.Cells("length").Value = 99
-                         m.btnCancel.PerformClick()
-                         m.btnEditCont.PerformClick()
-                         m.ugMeasure.ActiveRow.Cells("weight").Value = 4.5
-                         m.btnSave.PerformClick()
-                         m.ugMeasure.ActiveRow = m.ugMeasure.Rows(1)
-                         For Each answer As String In {"No", "Yes"}
-                             OnDialog(Sub(b)
-                                          asked.Add(b.Text)
-                                          Click(b.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c})).First(Function(c) c.Text = answer))
-                                      End Sub, Sub() m.btnDelCont.PerformClick())
-                             asked.Add(m.ugMeasure.Rows.Count.ToString())
-                         Next
-                         m.UltraButton1.PerformClick()
-                     End Sub, Sub() f.UltraButton12.PerformClick())
+            Answering(Sub(d)
+                          Dim m As frmMeasure = DirectCast(d, frmMeasure)
+                          NewMeasure(m, #3/3/2026 10:00:00 AM#, 58, 5, 38)
+                          m.ugMeasure.ActiveRow = m.ugMeasure.Rows(0)
+                          m.btnEditCont.PerformClick()
+                          m.ugMeasure.ActiveRow.Cells("length").Value = 99
+                          m.btnCancel.PerformClick()
+                          m.btnEditCont.PerformClick()
+                          m.ugMeasure.ActiveRow.Cells("weight").Value = 4.5
+                          m.btnSave.PerformClick()
+                          m.ugMeasure.ActiveRow = m.ugMeasure.Rows(1)
+                          For Each answer As String In {"No", "Yes"}
+                              Answering(Sub(b)
+                                            asked.Add(b.Text)
+                                            Click(b.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c})).First(Function(c) c.Text = answer))
+                                        End Sub, Sub() m.btnDelCont.PerformClick())
+                              asked.Add(m.ugMeasure.Rows.Count.ToString())
+                          Next
+                          m.UltraButton1.PerformClick()
+                      End Sub, Sub() f.UltraButton12.PerformClick())
             Assert.Equal({"Warning", "2", "Warning", "1"}, asked)
             Dim dt As DataTable = Query("SELECT length, weight, head FROM tblMeasure")
             Assert.Equal({"55|4.5|36"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
@@ -142,7 +129,7 @@ Public Class MeasureTests
         Using f As New Form1
             f.Show()
             Dim seen As New List(Of String)
-            OnDialog(Sub(d)
+            Answering(Sub(d)
                           Dim g As frmGrowthCharts = DirectCast(d, frmGrowthCharts)
                           For Each measure As String In {"Length", "Head"}
                               g.cboMeasure.Text = measure

@@ -10,17 +10,12 @@ Public Class MedicineTests
     ' Opens frmMedicine from Form1 (MEDICATION, or a double-click on the home page's medicine list) and
     ' runs act on it; the form is closed afterwards. Failures inside act are raised here.
     Private Sub OnMedicine(ByVal act As Action(Of frmMedicine), Optional ByVal homeRowId As Integer = 0)
-        Dim err As Exception = Nothing
         Using f As New Form1
             f.Show()
             Answering(Sub(frm)
                           Dim m As frmMedicine = TryCast(frm, frmMedicine)
                           If m Is Nothing Then Return
-                          Try
-                              act(m)
-                          Catch ex As Exception
-                              err = ex
-                          End Try
+                          act(m)
                           If Not m.IsDisposed Then m.Close()
                       End Sub,
                       Sub()
@@ -32,22 +27,14 @@ Public Class MedicineTests
                           End If
                       End Sub)
         End Using
-        If err IsNot Nothing Then Throw New Exception("in frmMedicine", err)
     End Sub
 
     ' Runs open (which shows a dialog of type T modally) and hands the dialog to fill.
     Private Sub InDialog(Of T As Form)(ByVal fill As Action(Of T), ByVal open As Action)
-        Dim err As Exception = Nothing
         Answering(Sub(frm)
                       If TypeOf frm IsNot T Then Return
-                      Try
-                          fill(CType(frm, T))
-                      Catch ex As Exception
-                          err = ex
-                          frm.Close()
-                      End Try
+                      fill(CType(frm, T))
                   End Sub, open)
-        If err IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, err)
     End Sub
 
     ' Answers the next message box with the button whose text is answer.

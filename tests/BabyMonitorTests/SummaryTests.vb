@@ -14,18 +14,12 @@ Public Class SummaryTests
     Private Shared Sub WithSummary(ByVal look As Action(Of frmSummary))
         Using f As New Form1
             f.Show()
-            Dim err As Exception = Nothing
             Answering(Sub(frm As Form)
                           Dim s As frmSummary = TryCast(frm, frmSummary)
                           If s Is Nothing Then Return
-                          Try
-                              look(s)
-                          Catch ex As Exception
-                              err = ex
-                          End Try
+                          look(s)
                           s.UltraButton10.PerformClick()
                       End Sub, Sub() f.UltraButton17.PerformClick())
-            If err IsNot Nothing Then Throw New Exception("in frmSummary", err)
         End Using
     End Sub
 

@@ -39,18 +39,27 @@ Public Module TestDb
     End Sub
 
     ' Runs action; each form that opens meanwhile (a dialog or a message box) is handed once to answer,
-    ' from a timer that the modal loops keep running.
+    ' from a timer that the modal loops keep running. A failure in answer closes its form (and any form
+    ' that opens after it) and is thrown here once action returns.
     Public Sub Answering(ByVal answer As Action(Of Form), ByVal action As Action)
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim failure As Exception = Nothing
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.Visible AndAlso seen.Add(f) Then answer(f)
+                                       If Not f.Visible OrElse Not seen.Add(f) Then Continue For
+                                       Try
+                                           If failure Is Nothing Then answer(f) Else f.Close()
+                                       Catch ex As Exception
+                                           failure = ex
+                                           f.Close()
+                                       End Try
                                    Next
                                End Sub
             t.Start()
             action()
         End Using
+        If failure IsNot Nothing Then Throw New Exception("In a dialog: " & failure.Message, failure)
     End Sub
 
     Public Function Query(ByVal sql As String) As DataTable
