@@ -47,7 +47,40 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
     End Class
 
+    ' A row or cell whose Appearance is made when first asked for; a change to it redraws its owner.
+    Public MustInherit Class AppearanceHolder
+        Private mAppearance As Appearance
+
+        Friend ReadOnly Property HasAppearance As Boolean
+            Get
+                Return mAppearance IsNot Nothing
+            End Get
+        End Property
+
+        Public Property Appearance As Appearance
+            Get
+                If mAppearance Is Nothing Then
+                    mAppearance = New Appearance()
+                    AddHandler mAppearance.Changed, AddressOf OnAppearanceChanged
+                End If
+                Return mAppearance
+            End Get
+            Set(ByVal value As Appearance)
+                mAppearance = value
+                If value IsNot Nothing Then AddHandler value.Changed, AddressOf OnAppearanceChanged
+                Redraw()
+            End Set
+        End Property
+
+        Private Sub OnAppearanceChanged(ByVal sender As Object, ByVal e As EventArgs)
+            Redraw()
+        End Sub
+
+        Protected MustOverride Sub Redraw()
+    End Class
+
     Public Class UltraGridRow
+        Inherits AppearanceHolder
         Friend ReadOnly Grid As UltraGridBase
         ' The list item this row shows (a DataRowView for DataSet, DataTable and BindingSource).
         Friend ListObject As Object
@@ -55,7 +88,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Initialized As Boolean
         Friend InInitialize As Boolean
         Private mCells As CellsCollection
-        Private mAppearance As Appearance
 
         Friend Sub New(ByVal grid As UltraGridBase, ByVal item As Object)
             Me.Grid = grid
@@ -81,28 +113,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        Friend ReadOnly Property HasAppearance As Boolean
-            Get
-                Return mAppearance IsNot Nothing
-            End Get
-        End Property
-
-        Public Property Appearance As Appearance
-            Get
-                If mAppearance Is Nothing Then
-                    mAppearance = New Appearance()
-                    AddHandler mAppearance.Changed, AddressOf OnAppearanceChanged
-                End If
-                Return mAppearance
-            End Get
-            Set(ByVal value As Appearance)
-                mAppearance = value
-                If value IsNot Nothing Then AddHandler value.Changed, AddressOf OnAppearanceChanged
-                OnAppearanceChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-
-        Private Sub OnAppearanceChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Protected Overrides Sub Redraw()
             Grid.InvalidateRow(mIndex)
         End Sub
 
@@ -199,9 +210,9 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class UltraGridCell
+        Inherits AppearanceHolder
         Private ReadOnly mRow As UltraGridRow
         Private ReadOnly mColumn As UltraGridColumn
-        Private mAppearance As Appearance
         Private mValue As Object
         Private mHasValue As Boolean
 
@@ -255,28 +266,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        Friend ReadOnly Property HasAppearance As Boolean
-            Get
-                Return mAppearance IsNot Nothing
-            End Get
-        End Property
-
-        Public Property Appearance As Appearance
-            Get
-                If mAppearance Is Nothing Then
-                    mAppearance = New Appearance()
-                    AddHandler mAppearance.Changed, AddressOf OnAppearanceChanged
-                End If
-                Return mAppearance
-            End Get
-            Set(ByVal value As Appearance)
-                mAppearance = value
-                If value IsNot Nothing Then AddHandler value.Changed, AddressOf OnAppearanceChanged
-                OnAppearanceChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-
-        Private Sub OnAppearanceChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Protected Overrides Sub Redraw()
             mRow.Grid.InvalidateRow(mRow.Index)
         End Sub
 
