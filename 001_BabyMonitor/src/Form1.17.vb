@@ -103,13 +103,13 @@ Partial Public Class Form1
         daAccumulative.Fill(DsAccumulative1)
         dt.Columns.Add("feed_time", GetType(System.String))
         dt.Columns.Add("amount", GetType(System.Double))
-        ' The first point is the first day's own amount. TotalSum starts at zero and only adds
-        ' days from the second row on.
+        ' The first point is the first day's own amount, and TotalSum runs on from it.
         dr = dt.NewRow
         ' Row 0 must exist, so a query returning no days throws here.
         dr("feed_time") = Format(DsAccumulative1.Tables(0).Rows(0).Item("feed_time"), "short date")
         dr("amount") = DsAccumulative1.Tables(0).Rows(0).Item("amount")
         dt.Rows.Add(dr)
+        If Not IsDBNull(dr("amount")) Then TotalSum = dr("amount")
         Dim counter As Integer = 0
         For i As Integer = 1 To DsAccumulative1.Tables(0).Rows.Count - 1
             counter += 1

@@ -278,6 +278,7 @@ Partial Public Class Form1
         Me.Validate()
         Dim cm As BindingManagerBase = Me.BindingContext(DsDiary1, "tblDaily")
         cm.AddNew()
+        CType(cm.Current, DataRowView)("actual_date") = Now
         txtCaptionDiary.SelectAll()
     End Sub
 

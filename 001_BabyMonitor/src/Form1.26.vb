@@ -373,7 +373,9 @@ Partial Public Class Form1
             daNappy.Update(DsNappy2.Tables("tblNappy"))
 
             DsNappy1.AcceptChanges()
+            FillNappyGrid()
             GetNappyDetails()
+            UpdateNappyGrid()
 
         Catch ex As Exception
 

@@ -36,12 +36,12 @@ Public Class frmCalendar
             UltraCalendarInfo1.ActiveDay = UltraCalendarInfo1.GetDay(CType(myDate, Date), True)
             myDate = ""
         End If
-        If myDate = "" Then myDate1 = Now
+        If myDate1 = Nothing Then myDate1 = Now
 
         ' Only tasks whose complete field is empty or null are loaded, and UltraCalendarInfo1
         ' binds them as notes by due_date.
         daScheduler.Fill(DsScheduler1)
-        UltraMonthViewSingle1.ScrollDayIntoView(Date.Today)
+        UltraMonthViewSingle1.ScrollDayIntoView(myDate1)
         lblSleepMonth.Text = Format(myDate1, "MMMM yyyy")
 
     End Sub

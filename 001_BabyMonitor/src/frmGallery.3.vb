@@ -159,7 +159,7 @@ Partial Public Class frmGallery
     Private Sub btnGallery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGallery.Click
         UltraTabControl1.Tabs("gallery").Selected = True
         lblTitle.Text = "Media Centre - All of your media organised the way you want it."
-        FilterMedia()
+        FillAlbums()
     End Sub
 
     Private Sub lblEditAlbum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEditAlbum.Click

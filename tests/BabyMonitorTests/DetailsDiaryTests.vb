@@ -107,6 +107,16 @@ Public Class DetailsDiaryTests
             Assert.Equal(1, t.Rows.Count)
             Assert.Equal({"First smile", "She smiled at the cat."}, {t.Rows(0)(0), t.Rows(0)(1)})
             Assert.Equal("First smile", f.ugDiary.Rows(0).Cells("daily_caption").Value)
+            Assert.Equal(Today, CDate(f.ugDiary.Rows(0).Cells("actual_date").Value).Date)
+            ' The monthly summary flags the day of the entry.
+            Dim flag As String = Nothing
+            Answering(Sub(d As Form)
+                          Dim s As frmSummary = TryCast(d, frmSummary)
+                          If s Is Nothing Then Return
+                          flag = s.ugSummary.Rows(Today.Day - 1).Cells("diary_entry").Text
+                          s.UltraButton10.PerformClick()
+                      End Sub, Sub() f.UltraButton17.PerformClick())
+            Assert.Equal("Y", flag)
         End Using
     End Sub
 

@@ -242,6 +242,15 @@ Public Class FeedTests
             Dim all As DataTable = Chart(f, "ucAccumulated").DataSource
             Assert.Equal(yday.ToString("dd/MM/yyyy"), all.Rows(0)("feed_time"))
             Assert.Equal(270.0, all.Rows(0)("amount"))
+
+            ' With seven days of feeds a month back, the point after the seventh day is the running total from the first day.
+            For d As Integer = 0 To 6
+                AddFeed(Day0.AddDays(d - 30).AddHours(9), 10 * (d + 1), "BottleF")
+            Next
+            Choose(f, "All")
+            all = Chart(f, "ucAccumulated").DataSource
+            Assert.Equal({Day0.AddDays(-30).ToString("dd/MM/yyyy") & " 10", yday.ToString("dd/MM/yyyy") & " 550"},
+                         all.Rows.Cast(Of DataRow).Select(Function(r) $"{r("feed_time")} {r("amount")}"))
         End Using
     End Sub
 

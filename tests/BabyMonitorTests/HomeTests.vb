@@ -205,17 +205,21 @@ Public Class HomeTests
     <Fact>
     Public Sub CalendarOpensOnTheDayTurnsMonthsAndMakesANewTask()
         FreshDatabase()
-        Execute("INSERT INTO tblTasks (description, due_date, complete) VALUES ('Clinic', '2027-01-14 11:00:00', NULL), ('Done', '2027-01-14 12:00:00', 'Complete')")
+        ' A day of next month, double-clicked on the home calendar.
+        Dim day14 As Date = New Date(Today.Year, Today.Month, 14).AddMonths(1)
+        Dim due As String = day14.ToString("yyyy-MM-dd")
+        Execute("INSERT INTO tblTasks (description, due_date, complete) VALUES ('Clinic', '" & due & " 11:00:00', NULL), ('Done', '" & due & " 12:00:00', 'Complete')")
         Using f As New Form1
             f.Show()
-            f.UltraCalendarInfo1.ActiveDay = f.UltraCalendarInfo1.GetDay(#1/14/2027#, True)
-            Dim month As String = Format(Today, "MMMM yyyy")
+            f.UltraCalendarInfo1.ActiveDay = f.UltraCalendarInfo1.GetDay(day14, True)
             Dim seen As New List(Of String)
             Answering(Sub(d)
                           Dim c As frmCalendar = CType(d, frmCalendar)
-                          Assert.Equal(#1/14/2027#, c.UltraCalendarInfo1.ActiveDay.Date)
+                          Assert.Equal(day14, c.UltraCalendarInfo1.ActiveDay.Date)
                           Assert.Equal(New Object() {"Clinic"}, c.DsScheduler1.Tables("tblTasks").Rows.Cast(Of DataRow)().Select(Function(r) r("description")).ToArray())
-                          Assert.Equal(month, c.lblSleepMonth.Text)
+                          Assert.Equal(Format(day14, "MMMM yyyy"), c.lblSleepMonth.Text)
+                          ' The month view shows the first of that month.
+                          Assert.Equal(day14.AddDays(-13), c.UltraMonthViewSingle1.GetType().GetField("mMonth", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(c.UltraMonthViewSingle1))
                           Click(c.lblSleepForwardMonth)
                           seen.Add(c.lblSleepMonth.Text)
                           Click(c.lblSleepBackMonth)
@@ -229,14 +233,16 @@ Public Class HomeTests
                                     End Sub, Sub() Raise(c.UltraDayView1, "OnDoubleClick"))
                           c.UltraButton10.PerformClick()
                       End Sub, Sub() Raise(f.UltraMonthViewMulti1, "OnDoubleClick"))
-            Assert.Equal({Format(Today.AddMonths(1), "MMMM yyyy"), Format(Today.AddMonths(-1), "MMMM yyyy"), "-1"}, seen.ToArray())
+            Assert.Equal({Format(day14.AddMonths(1), "MMMM yyyy"), Format(day14.AddMonths(-1), "MMMM yyyy"), "-1"}, seen.ToArray())
             Assert.Equal(1, Query("SELECT ID FROM tblTasks WHERE description = 'From calendar'").Rows.Count)
-            Dim day As Date = Nothing
+            Dim day As Date = Nothing, month As String = Nothing
             Answering(Sub(d)
                           day = CType(d, frmCalendar).UltraCalendarInfo1.ActiveDay.Date
+                          month = CType(d, frmCalendar).lblSleepMonth.Text
                           d.Close()
                       End Sub, Sub() f.UltraButton18.PerformClick())
             Assert.Equal(Today, day)
+            Assert.Equal(Format(Today, "MMMM yyyy"), month)
         End Using
     End Sub
 

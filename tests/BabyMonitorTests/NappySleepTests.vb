@@ -155,18 +155,24 @@ Public Class NappySleepTests
     End Sub
 
     <Fact>
-    Public Sub DeletedNappyLeavesTheListAndTheDatabase()
+    Public Sub DeletedNappyLeavesTheListTheMonthGridAndTheDatabase()
         FreshDatabase()
-        Execute("INSERT INTO tblNappy (wet, dirty, nappy_time, comments) VALUES ('Yes', 'No', '2026-03-01 08:00:00', 'a'), ('No', 'Yes', '2026-03-01 12:00:00', NULL)")
+        Dim day2 As Date = Month1.AddDays(1)
+        Execute("INSERT INTO tblNappy (wet, dirty, nappy_time, comments) VALUES ('Yes', 'No', '" & day2.AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "', 'a'), ('No', 'Yes', '" & day2.AddHours(12).ToString("yyyy-MM-dd HH:mm:ss") & "', NULL)")
         Using f As Form1 = OpenNappies(New Form1)
-            PickDate(f.uccNappyFrom, New Date(2026, 3, 1))
-            PickDate(f.uccNappyTo, New Date(2026, 3, 1))
+            PickDate(f.uccNappyFrom, day2)
+            PickDate(f.uccNappyTo, day2)
             f.ugNappy.ActiveRow = f.ugNappy.Rows(1)
             Click(f.btnNappyDelete)
             Assert.Equal(1, f.ugNappy.Rows.Count)
             Dim dt As DataTable = Query("SELECT comments FROM tblNappy")
             Assert.Equal(1, dt.Rows.Count)
             Assert.Equal("a", dt.Rows(0)("comments"))
+            ' The month grid's 12:00 cell is empty again, and a nappy recorded there is a new entry.
+            Assert.False(IsNumeric(f.ugNappyMonth.Rows(1).Cells(13).Tag))
+            Drag(f.ugNappyMonth, 1, "12")
+            f.WetToolStripMenuItem.PerformClick()
+            Assert.Equal(2, Query("SELECT ID FROM tblNappy").Rows.Count)
         End Using
     End Sub
 
