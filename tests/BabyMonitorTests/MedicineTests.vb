@@ -197,8 +197,9 @@ Public Class MedicineTests
                        ClickSlot(m, 2, "40")
                        m.PlannedApplicationTimeToolStripMenuItem.PerformClick()
                        Assert.Equal(Color.FromArgb(59, 151, 121), m.ugApplication.Rows(1).Cells("20").Appearance.BackColor)
-                       Assert.Equal("1" & ChrW(189), CStr(m.ugApplicationRight.Rows(1).Cells("doses").Value))
-                       Assert.Equal("1", CStr(m.ugApplicationRight.Rows(2).Cells("Remaining").Value))
+                       ' The daily totals are in sight beside the slots, under their group captions.
+                       Assert.Equal({"Doses Given: 1" & ChrW(189), "Doses Remaning: "}, Shown(m.ugApplicationRight, 1))
+                       Assert.Equal({"Doses Given: ", "Doses Remaning: 1"}, Shown(m.ugApplicationRight, 2))
                        ' The planned slot given as a half dose: the same entry is updated.
                        ClickSlot(m, 2, "40")
                        m.HalfDoseToolStripMenuItem.PerformClick()

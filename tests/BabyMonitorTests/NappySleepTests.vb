@@ -189,9 +189,8 @@ Public Class NappySleepTests
             Assert.Equal("Nap", dt.Rows(4)("type_of_sleep"))
             Assert.Equal(27, CInt(dt.Rows(4)("hour_of_sleep")))
             Assert.Equal("Sleep", f.ugSleep.Rows(4).Cells(3).Value)
-            Assert.Equal("2 hours", f.ugSleepRight.Rows(4).Cells("asleep").Value)
-            Assert.Equal("0½ hours", f.ugSleepRight.Rows(4).Cells("nap").Value)
-            Assert.Equal("21½ hours", f.ugSleepRight.Rows(4).Cells("awake").Value)
+            ' The day's totals are in sight beside the slots, under their group captions.
+            Assert.Equal({"Awake Time: 21½ hours", "Sleep Time: 2 hours", "Daytime Nap: 0½ hours"}, Shown(f.ugSleepRight, 4))
         End Using
     End Sub
 

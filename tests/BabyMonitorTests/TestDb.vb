@@ -62,6 +62,12 @@ Public Module TestDb
         If failure IsNot Nothing Then Throw New Exception("In a dialog: " & failure.Message, failure)
     End Sub
 
+    ' What a user reads along a row of a grid: the header (where headers show) and text of each column in sight.
+    Public Function Shown(ByVal grid As Control, ByVal row As Integer) As String()
+        Dim v As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+        Return v.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) v.GetCellDisplayRectangle(c.Index, row, True).Width > 0).Select(Function(c) If(v.ColumnHeadersVisible, c.HeaderText & ": ", "") & CStr(v(c.Index, row).FormattedValue)).ToArray()
+    End Function
+
     Public Function Query(ByVal sql As String) As DataTable
         Dim dt As New DataTable
         Using da As New SqliteDataAdapter(sql, "Data Source=" & DbPath)

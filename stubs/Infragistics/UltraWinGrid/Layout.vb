@@ -1,6 +1,6 @@
 ' Stand-in for the Infragistics grid (Infragistics.Win.UltraWinGrid): the layout, override, band,
 ' column, group and summary types, written from BabyMonitor's callers. Settings the designer
-' writes are kept; those that show (column width, caption, order, hidden, format, activation,
+' writes are kept; those that show (column width, caption, order, hidden, group, format, activation,
 ' style, click action, scrollbars) are passed to the grid, which draws them with a DataGridView.
 Imports System.Drawing
 Imports Infragistics.Win
@@ -324,6 +324,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private mActivation As Activation
         Private mStyle As ColumnStyle
         Private mValueList As Object
+        Private mGroupId As Integer
 
         Public Sub New(ByVal key As String)
             Me.Key = key
@@ -340,9 +341,11 @@ Namespace Infragistics.Win.UltraWinGrid
             mValueList = valueList
         End Sub
 
-        Public Sub New(ByVal key As String, ByVal index As Integer, ByVal valueList As Object, ByVal sortIndex As Integer, ByVal sortIndicator As SortIndicator, ByVal hidden As Boolean)
+        ' groupId: the id of the band's group that lays the column out (0 in a band without groups).
+        Public Sub New(ByVal key As String, ByVal index As Integer, ByVal valueList As Object, ByVal groupId As Integer, ByVal sortIndicator As SortIndicator, ByVal hidden As Boolean)
             Me.New(key)
             mValueList = valueList
+            mGroupId = groupId
             Me.SortIndicator = sortIndicator
             mHidden = hidden
         End Sub
@@ -425,6 +428,17 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
+        ' The band's group named by the column's group id; Nothing for a column in no group.
+        Friend ReadOnly Property Group As UltraGridGroup
+            Get
+                If Band Is Nothing Then Return Nothing
+                For Each g As UltraGridGroup In Band.Groups
+                    If g.Id = mGroupId Then Return g
+                Next
+                Return Nothing
+            End Get
+        End Property
+
         ' rebuild: the kind of cell changes, so the grid makes its columns again.
         Friend Sub Changed(ByVal rebuild As Boolean)
             If Band IsNot Nothing AndAlso Band.Layout IsNot Nothing AndAlso Band.Layout.Grid IsNot Nothing Then
@@ -437,10 +451,12 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal key As String, ByVal index As Integer)
+        Public Sub New(ByVal key As String, ByVal id As Integer)
             Me.Key = key
+            Me.Id = id
         End Sub
 
+        Friend Id As Integer
         Public Property Key As String
         Public ReadOnly Property Header As New HeaderBase()
         Public Property CellAppearance As New Appearance()

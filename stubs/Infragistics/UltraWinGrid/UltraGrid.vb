@@ -426,6 +426,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Try
                 View.CurrentCell = View(colIndex, rowIndex)
             Catch ex As InvalidOperationException
+            ' Mono's view makes the cell current, then fails to scroll to it where no whole row fits under the headers.
+            Catch ex As ArgumentOutOfRangeException
             End Try
         End Sub
 
@@ -526,9 +528,12 @@ Namespace Infragistics.Win.UltraWinGrid
                 For Each col As UltraGridColumn In band.Columns
                     If col.ViewIndex < 0 OrElse col.ViewIndex >= View.ColumnCount Then Continue For
                     Dim dc As DataGridViewColumn = View.Columns(col.ViewIndex)
-                    dc.HeaderText = col.Header.Caption
+                    Dim g As UltraGridGroup = col.Group
+                    ' A grouped column is headed by its group's caption, or by its own caption where column headers show one.
+                    dc.HeaderText = If(g Is Nothing OrElse (band.ColHeadersVisible AndAlso col.Header.Caption <> ""), col.Header.Caption, If(g.Header.Caption, g.Key))
                     dc.Width = Math.Max(col.Width, 5)
-                    dc.Visible = Not col.Hidden
+                    ' Where the band has groups, only the columns of its groups are laid out.
+                    dc.Visible = Not col.Hidden AndAlso (g IsNot Nothing OrElse band.Groups.Count = 0)
                     dc.ReadOnly = View.ReadOnly OrElse col.CellActivation <> Activation.AllowEdit
                 Next
             Finally
@@ -564,7 +569,8 @@ Namespace Infragistics.Win.UltraWinGrid
                 If View.SelectionMode <> mode Then View.SelectionMode = mode
                 View.MultiSelect = selectType <> SelectType.Single
                 View.RowHeadersVisible = rowSelectors = DefaultableBoolean.True
-                View.ColumnHeadersVisible = mLayout.Bands.Count = 0 OrElse mLayout.Bands(0).ColHeadersVisible
+                ' The group captions show even where the column headers do not.
+                View.ColumnHeadersVisible = mLayout.Bands.Count = 0 OrElse mLayout.Bands(0).ColHeadersVisible OrElse mLayout.Bands(0).Groups.Count > 0
                 ' Without headers Mono's view would take clicks near a cell's edge as column sizing.
                 View.AllowUserToResizeColumns = View.ColumnHeadersVisible
                 Select Case mLayout.Scrollbars
