@@ -61,6 +61,7 @@ Namespace Infragistics.Win.UltraWinSchedule
         Private mIsNull As Boolean
         Private mSetting As Boolean
         Private mFormat As String = ""
+        Private mDropped, mPicked As Boolean
 
         Public Event ValueChanged As EventHandler
         Public Event AfterCloseUp As EventHandler
@@ -71,15 +72,26 @@ Namespace Infragistics.Win.UltraWinSchedule
             Controls.Add(mPicker)
             mAppearance = New AppearanceLink(mPicker, ContentAlignment.MiddleLeft, Nothing)
             AddHandler mPicker.ValueChanged, AddressOf PickerValueChanged
-            AddHandler mPicker.CloseUp, Sub(s, e) RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
+            AddHandler mPicker.DropDown, Sub(s, e) mDropped = True
+            AddHandler mPicker.CloseUp, AddressOf PickerClosed
+            ' Mono raises no CloseUp: its picker takes the focus back when the drop-down closes.
+            AddHandler mPicker.GotFocus, AddressOf PickerClosed
         End Sub
 
+        ' A date the user types is chosen at once; one picked in the drop-down when the drop-down closes.
         Private Sub PickerValueChanged(ByVal sender As Object, ByVal e As EventArgs)
             If mSetting Then Return
             mIsNull = False
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
             UltraWinEditors.EditorValues.PushValue(Me, Value)
             OnTextChanged(EventArgs.Empty)
+            If mDropped Then mPicked = True Else RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub PickerClosed(ByVal sender As Object, ByVal e As EventArgs)
+            If Not mDropped Then Return
+            mDropped = False
+            If mPicked Then mPicked = False : RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
         End Sub
 
         Public Property Value As Object

@@ -15,7 +15,7 @@ Public Class FeedTests
     End Sub
 
     ' Raises a protected On... method as the user's action does (a combo's committed choice,
-    ' a calendar drop-down closing, a double-click on a grid cell).
+    ' a double-click on a grid cell, a timer's tick).
     Private Shared Sub Raise(ByVal c As Object, ByVal method As String, ByVal e As EventArgs)
         c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
     End Sub
@@ -147,24 +147,25 @@ Public Class FeedTests
         AddFeed(Day0.AddHours(9), 100, "BottleF")
         Using f As Form1 = OpenFeeding()
             Assert.Equal(1, f.UltraGrid1.Rows.Count)
-            Dim closeUp = Sub(c As Control) Raise(c.Controls.OfType(Of DateTimePicker)().First(), "OnCloseUp", EventArgs.Empty)
-            f.uccFeedFrom.Value = Day0.AddDays(-1)
-            closeUp(f.uccFeedFrom)
+            PickDate(f.uccFeedFrom, Day0.AddDays(-1))
             Assert.Equal(2, f.UltraGrid1.Rows.Count)
 
-            f.uccFeedTo.Value = Day0.AddDays(-1)
-            closeUp(f.uccFeedTo)
+            PickDate(f.uccFeedTo, Day0.AddDays(-1))
             Assert.Equal(90.0, CDbl(f.UltraGrid1.Rows(0).Cells("amount").Value))
             Assert.Equal(1, f.UltraGrid1.Rows.Count)
 
-            Dim said As String = Nothing
-            f.uccFeedFrom.Value = Day0
+            ' A date set from code is no choice: the grid stays as it is.
+            f.uccFeedFrom.Value = Day0.AddDays(-3)
+            Assert.Equal(1, f.UltraGrid1.Rows.Count)
+
+            Dim said As New List(Of String)
             Answering(Sub(d As Form)
                           ' Mono's message box keeps its text in a field of its own.
-                          said = String.Join(" ", d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(d))))
+                          said.Add(String.Join(" ", d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(d)))))
                           d.Close()
-                      End Sub, Sub() closeUp(f.uccFeedFrom))
-            Assert.Contains("The feed from date cannot be later than the feed to date", said)
+                      End Sub, Sub() PickDate(f.uccFeedFrom, Day0))
+            Assert.Equal(1, said.Count)
+            Assert.Contains("The feed from date cannot be later than the feed to date", said(0))
             Assert.Equal(Day0, CDate(f.uccFeedFrom.Value))
             Assert.Equal(Day0, CDate(f.uccFeedTo.Value))
             Assert.Equal(100.0, CDbl(f.UltraGrid1.Rows(0).Cells("amount").Value))

@@ -38,13 +38,6 @@ Public Class NappySleepTests
         GetType(Control).GetMethod(what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(v, New Object() {e})
     End Sub
 
-    ' Closes a calendar combo's drop-down as a user does after picking a date.
-    Private Shared Sub PickDate(ByVal combo As Control, ByVal d As Date)
-        combo.GetType().GetProperty("Value").SetValue(combo, d)
-        Dim picker As DateTimePicker = combo.Controls.OfType(Of DateTimePicker)().First()
-        GetType(DateTimePicker).GetMethod("OnCloseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, New Object() {EventArgs.Empty})
-    End Sub
-
     Private Shared Function OpenNappies(ByVal f As Form1) As Form1
         f.Show()
         Click(f.UltraButton16)
@@ -100,8 +93,8 @@ Public Class NappySleepTests
         Execute("INSERT INTO tblNappy (wet, dirty, nappy_time) VALUES ('Yes', 'No', '2026-03-01 08:00:00'), ('Yes', 'Yes', '2026-03-02 23:30:00'), ('No', 'Yes', '2026-03-04 10:00:00')")
         Using f As Form1 = OpenNappies(New Form1)
             Assert.Equal(0, f.ugNappy.Rows.Count)
-            PickDate(f.uccNappyFrom, New Date(2026, 3, 1))
-            PickDate(f.uccNappyTo, New Date(2026, 3, 2))
+            TypeDate(f.uccNappyFrom, New Date(2026, 3, 1))
+            TypeDate(f.uccNappyTo, New Date(2026, 3, 2))
             Assert.Equal(2, f.ugNappy.Rows.Count)
             Assert.Equal(New Date(2026, 3, 2, 23, 30, 0), CDate(f.ugNappy.Rows(1).Cells("nappy_time").Value))
         End Using
@@ -137,8 +130,8 @@ Public Class NappySleepTests
         FreshDatabase()
         Execute("INSERT INTO tblNappy (wet, dirty, nappy_time, comments) VALUES ('Yes', 'No', '2026-03-01 08:00:00', 'first')")
         Using f As Form1 = OpenNappies(New Form1)
-            PickDate(f.uccNappyFrom, New Date(2026, 3, 1))
-            PickDate(f.uccNappyTo, New Date(2026, 3, 1))
+            TypeDate(f.uccNappyFrom, New Date(2026, 3, 1))
+            TypeDate(f.uccNappyTo, New Date(2026, 3, 1))
             f.ugNappy.ActiveRow = f.ugNappy.Rows(0)
             Answering(Sub(d)
                           Dim n As frmNappy = CType(d, frmNappy)
@@ -159,8 +152,8 @@ Public Class NappySleepTests
         FreshDatabase()
         Execute("INSERT INTO tblNappy (wet, dirty, nappy_time, comments) VALUES ('Yes', 'No', '2026-03-01 08:00:00', 'a'), ('No', 'Yes', '2026-03-01 12:00:00', NULL)")
         Using f As Form1 = OpenNappies(New Form1)
-            PickDate(f.uccNappyFrom, New Date(2026, 3, 1))
-            PickDate(f.uccNappyTo, New Date(2026, 3, 1))
+            TypeDate(f.uccNappyFrom, New Date(2026, 3, 1))
+            TypeDate(f.uccNappyTo, New Date(2026, 3, 1))
             f.ugNappy.ActiveRow = f.ugNappy.Rows(1)
             Click(f.btnNappyDelete)
             Assert.Equal(1, f.ugNappy.Rows.Count)

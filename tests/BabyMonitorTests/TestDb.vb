@@ -62,6 +62,52 @@ Public Module TestDb
         If failure IsNot Nothing Then Throw New Exception("In a dialog: " & failure.Message, failure)
     End Sub
 
+    ' Presses and lets go of the left button at p on a control, as a user's click does.
+    Private Sub Press(ByVal c As Control, ByVal p As Drawing.Point)
+        For Each what As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
+        Next
+    End Sub
+
+    ' The picker of a calendar combo: its Text is the date the user sees.
+    Public Function Picker(ByVal combo As Control) As DateTimePicker
+        Return combo.Controls.OfType(Of DateTimePicker)().First()
+    End Function
+
+    ' Picks a day in a calendar combo's drop-down as a user does: a click on the picker's arrow, on the month
+    ' arrows until the day's month shows, then on the day. Mono's drop-down is the picker's month_calendar.
+    Public Sub PickDate(ByVal combo As Control, ByVal d As Date)
+        Dim p As DateTimePicker = Picker(combo)
+        Press(p, New Drawing.Point(p.Width - 6, p.Height \ 2))
+        Dim cal As MonthCalendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(p), MonthCalendar)
+        For months As Integer = 0 To 24
+            Dim hits = (From y In Enumerable.Range(0, cal.Height \ 2) From x In Enumerable.Range(0, cal.Width \ 2)
+                        Select At = New Drawing.Point(2 * x, 2 * y), Hit = cal.HitTest(2 * x, 2 * y)).ToList()
+            Dim day = hits.FirstOrDefault(Function(t) t.Hit.HitArea = MonthCalendar.HitArea.Date AndAlso t.Hit.Time.Date = d.Date)
+            If day IsNot Nothing Then
+                Press(cal, day.At)
+                Return
+            End If
+            Dim arrow As MonthCalendar.HitArea = If(d < cal.SelectionStart, MonthCalendar.HitArea.PrevMonthButton, MonthCalendar.HitArea.NextMonthButton)
+            Press(cal, hits.First(Function(t) t.Hit.HitArea = arrow).At)
+        Next
+        Throw New InvalidOperationException("The drop-down never showed " & d.ToString("d"))
+    End Sub
+
+    ' Types a date into a calendar combo as a user does: a click on the picker's day, then the digits of the
+    ' day, month and year with the Right key after each. Mono finds the part clicked where it last painted it.
+    Public Sub TypeDate(ByVal combo As Control, ByVal d As Date)
+        Dim p As DateTimePicker = Picker(combo)
+        p.Refresh()
+        Press(p, New Drawing.Point(4, p.Height \ 2))
+        For Each part As String In {d.ToString("dd"), d.ToString("MM"), d.ToString("yyyy")}
+            For Each c As Char In part
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p, New Object() {New KeyPressEventArgs(c)})
+            Next
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p, New Object() {New KeyEventArgs(Keys.Right)})
+        Next
+    End Sub
+
     Public Function Query(ByVal sql As String) As DataTable
         Dim dt As New DataTable
         Using da As New SqliteDataAdapter(sql, "Data Source=" & DbPath)
