@@ -74,14 +74,17 @@ Namespace Infragistics.Win.UltraWinSchedule
             AddHandler mPicker.ValueChanged, AddressOf PickerValueChanged
             AddHandler mPicker.DropDown, Sub(s, e) mDropped = True
             AddHandler mPicker.CloseUp, AddressOf PickerClosed
-            ' Mono raises no CloseUp: its picker takes the focus back when the drop-down closes.
+            ' Mono raises no CloseUp: its picker takes the focus back when the drop-down closes. Its drop-down
+            ' (month_calendar) raises DateSelected also for the day it marks, which changes no value.
             AddHandler mPicker.GotFocus, AddressOf PickerClosed
+            Dim calendar As MonthCalendar = TryCast(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(mPicker), MonthCalendar)
+            If calendar IsNot Nothing Then AddHandler calendar.DateSelected, Sub(s, e) If mIsNull Then PickerValueChanged(s, e)
         End Sub
 
         ' A date the user types is chosen at once; one picked in the drop-down when the drop-down closes.
         Private Sub PickerValueChanged(ByVal sender As Object, ByVal e As EventArgs)
             If mSetting Then Return
-            mIsNull = False
+            If mIsNull Then mIsNull = False : Format = mFormat
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
             UltraWinEditors.EditorValues.PushValue(Me, Value)
             OnTextChanged(EventArgs.Empty)
@@ -105,9 +108,11 @@ Namespace Infragistics.Win.UltraWinSchedule
                 mIsNull = v Is Nothing OrElse TypeOf v Is DBNull OrElse (TypeOf v Is String AndAlso CStr(v) = "")
                 If mIsNull Then
                     mNullValue = v
+                    mPicker.Value = Date.Today
                 Else
                     mPicker.Value = CDate(v)
                 End If
+                Format = mFormat
                 mSetting = False
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
                 UltraWinEditors.EditorValues.PushValue(Me, Value)
@@ -132,7 +137,11 @@ Namespace Infragistics.Win.UltraWinSchedule
             End Get
             Set(ByVal v As String)
                 mFormat = If(v, "")
-                If mFormat = "" OrElse mFormat = "d" Then
+                If mIsNull Then
+                    ' No value: the picker shows no date.
+                    mPicker.Format = DateTimePickerFormat.Custom
+                    mPicker.CustomFormat = " "
+                ElseIf mFormat = "" OrElse mFormat = "d" Then
                     mPicker.Format = DateTimePickerFormat.Short
                 ElseIf mFormat = "D" Then
                     mPicker.Format = DateTimePickerFormat.Long

@@ -175,16 +175,21 @@ Public Class GiftsContactsTests
     Public Sub ContactsAreAddedEditedSearchedAndDeleted()
         FreshDatabase()
         Execute("INSERT INTO tblContacts (contact_name, contact_phone) VALUES ('Joanne Brown', '111'), ('Bob Smith', '222')")
-        Dim found As String() = Nothing, saved As String() = Nothing
+        Dim found As String() = Nothing, saved As String() = Nothing, birthdays As New List(Of String)
         WithContacts(Sub(c)
                          c.btnNewCont.PerformClick()
                          c.txtName.Text = "Ann Smithers"
                          c.txtPhone.Text = "333"
                          c.uccBirthday.Value = New Date(1980, 3, 4)
                          c.btnSave.PerformClick()
+                         birthdays.Add(Picker(c.uccBirthday).Text)
                          ClickRow(c.UltraGrid1, Array.IndexOf(Cells(c.UltraGrid1, "contact_name"), "Bob Smith"))
+                         birthdays.Add(Picker(c.uccBirthday).Text.Trim())
                          c.btnEditCont.PerformClick()
                          c.txtPhone.Text = "999"
+                         ' the day the drop-down marks (today) is picked as the birthday
+                         PickDate(c.uccBirthday, Today)
+                         birthdays.Add(Picker(c.uccBirthday).Text)
                          c.btnSave.PerformClick()
                          c.txtSearch.Text = "SMI"
                          GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c.txtSearch, {New KeyEventArgs(Keys.I)})
@@ -196,8 +201,10 @@ Public Class GiftsContactsTests
                          Assert.True(c.IsDisposed OrElse Not c.Visible)
                      End Sub)
         Assert.Equal({"Ann Smithers", "Bob Smith"}, found)
-        Assert.Equal({"Ann Smithers|333|1980-03-04", "Bob Smith|999|", "Joanne Brown|111|"}, saved)
-        Assert.Equal({"Bob Smith|999|", "Joanne Brown|111|"}, Contacts())
+        Assert.Equal({"04/03/1980", "", Today.ToString("dd/MM/yyyy")}, birthdays)
+        Dim bob As String = "Bob Smith|999|" & Today.ToString("yyyy-MM-dd")
+        Assert.Equal({"Ann Smithers|333|1980-03-04", bob, "Joanne Brown|111|"}, saved)
+        Assert.Equal({bob, "Joanne Brown|111|"}, Contacts())
     End Sub
 
     <Fact>
