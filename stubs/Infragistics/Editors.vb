@@ -32,6 +32,16 @@ Namespace Infragistics.Win.UltraWinEditors
                 End If
             Next
         End Sub
+
+        ' Nor does Mono's binding show a row that RejectChanges restores, so each binding added to an editor
+        ' reads its row again when a row of its table is rolled back.
+        Friend Sub ReadOnRollback(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            Dim b As Binding = TryCast(e.Element, Binding)
+            Dim ds As System.Data.DataSet = If(b Is Nothing, Nothing, TryCast(b.DataSource, System.Data.DataSet))
+            If ds Is Nothing OrElse Not ds.Tables.Contains(b.BindingMemberInfo.BindingPath) Then Return
+            AddHandler ds.Tables(b.BindingMemberInfo.BindingPath).RowChanged,
+                Sub(s, r) If r.Action = System.Data.DataRowAction.Rollback AndAlso b.BindingManagerBase IsNot Nothing Then b.ReadValue()
+        End Sub
     End Module
 
     ' A TextBox whose Value (the bound property) and Text stay in step.
@@ -43,6 +53,10 @@ Namespace Infragistics.Win.UltraWinEditors
         Private mSetting As Boolean
 
         Public Event ValueChanged As EventHandler
+
+        Public Sub New()
+            AddHandler DataBindings.CollectionChanged, AddressOf ReadOnRollback
+        End Sub
 
         ' The value last set while the text still shows it (keeps DBNull and numbers as they came); else the text.
         Public Property Value As Object
@@ -95,6 +109,7 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Sub New()
             AddHandler mItems.ListChanged, AddressOf ItemsChanged
+            AddHandler DataBindings.CollectionChanged, AddressOf ReadOnRollback
         End Sub
 
         Public Shadows ReadOnly Property Items As ValueListItemsCollection
@@ -222,6 +237,7 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Sub New()
             mAppearance = New AppearanceLink(Me, ContentAlignment.MiddleLeft, Nothing)
+            AddHandler DataBindings.CollectionChanged, AddressOf ReadOnRollback
         End Sub
 
         Public Property Appearance As Appearance

@@ -71,6 +71,7 @@ Namespace Infragistics.Win.UltraWinSchedule
             mPicker.Format = DateTimePickerFormat.Short
             Controls.Add(mPicker)
             mAppearance = New AppearanceLink(mPicker, ContentAlignment.MiddleLeft, Nothing)
+            AddHandler DataBindings.CollectionChanged, AddressOf UltraWinEditors.EditorValues.ReadOnRollback
             AddHandler mPicker.ValueChanged, AddressOf PickerValueChanged
             AddHandler mPicker.DropDown, Sub(s, e) mDropped = True
             AddHandler mPicker.CloseUp, AddressOf PickerClosed

@@ -153,13 +153,16 @@ Public Class DetailsDiaryTests
     <Fact>
     Public Sub CancelDropsAnEditAndANewEntryOnScreenAndInTheDatabase()
         FreshDatabase()
-        Execute("INSERT INTO tblDaily (daily_caption) VALUES ('Monday')")
+        Execute("INSERT INTO tblDaily (daily_caption, diary_entry) VALUES ('Monday', 'A quiet day')")
         Using f As New Form1
             f.Show()
             Click(f.UltraButton13)
-            Type(f, f.txtCaptionDiary, "Moonday", f.btnCancelDiary)
+            ' the user types in both boxes, clicks the entry in the list and then Cancel: leaving the list ends the edit
+            Type(f, f.txtCaptionDiary, "Moonday", f.UltraTextEditor2)
+            Type(f, f.UltraTextEditor2, "A loud day", f.ugDiary.Controls.OfType(Of DataGridView)().First())
+            f.btnCancelDiary.Focus()
             Click(f.btnCancelDiary)
-            Assert.Equal("Monday", f.txtCaptionDiary.Text)
+            Assert.Equal({"Monday", "A quiet day"}, {f.txtCaptionDiary.Text, f.UltraTextEditor2.Text})
             Assert.Equal("Monday", f.ugDiary.Rows(0).Cells("daily_caption").Value)
             Click(f.btnNewDiary)
             Type(f, f.txtCaptionDiary, "Tuesday", f.btnCancelDiary)

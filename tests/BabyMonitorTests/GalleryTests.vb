@@ -90,9 +90,11 @@ Public Class GalleryTests
                       g.ugTags.Rows(0).Cells("Select").Value = False
                       g.ugTags.Rows(1).Cells("Select").Value = True
                       Answering(Sub(d) saved = saved Or TypeOf d Is frmSave, Sub() Click(g.BtnSaveMediaData))
-                      g.UltraTextEditor2.Value = "Oops"
+                      g.UltraTextEditor2.Text = "Oops"
+                      g.txtComment.Text = "Hated it"
                       Click(g.btnCancelMediaData)
                       Assert.Equal("Splashing", g.DsGallery3.Tables(0).Rows(0)("caption"))
+                      Assert.Equal({"Splashing", "Loved it"}, {g.UltraTextEditor2.Text, g.txtComment.Text})
                   End Sub)
         Assert.Equal("Splashing|Firsts|Loved it|2", String.Join("|", Query("SELECT caption, category, comment, album FROM tblGallery WHERE ID = 2").Rows(0).ItemArray))
         Assert.Equal("2 park", String.Join(",", Query("SELECT gallery_id || ' ' || tag FROM tblMediaTag").Rows.Cast(Of DataRow).Select(Function(r) r(0))))

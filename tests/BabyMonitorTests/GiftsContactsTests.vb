@@ -129,11 +129,15 @@ Public Class GiftsContactsTests
                                        End Sub)
                       shown = g.pbGiftImg.Image IsNot Nothing
                       g.btnSaveGift.PerformClick()
-                      ' edit the saved gift, then start another and cancel it
+                      ' edit the saved gift, edit it again and cancel, then start another and cancel it
                       ClickRow(g.ugGifts, 0)
                       g.btnEditGift.PerformClick()
                       g.txtGiftDescription.Text = "Silver rattle"
                       g.btnSaveGift.PerformClick()
+                      g.btnEditGift.PerformClick()
+                      g.txtGiftDescription.Text = "Gold rattle"
+                      g.btnCancelGift.PerformClick()
+                      Assert.Equal("Silver rattle", g.txtGiftDescription.Text)
                       g.btnNewGift.PerformClick()
                       g.txtGiftDescription.Text = "Not kept"
                       g.btnCancelGift.PerformClick()
