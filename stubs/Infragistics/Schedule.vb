@@ -61,6 +61,7 @@ Namespace Infragistics.Win.UltraWinSchedule
         Private mIsNull As Boolean
         Private mSetting As Boolean
         Private mFormat As String = ""
+        Private mDropped, mPicked As Boolean
 
         Public Event ValueChanged As EventHandler
         Public Event AfterCloseUp As EventHandler
@@ -70,16 +71,31 @@ Namespace Infragistics.Win.UltraWinSchedule
             mPicker.Format = DateTimePickerFormat.Short
             Controls.Add(mPicker)
             mAppearance = New AppearanceLink(mPicker, ContentAlignment.MiddleLeft, Nothing)
+            AddHandler DataBindings.CollectionChanged, AddressOf UltraWinEditors.EditorValues.ReadOnRollback
             AddHandler mPicker.ValueChanged, AddressOf PickerValueChanged
-            AddHandler mPicker.CloseUp, Sub(s, e) RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
+            AddHandler mPicker.DropDown, Sub(s, e) mDropped = True
+            AddHandler mPicker.CloseUp, AddressOf PickerClosed
+            ' Mono raises no CloseUp: its picker takes the focus back when the drop-down closes. Its drop-down
+            ' (month_calendar) raises DateSelected also for the day it marks, which changes no value.
+            AddHandler mPicker.GotFocus, AddressOf PickerClosed
+            Dim calendar As MonthCalendar = TryCast(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(mPicker), MonthCalendar)
+            If calendar IsNot Nothing Then AddHandler calendar.DateSelected, Sub(s, e) If mIsNull Then PickerValueChanged(s, e)
         End Sub
 
+        ' A date the user types is chosen at once; one picked in the drop-down when the drop-down closes.
         Private Sub PickerValueChanged(ByVal sender As Object, ByVal e As EventArgs)
             If mSetting Then Return
-            mIsNull = False
+            If mIsNull Then mIsNull = False : Format = mFormat
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
             UltraWinEditors.EditorValues.PushValue(Me, Value)
             OnTextChanged(EventArgs.Empty)
+            If mDropped Then mPicked = True Else RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub PickerClosed(ByVal sender As Object, ByVal e As EventArgs)
+            If Not mDropped Then Return
+            mDropped = False
+            If mPicked Then mPicked = False : RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
         End Sub
 
         Public Property Value As Object
@@ -93,9 +109,11 @@ Namespace Infragistics.Win.UltraWinSchedule
                 mIsNull = v Is Nothing OrElse TypeOf v Is DBNull OrElse (TypeOf v Is String AndAlso CStr(v) = "")
                 If mIsNull Then
                     mNullValue = v
+                    mPicker.Value = Date.Today
                 Else
                     mPicker.Value = CDate(v)
                 End If
+                Format = mFormat
                 mSetting = False
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
                 UltraWinEditors.EditorValues.PushValue(Me, Value)
@@ -120,7 +138,11 @@ Namespace Infragistics.Win.UltraWinSchedule
             End Get
             Set(ByVal v As String)
                 mFormat = If(v, "")
-                If mFormat = "" OrElse mFormat = "d" Then
+                If mIsNull Then
+                    ' No value: the picker shows no date.
+                    mPicker.Format = DateTimePickerFormat.Custom
+                    mPicker.CustomFormat = " "
+                ElseIf mFormat = "" OrElse mFormat = "d" Then
                     mPicker.Format = DateTimePickerFormat.Short
                 ElseIf mFormat = "D" Then
                     mPicker.Format = DateTimePickerFormat.Long
