@@ -61,6 +61,7 @@ Namespace Infragistics.Win.UltraWinGrid
             AddHandler View.CellValueNeeded, AddressOf OnCellValueNeeded
             AddHandler View.CellValuePushed, AddressOf OnCellValuePushed
             AddHandler View.CellFormatting, AddressOf OnCellFormatting
+            AddHandler View.CellPainting, AddressOf OnCellPainting
             AddHandler View.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler View.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
             AddHandler View.SelectionChanged, AddressOf OnSelectionChanged
@@ -632,6 +633,24 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
 
         ' Shows the cell, row and column appearances and the column's Format.
+        ' A group's caption heads its columns once, drawn across them, where it heads more than one.
+        Private Sub OnCellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            Dim col As UltraGridColumn = If(e.RowIndex = -1, ColumnAt(e.ColumnIndex), Nothing)
+            If col Is Nothing OrElse col.Group Is Nothing OrElse CStr(e.Value) <> If(col.Group.Header.Caption, col.Group.Key) Then Return
+            Dim span As Rectangle = e.CellBounds
+            For Each other As DataGridViewColumn In View.Columns
+                Dim r As Rectangle = View.GetCellDisplayRectangle(other.Index, -1, False)
+                If r.Width > 0 AndAlso ColumnAt(other.Index)?.Group Is col.Group Then span = Rectangle.Union(span, r)
+            Next
+            If span.Width = e.CellBounds.Width Then Return
+            e.PaintBackground(e.CellBounds, False)
+            Dim state As Drawing2D.GraphicsState = e.Graphics.Save()
+            e.Graphics.SetClip(e.CellBounds)
+            TextRenderer.DrawText(e.Graphics, CStr(e.Value), e.CellStyle.Font, span, e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            e.Graphics.Restore(state)
+            e.Handled = True
+        End Sub
+
         Private Sub OnCellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
             Dim col As UltraGridColumn = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse e.RowIndex < 0 OrElse e.RowIndex >= RowList.Count Then Return
