@@ -530,8 +530,10 @@ Namespace Infragistics.Win.UltraWinGrid
                     If col.ViewIndex < 0 OrElse col.ViewIndex >= View.ColumnCount Then Continue For
                     Dim dc As DataGridViewColumn = View.Columns(col.ViewIndex)
                     Dim g As UltraGridGroup = col.Group
-                    ' A grouped column is headed by its group's caption, or by its own caption where column headers show one.
-                    dc.HeaderText = If(g Is Nothing OrElse (band.ColHeadersVisible AndAlso col.Header.Caption <> ""), col.Header.Caption, If(g.Header.Caption, g.Key))
+                    ' A grouped column is headed by its group's caption (the group kept as the Tag, for OnCellPainting),
+                    ' or by its own caption where column headers show one.
+                    dc.Tag = If(g Is Nothing OrElse (band.ColHeadersVisible AndAlso col.Header.Caption <> ""), Nothing, g)
+                    dc.HeaderText = If(dc.Tag Is Nothing, col.Header.Caption, If(g.Header.Caption, g.Key))
                     dc.Width = Math.Max(col.Width, 5)
                     ' Where the band has groups, only the columns of its groups are laid out.
                     dc.Visible = Not col.Hidden AndAlso (g IsNot Nothing OrElse band.Groups.Count = 0)
@@ -632,15 +634,13 @@ Namespace Infragistics.Win.UltraWinGrid
             Return Color.Empty
         End Function
 
-        ' Shows the cell, row and column appearances and the column's Format.
         ' A group's caption heads its columns once, drawn across them, where it heads more than one.
         Private Sub OnCellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
-            Dim col As UltraGridColumn = If(e.RowIndex = -1, ColumnAt(e.ColumnIndex), Nothing)
-            If col Is Nothing OrElse col.Group Is Nothing OrElse CStr(e.Value) <> If(col.Group.Header.Caption, col.Group.Key) Then Return
+            If e.RowIndex <> -1 OrElse e.ColumnIndex < 0 OrElse View.Columns(e.ColumnIndex).Tag Is Nothing Then Return
             Dim span As Rectangle = e.CellBounds
             For Each other As DataGridViewColumn In View.Columns
                 Dim r As Rectangle = View.GetCellDisplayRectangle(other.Index, -1, False)
-                If r.Width > 0 AndAlso ColumnAt(other.Index)?.Group Is col.Group Then span = Rectangle.Union(span, r)
+                If r.Width > 0 AndAlso other.Tag Is View.Columns(e.ColumnIndex).Tag Then span = Rectangle.Union(span, r)
             Next
             If span.Width = e.CellBounds.Width Then Return
             e.PaintBackground(e.CellBounds, False)
@@ -651,6 +651,7 @@ Namespace Infragistics.Win.UltraWinGrid
             e.Handled = True
         End Sub
 
+        ' Shows the cell, row and column appearances and the column's Format.
         Private Sub OnCellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
             Dim col As UltraGridColumn = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse e.RowIndex < 0 OrElse e.RowIndex >= RowList.Count Then Return
