@@ -8,11 +8,6 @@ Public Class NappySleepTests
     ' The first of the month now shown, as the month grids start from it.
     Private Shared ReadOnly Month1 As Date = New Date(Now.Year, Now.Month, 1)
 
-    ' The view a user clicks in: the grid's DataGridView.
-    Private Shared Function View(ByVal g As UltraGrid) As DataGridView
-        Return g.Controls.OfType(Of DataGridView)().First()
-    End Function
-
     ' Presses the mouse on the cell of column key of a grid's row, drags along the row to column toKey and lets go there.
     Private Shared Sub Drag(ByVal g As UltraGrid, ByVal row As Integer, ByVal key As String, Optional ByVal toKey As String = Nothing)
         Dim v As DataGridView = View(g)
@@ -32,11 +27,6 @@ Public Class NappySleepTests
         Next
         Throw New InvalidOperationException("cell not shown")
     End Function
-
-    Private Shared Sub Mouse(ByVal v As Control, ByVal what As String, ByVal button As MouseButtons, ByVal p As Drawing.Point)
-        Dim e As New MouseEventArgs(button, 1, p.X, p.Y, 0)
-        GetType(Control).GetMethod(what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(v, New Object() {e})
-    End Sub
 
     Private Shared Function OpenNappies(ByVal f As Form1) As Form1
         f.Show()

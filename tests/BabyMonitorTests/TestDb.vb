@@ -62,17 +62,26 @@ Public Module TestDb
         If failure IsNot Nothing Then Throw New Exception("In a dialog: " & failure.Message, failure)
     End Sub
 
+    ' The view a user clicks in: the grid's DataGridView.
+    Public Function View(ByVal grid As Control) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().First()
+    End Function
+
     ' What a user reads along a row of a grid: the header (where headers show) and text of each column in sight.
     Public Function Shown(ByVal grid As Control, ByVal row As Integer) As String()
-        Dim v As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+        Dim v As DataGridView = View(grid)
         Return v.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) v.GetCellDisplayRectangle(c.Index, row, True).Width > 0).Select(Function(c) If(v.ColumnHeadersVisible, c.HeaderText & ": ", "") & CStr(v(c.Index, row).FormattedValue)).ToArray()
     End Function
 
+    ' Raises a control's mouse event (OnMouseDown, OnMouseMove, OnMouseUp) with the button at p, as the user's mouse does.
+    Public Sub Mouse(ByVal c As Control, ByVal what As String, ByVal button As MouseButtons, ByVal p As Drawing.Point)
+        GetType(Control).GetMethod(what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(button, 1, p.X, p.Y, 0)})
+    End Sub
+
     ' Presses and lets go of the left button at p on a control, as a user's click does.
     Private Sub Press(ByVal c As Control, ByVal p As Drawing.Point)
-        For Each what As String In {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
-        Next
+        Mouse(c, "OnMouseDown", MouseButtons.Left, p)
+        Mouse(c, "OnMouseUp", MouseButtons.Left, p)
     End Sub
 
     ' The picker of a calendar combo: its Text is the date the user sees.
