@@ -169,7 +169,7 @@ Public Class DetailsDiaryTests
             Click(f.UltraButton13)
             ' the user types in both boxes, clicks the entry in the list and then Cancel: leaving the list ends the edit
             Type(f, f.txtCaptionDiary, "Moonday", f.UltraTextEditor2)
-            Type(f, f.UltraTextEditor2, "A loud day", f.ugDiary.Controls.OfType(Of DataGridView)().First())
+            Type(f, f.UltraTextEditor2, "A loud day", View(f.ugDiary))
             f.btnCancelDiary.Focus()
             Click(f.btnCancelDiary)
             Assert.Equal({"Monday", "A quiet day"}, {f.txtCaptionDiary.Text, f.UltraTextEditor2.Text})

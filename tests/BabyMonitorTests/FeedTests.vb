@@ -80,7 +80,7 @@ Public Class FeedTests
             Assert.Equal(130.0, CDbl(Query("SELECT amount FROM tblBaby WHERE ID = 1").Rows(0)(0)))
 
             f.UltraGrid1.ActiveRow = f.UltraGrid1.Rows(1)
-            Dim grid As DataGridView = f.UltraGrid1.Controls.OfType(Of DataGridView)().First()
+            Dim grid As DataGridView = View(f.UltraGrid1)
             Answering(FeedDialog(Sub(d)
                                      d.txtComment.Text = "sleepy"
                                      Click(d.btnSave)
