@@ -73,6 +73,9 @@ Namespace Infragistics.Win.UltraWinSchedule
             mAppearance = New AppearanceLink(mPicker, ContentAlignment.MiddleLeft, Nothing)
             AddHandler DataBindings.CollectionChanged, AddressOf UltraWinEditors.EditorValues.ReadOnRollback
             AddHandler mPicker.ValueChanged, AddressOf PickerValueChanged
+            ' A digit typed into a blank box's date part takes the date, as a change of value does.
+            AddHandler mPicker.KeyPress, Sub(s, e) If mIsNull AndAlso Char.IsDigit(e.KeyChar) Then PickerValueChanged(s, e)
+            AddHandler mPicker.Paint, AddressOf PickerPaint
             AddHandler mPicker.DropDown, Sub(s, e) mDropped = True
             AddHandler mPicker.CloseUp, AddressOf PickerClosed
             ' Mono raises no CloseUp: its picker takes the focus back when the drop-down closes. Its drop-down
@@ -85,11 +88,21 @@ Namespace Infragistics.Win.UltraWinSchedule
         ' A date the user types is chosen at once; one picked in the drop-down when the drop-down closes.
         Private Sub PickerValueChanged(ByVal sender As Object, ByVal e As EventArgs)
             If mSetting Then Return
-            If mIsNull Then mIsNull = False : Format = mFormat
+            If mIsNull Then mIsNull = False : mPicker.Invalidate()
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
             UltraWinEditors.EditorValues.PushValue(Me, Value)
             OnTextChanged(EventArgs.Empty)
             If mDropped Then mPicked = True Else RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
+        End Sub
+
+        ' While there is no value, Mono's picker has drawn its date parts: they are painted over, and stay there to type into.
+        Private Sub PickerPaint(ByVal sender As Object, ByVal e As PaintEventArgs)
+            If Not mIsNull Then Return
+            Dim area As Object = GetType(DateTimePicker).GetProperty("date_area_rect", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(mPicker)
+            If area Is Nothing Then Return
+            Using b As New SolidBrush(mPicker.BackColor)
+                e.Graphics.FillRectangle(b, CType(area, Rectangle))
+            End Using
         End Sub
 
         Private Sub PickerClosed(ByVal sender As Object, ByVal e As EventArgs)
@@ -113,7 +126,7 @@ Namespace Infragistics.Win.UltraWinSchedule
                 Else
                     mPicker.Value = CDate(v)
                 End If
-                Format = mFormat
+                mPicker.Invalidate()
                 mSetting = False
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
                 UltraWinEditors.EditorValues.PushValue(Me, Value)
@@ -138,11 +151,7 @@ Namespace Infragistics.Win.UltraWinSchedule
             End Get
             Set(ByVal v As String)
                 mFormat = If(v, "")
-                If mIsNull Then
-                    ' No value: the picker shows no date.
-                    mPicker.Format = DateTimePickerFormat.Custom
-                    mPicker.CustomFormat = " "
-                ElseIf mFormat = "" OrElse mFormat = "d" Then
+                If mFormat = "" OrElse mFormat = "d" Then
                     mPicker.Format = DateTimePickerFormat.Short
                 ElseIf mFormat = "D" Then
                     mPicker.Format = DateTimePickerFormat.Long

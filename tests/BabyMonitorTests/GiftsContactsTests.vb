@@ -184,11 +184,11 @@ Public Class GiftsContactsTests
                          c.btnNewCont.PerformClick()
                          c.txtName.Text = "Ann Smithers"
                          c.txtPhone.Text = "333"
-                         c.uccBirthday.Value = New Date(1980, 3, 4)
+                         TypeDate(c.uccBirthday, New Date(1980, 3, 4))
                          c.btnSave.PerformClick()
                          birthdays.Add(Picker(c.uccBirthday).Text)
                          ClickRow(c.UltraGrid1, Array.IndexOf(Cells(c.UltraGrid1, "contact_name"), "Bob Smith"))
-                         birthdays.Add(Picker(c.uccBirthday).Text.Trim())
+                         birthdays.Add(c.uccBirthday.Text)
                          c.btnEditCont.PerformClick()
                          c.txtPhone.Text = "999"
                          ' the day the drop-down marks (today) is picked as the birthday

@@ -256,14 +256,14 @@ Public Class MedicineTests
                        InDialog(Of frmImmunisations)(Sub(d)
                                                          d.txtAgeDue.Value = "2 months"
                                                          d.UltraTextEditor2.Value = "DTaP first dose"
-                                                         d.uccDate.Value = New Date(2024, 5, 1)
+                                                         TypeKeys(d.uccDate, "01>^>2024")     ' a long date: its month by name, moved on with Up
                                                          d.btnSave.PerformClick()
                                                      End Sub, Sub() Click(m.UltraButton9))
                        Assert.Equal(1, m.ugImmunisation.Rows.Count)
                        m.ugImmunisation.ActiveRow = m.ugImmunisation.Rows(0)
                        m.ugImmunisation.Rows(0).Selected = True
                        InDialog(Of frmImmunisations)(Sub(d)
-                                                         d.UltraCalendarCombo1.Value = New Date(2024, 5, 3)
+                                                         TypeKeys(d.UltraCalendarCombo1, "03>>2024")
                                                          d.btnSave.PerformClick()
                                                      End Sub, Sub() Click(m.UltraButton8))
                        InDialog(Of frmImmunisations)(Sub(d)
@@ -275,8 +275,8 @@ Public Class MedicineTests
                    End Sub)
         Dim row As DataRow = Query("SELECT * FROM tblImmunisation").Rows(0)
         Assert.Equal("DTaP first dose", row("description"))
-        Assert.Equal(New Date(2024, 5, 1), CDate(row("date_due")))
-        Assert.Equal(New Date(2024, 5, 3), CDate(row("date_given")))
+        Assert.Equal(New Date(2024, Today.Month Mod 12 + 1, 1), CDate(row("date_due")))
+        Assert.Equal(New Date(2024, Today.Month, 3), CDate(row("date_given")))
         Assert.True(IsDBNull(row("comments")))
     End Sub
 

@@ -109,18 +109,24 @@ Public Module TestDb
         Throw New InvalidOperationException("The drop-down never showed " & d.ToString("d"))
     End Sub
 
-    ' Types a date into a calendar combo as a user does: a click on the picker's day, then the digits of the
-    ' day, month and year with the Right key after each. Mono finds the part clicked where it last painted it.
-    Public Sub TypeDate(ByVal combo As Control, ByVal d As Date)
+    ' Types into a calendar combo as a user does: a click on the picker's first part (the day), then each key: a
+    ' digit, or Right (">") or Up ("^"). Mono finds the part clicked where it last painted it.
+    Public Sub TypeKeys(ByVal combo As Control, ByVal keys As String)
         Dim p As DateTimePicker = Picker(combo)
         p.Refresh()
         Press(p, New Drawing.Point(4, p.Height \ 2))
-        For Each part As String In {d.ToString("dd"), d.ToString("MM"), d.ToString("yyyy")}
-            For Each c As Char In part
+        For Each c As Char In keys
+            If Char.IsDigit(c) Then
                 GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p, New Object() {New KeyPressEventArgs(c)})
-            Next
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p, New Object() {New KeyEventArgs(Keys.Right)})
+            Else
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p, New Object() {New KeyEventArgs(If(c = ">"c, Windows.Forms.Keys.Right, Windows.Forms.Keys.Up))})
+            End If
         Next
+    End Sub
+
+    ' Types a date into a short-date calendar combo: the digits of the day, month and year with Right after each.
+    Public Sub TypeDate(ByVal combo As Control, ByVal d As Date)
+        TypeKeys(combo, d.ToString("dd>MM>yyyy>"))
     End Sub
 
     Public Function Query(ByVal sql As String) As DataTable
