@@ -28,6 +28,18 @@ Public Class NappySleepTests
         Throw New InvalidOperationException("cell not shown")
     End Function
 
+    ' The sleep page's last row, in the day, slot and total grids, and the footer lie whole inside the page's panel.
+    Private Shared Sub WholeMonthInSight(ByVal f As Form1)
+        Dim panel As Drawing.Rectangle = f.Panel2.RectangleToScreen(f.Panel2.ClientRectangle)
+        For Each g As UltraGrid In {f.ugsleepLeft, f.ugSleep, f.ugSleepRight}
+            Dim v As DataGridView = View(g), last As Integer = g.Rows.Count - 1
+            Dim r As Drawing.Rectangle = v.GetRowDisplayRectangle(last, True)
+            Assert.Equal(v.Rows(last).Height, r.Height)
+            Assert.True(panel.Contains(v.RectangleToScreen(r)), g.Name)
+        Next
+        Assert.True(panel.Contains(f.ugSleepFooter.RectangleToScreen(f.ugSleepFooter.ClientRectangle)))
+    End Sub
+
     Private Shared Function OpenNappies(ByVal f As Form1) As Form1
         f.Show()
         Click(f.UltraButton16)
@@ -169,6 +181,7 @@ Public Class NappySleepTests
             Assert.Equal(Month1.AddDays(4).ToString("dd/MM/yyyy") & " 01:00 - 03:00", f.lblSleepTimePeriod.Text)
             Assert.Equal(f.lblSleepTimePeriod.Text, f.ToolTip1.GetToolTip(f.ugSleep))
             f.ToolStripMenuItem1.PerformClick()
+            Assert.Equal(Month1.AddDays(4).ToString("dd/MM/yyyy") & " 01:00 - 03:00", f.lblSleepTimePeriod.Text)
             Drag(f.ugSleep, 4, "27")         ' 13:00 - 13:30
             f.DaytimeNapToolStripMenuItem.PerformClick()
             Dim dt As DataTable = Query("SELECT type_of_sleep, hour_of_sleep, sleep_date FROM tblSleep ORDER BY hour_of_sleep")
@@ -221,9 +234,13 @@ Public Class NappySleepTests
             Assert.Equal(Date.DaysInMonth(prev.Year, prev.Month), f.ugSleep.Rows.Count)
             Assert.Equal("Sleep", f.ugSleep.Rows(1).Cells(48).Value)
             Assert.Equal("0½ hours", f.ugSleepRight.Rows(1).Cells("asleep").Value)
+            ' Of two months running one has 31 days: its last day, that day's totals and the footer are in sight.
+            Dim longer As Boolean = f.ugSleep.Rows.Count = 31
+            If longer Then WholeMonthInSight(f)
             Click(f.lblSleepForwardMonth)
             Assert.Equal(Month1.ToString("MMMM yyyy"), f.lblSleepMonth.Text)
             Assert.Equal("", f.ugSleep.Rows(1).Cells(48).Value)
+            If Not longer Then WholeMonthInSight(f)
         End Using
     End Sub
 

@@ -151,7 +151,26 @@ Namespace Infragistics.Win.UltraWinGrid
                     mActiveCell = Nothing
                     Return
                 End If
-                SetCurrent(value.Row.Index, value.Column.ViewIndex)
+                ' Made active from code, as in the real grid, the cell is not selected: the selection stays as it
+                ' was (the view's current cell would take its place) and no AfterSelectChange is raised.
+                Dim rows() As DataGridViewRow = View.SelectedRows.Cast(Of DataGridViewRow)().ToArray()
+                Dim cells() As DataGridViewCell = View.SelectedCells.Cast(Of DataGridViewCell)().ToArray()
+                mBusy += 1
+                Try
+                    SetCurrent(value.Row.Index, value.Column.ViewIndex)
+                    View.ClearSelection()
+                    If View.SelectionMode = DataGridViewSelectionMode.FullRowSelect Then
+                        For Each r As DataGridViewRow In rows
+                            r.Selected = True
+                        Next
+                    Else
+                        For Each c As DataGridViewCell In cells
+                            c.Selected = True
+                        Next
+                    End If
+                Finally
+                    mBusy -= 1
+                End Try
                 If mActiveCell IsNot value Then Activate(value.Row, value)
             End Set
         End Property
@@ -432,10 +451,24 @@ Namespace Infragistics.Win.UltraWinGrid
             End Try
         End Sub
 
+        ' The real grid draws the border line between two rows once, and counts it in the height of each.
         Friend Function RowHeight(ByVal index As Integer) As Integer
-            If index >= 0 AndAlso index < View.RowCount Then Return View.Rows(index).Height
-            Return View.RowTemplate.Height
+            If index >= 0 AndAlso index < View.RowCount Then Return View.Rows(index).Height + 1
+            Return View.RowTemplate.Height + 1
         End Function
+
+        ' Rows and the header row as high as the real grid's: the font's line, CellPadding above and below it,
+        ' 2 px of margin on each side and a border line; but Mono's view draws no text in a row under 18 px.
+        Private Sub SizeRows()
+            Dim h As Integer = Math.Max(18, Font.Height + 2 * Math.Max(0, mLayout.Override.CellPadding) + 5)
+            View.RowTemplate.Height = h
+            View.ColumnHeadersHeight = h
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+            MyBase.OnFontChanged(e)
+            SizeRows()
+        End Sub
 
         Friend Sub InvalidateRow(ByVal index As Integer)
             If index >= 0 AndAlso index < View.RowCount Then View.InvalidateRow(index)
@@ -586,6 +619,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 mBusy -= 1
             End Try
+            SizeRows()
             UpdateColumns()
         End Sub
 
