@@ -124,7 +124,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return Grid.RowHeight(mIndex)
             End Get
             Set(ByVal value As Integer)
-                If mIndex < Grid.View.Rows.Count Then Grid.View.Rows(mIndex).Height = value
+                If mIndex < Grid.View.Rows.Count Then Grid.View.Rows(mIndex).Height = value - 1
             End Set
         End Property
 
