@@ -75,6 +75,9 @@ Public Class contacts
         cmPhotos.EndCurrentEdit()
         Me.daContacts.Update(Me.DsContacts1)
         Me.DsContacts1.AcceptChanges()
+        ' Reloads so a newly inserted row carries its database ID, which the update and delete
+        ' commands match on.
+        FilterData()
 
         LockControls()
 
