@@ -196,7 +196,15 @@ Public Class frmGifts
     End Sub
 
     Private Sub btnDelGift_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelGift.Click
-
+        If ugGifts.Rows.Count = 0 Then Exit Sub
+        If MessageBox.Show(Me, "Are you sure you wish to delete this gift?", "Warning", MessageBoxButtons.YesNo) <> Windows.Forms.DialogResult.Yes Then
+            Exit Sub
+        End If
+        Dim bm As BindingManagerBase = Me.BindingContext(DsGifts1, "tblGifts")
+        bm.RemoveAt(bm.Position)
+        daGifts.Update(DsGifts1)
+        DsGifts1.AcceptChanges()
+        GetGiftList()
     End Sub
     
 
