@@ -152,6 +152,21 @@ Public Class GiftsContactsTests
     End Sub
 
     <Fact>
+    Public Sub DeleteGiftRemovesTheChosenGiftOnly()
+        FreshDatabase()
+        Execute("INSERT INTO tblGiftEvent (event_date, event_description) VALUES ('2026-06-07 00:00:00', 'Christening');" &
+                "INSERT INTO tblGifts (gift_from, gift_description, event_id) VALUES ('Bob', 'Rattle', 1), ('Cy', 'Book', 1)")
+        Dim listed As String() = Nothing
+        WithGifts(Sub(g)
+                      ClickRow(g.ugGifts, 1)
+                      Answer(Sub() g.btnDelGift.PerformClick(), "Yes")
+                      listed = Cells(g.ugGifts, "gift_description")
+                  End Sub)
+        Assert.Equal({"Rattle"}, listed)
+        Assert.Equal({"Rattle"}, Query("SELECT gift_description FROM tblGifts").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ANewContactFromGiftsCanBeChosenAsGiver()
         FreshDatabase()
         Dim givers As String() = Nothing
@@ -209,6 +224,26 @@ Public Class GiftsContactsTests
         Dim bob As String = "Bob Smith|999|" & Today.ToString("yyyy-MM-dd")
         Assert.Equal({"Ann Smithers|333|1980-03-04", bob, "Joanne Brown|111|"}, saved)
         Assert.Equal({bob, "Joanne Brown|111|"}, Contacts())
+    End Sub
+
+    <Fact>
+    Public Sub ContactsSavedOnAnEmptyTableAreEditedAndDeletedInTheSameVisit()
+        FreshDatabase()
+        WithContacts(Sub(c)
+                         For Each name As String In {"Xena X", "Yan Y"}
+                             c.btnNewCont.PerformClick()
+                             c.txtName.Text = name
+                             c.txtPhone.Text = "111"
+                             c.btnSave.PerformClick()
+                         Next
+                         ClickRow(c.UltraGrid1, 0)
+                         c.btnEditCont.PerformClick()
+                         c.txtPhone.Text = "999"
+                         c.btnSave.PerformClick()
+                         ClickRow(c.UltraGrid1, 1)
+                         Answer(Sub() c.btnDelCont.PerformClick(), "Yes")
+                     End Sub)
+        Assert.Equal({"Xena X|999|"}, Contacts())
     End Sub
 
     <Fact>
