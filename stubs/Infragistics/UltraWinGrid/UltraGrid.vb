@@ -458,9 +458,10 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
 
         ' Rows and the header row as high as the real grid's: the font's line, CellPadding above and below it,
-        ' 2 px of margin on each side and a border line; but Mono's view draws no text in a row under 18 px.
+        ' 2 px of margin on each side and a border line; but Mono's view draws no text in a row under 18 px,
+        ' nor in a first row under 19 px where no header row stands above it.
         Private Sub SizeRows()
-            Dim h As Integer = Math.Max(18, Font.Height + 2 * Math.Max(0, mLayout.Override.CellPadding) + 5)
+            Dim h As Integer = Math.Max(If(View.ColumnHeadersVisible, 18, 19), Font.Height + 2 * Math.Max(0, mLayout.Override.CellPadding) + 5)
             View.RowTemplate.Height = h
             View.ColumnHeadersHeight = h
         End Sub
