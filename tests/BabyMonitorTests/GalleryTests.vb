@@ -274,14 +274,13 @@ Public Class GalleryTests
         list.SelectedItems.Clear()
         item.Selected = True
         Dim centre As Point = New Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2)
-        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list,
-            New Object() {New MouseEventArgs(MouseButtons.Left, 1, centre.X, centre.Y, 0)})
+        Mouse(list, "OnMouseClick", MouseButtons.Left, centre)
     End Sub
 
     ' Chooses the combo's item shown as text, as a user does.
     Private Sub Pick(ByVal combo As ComboBox, ByVal text As String)
         combo.SelectedIndex = combo.Items.Cast(Of Object).ToList().FindIndex(Function(i) i.ToString() = text)
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(combo, New Object() {EventArgs.Empty})
+        Commit(combo)
     End Sub
 
     ' The grid's tags with their "Select" ticks, e.g. "bath True|park False".

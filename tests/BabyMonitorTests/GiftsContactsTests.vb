@@ -211,7 +211,7 @@ Public Class GiftsContactsTests
                          birthdays.Add(Picker(c.uccBirthday).Text)
                          c.btnSave.PerformClick()
                          c.txtSearch.Text = "SMI"
-                         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c.txtSearch, {New KeyEventArgs(Keys.I)})
+                         KeyUp(c.txtSearch, Keys.I)
                          found = Cells(c.UltraGrid1, "contact_name")
                          saved = Contacts()
                          ClickRow(c.UltraGrid1, 0)
@@ -266,7 +266,7 @@ Public Class GiftsContactsTests
                          ClickRow(c.UltraGrid1, 1)
                          Answer(Sub() c.btnDelCont.PerformClick(), "No")
                          c.txtSearch.Text = "ANN"
-                         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c.txtSearch, {New KeyEventArgs(Keys.N)})
+                         KeyUp(c.txtSearch, Keys.N)
                          listed.Add(String.Join(",", Cells(c.UltraGrid1, "contact_name")))
                      End Sub)
         Assert.Contains("Please enter a contact name before saving", message)

@@ -109,9 +109,9 @@ Public Class MeasureTests
         Using f As New Form1
             f.Show()
             f.ucFrontChart.SelectedIndex = 1
-            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.ucFrontChart, New Object() {EventArgs.Empty})
+            Commit(f.ucFrontChart)
             f.ucePeriod.SelectedIndex = 1
-            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.ucePeriod, New Object() {EventArgs.Empty})
+            Commit(f.ucePeriod)
             Dim chart As Infragistics.Win.UltraWinChart.UltraChart = HomeChart(f)
             Assert.Equal("Weight (Kilograms)", chart.TitleLeft.Text)
             Dim p50 As NumericSeries = chart.CompositeChart.Series.OfType(Of NumericSeries)().Single(Function(x) x.Label = "50th Percentile")

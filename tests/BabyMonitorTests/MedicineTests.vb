@@ -59,7 +59,7 @@ Public Class MedicineTests
     ' A user's left click on a slot of the dose grid: the cell becomes active, then the mouse is released.
     Private Sub ClickSlot(ByVal m As frmMedicine, ByVal day As Integer, ByVal slot As String)
         m.ugApplication.ActiveCell = m.ugApplication.Rows(day).Cells(slot)
-        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m.ugApplication, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Mouse(m.ugApplication, "OnMouseUp", MouseButtons.Left, New Drawing.Point(5, 5))
     End Sub
 
     Private Function Descriptions(ByVal m As frmMedicine) As String()
@@ -144,11 +144,11 @@ Public Class MedicineTests
                        m.cbShowAll.Checked = True
                        Assert.Equal({"Amoxicillin", "Amoxil drops", "Calpol"}, Descriptions(m))
                        m.txtSearch.Text = "AMOX"
-                       GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m.txtSearch, New Object() {New KeyEventArgs(Keys.X)})
+                       KeyUp(m.txtSearch, Keys.X)
                        Assert.Equal({"Amoxil drops", "Amoxicillin"}, Descriptions(m))
                        m.cbShowAll.Checked = False
                        m.txtSearch.Text = "cal"
-                       GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m.txtSearch, New Object() {New KeyEventArgs(Keys.L)})
+                       KeyUp(m.txtSearch, Keys.L)
                        Assert.Equal({"Calpol"}, Descriptions(m))
                    End Sub)
     End Sub

@@ -38,6 +38,16 @@ Public Module TestDb
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ' Raises a control's KeyUp for key, as the end of a user's keystroke does (the search boxes filter on it).
+    Public Sub KeyUp(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New KeyEventArgs(key)})
+    End Sub
+
+    ' Raises a combo's SelectionChangeCommitted, as a user's choice of an item does.
+    Public Sub Commit(ByVal combo As ComboBox)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(combo, New Object() {EventArgs.Empty})
+    End Sub
+
     ' Runs action; each form that opens meanwhile (a dialog or a message box) is handed once to answer,
     ' from a timer that the modal loops keep running. A failure in answer closes its form (and any form
     ' that opens after it) and is thrown here once action returns.
@@ -73,7 +83,7 @@ Public Module TestDb
         Return v.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) v.GetCellDisplayRectangle(c.Index, row, True).Width > 0).Select(Function(c) If(v.ColumnHeadersVisible, c.HeaderText & ": ", "") & CStr(v(c.Index, row).FormattedValue)).ToArray()
     End Function
 
-    ' Raises a control's mouse event (OnMouseDown, OnMouseMove, OnMouseUp) with the button at p, as the user's mouse does.
+    ' Raises a control's mouse event (OnMouseDown, OnMouseMove, OnMouseUp, OnMouseClick) with the button at p, as the user's mouse does.
     Public Sub Mouse(ByVal c As Control, ByVal what As String, ByVal button As MouseButtons, ByVal p As Drawing.Point)
         GetType(Control).GetMethod(what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(button, 1, p.X, p.Y, 0)})
     End Sub
