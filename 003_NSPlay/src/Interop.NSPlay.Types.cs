@@ -2,7 +2,6 @@ namespace NSPlay
 {
     using System;
     using System.Runtime.InteropServices;
-    using System.Threading;
 
     /// <summary>
     /// Coclass interface of NSPlayClass. It carries the IID of the class's first (default)
@@ -70,34 +69,5 @@ namespace NSPlay
         event DNSPlayEvents_ErrorEventHandler DNSPlayEvents_Event.Error { add { add_Error(value); } remove { remove_Error(value); } }
         event DNSPlayEvents_OpenStateChangeEventHandler DNSPlayEvents_Event.OpenStateChange { add { add_OpenStateChange(value); } remove { remove_OpenStateChange(value); } }
         event DNSPlayEvents_PlayStateChangeEventHandler DNSPlayEvents_Event.PlayStateChange { add { add_PlayStateChange(value); } remove { remove_PlayStateChange(value); } }
-
-#pragma warning disable 465
-        /// <summary>
-        /// The cleanup Dispose runs: unadvises every sink still advised and releases the connection
-        /// point, returning the provider to its state before the first add. C# cannot override
-        /// Object.Finalize by name, so this is a plain method that only Dispose calls.
-        /// </summary>
-        public void Finalize()
-#pragma warning restore 465
-        {
-            Monitor.Enter(this);
-            try
-            {
-                if (m_ConnectionPoint != null)
-                {
-                    foreach (DNSPlayEvents_SinkHelper helper in m_aEventSinkHelpers)
-                    {
-                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    }
-                    if (Marshal.IsComObject(m_ConnectionPoint)) Marshal.ReleaseComObject(m_ConnectionPoint);
-                    m_ConnectionPoint = null;
-                    m_aEventSinkHelpers = null;
-                }
-            }
-            finally
-            {
-                Monitor.Exit(this);
-            }
-        }
     }
 }

@@ -1409,13 +1409,30 @@ namespace NSPlay {
         #region IDisposable Members
 
         /// <summary>
-        /// Runs the cleanup in Finalize now, on the caller's thread.
+        /// Unadvises every sink and releases the connection point now, on the caller's thread.
         /// </summary>
         public void Dispose()
         {
-            // Finalize runs first, and finalization is suppressed only afterwards, so the garbage
-            // collector does not run it a second time for this instance.
-            Finalize();
+            // The cleanup runs first, and finalization is suppressed only afterwards, so the
+            // garbage collector does not run the finalizer for this instance.
+            Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (DNSPlayEvents_SinkHelper helper in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    if (Marshal.IsComObject(m_ConnectionPoint)) Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                Monitor.Exit(this);
+            }
             GC.SuppressFinalize(this);
         }
 
