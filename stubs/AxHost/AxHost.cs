@@ -1,5 +1,5 @@
 // A stand-in for System.Windows.Forms.AxHost (the ActiveX control host), written from BabyMonitor's callers
-// (004_AxMediaPlayer/src/AxMediaPlayer.cs). It is compiled into 004 only where there is no ActiveX ('$(OS)' != 'Windows_NT').
+// (AxMediaPlayer/src/AxMediaPlayer.cs). It is compiled into AxMediaPlayer only where there is no ActiveX ('$(OS)' != 'Windows_NT').
 // It creates the control's object as CreateObject would find it here: a class of the program whose [Guid] is the CLSID.
 using System.ComponentModel;
 using System.Reflection;

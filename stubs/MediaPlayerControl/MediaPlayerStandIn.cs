@@ -1,5 +1,5 @@
 // A stand-in for the Windows Media Player ActiveX control (a device and renderer, not rebuilt), written from
-// BabyMonitor's callers (004_AxMediaPlayer). The stand-in AxHost creates it by its CLSID where there is no ActiveX.
+// BabyMonitor's callers (AxMediaPlayer). The stand-in AxHost creates it by its CLSID where there is no ActiveX.
 // It keeps the properties it is given, plays nothing and decodes no video: it shows the file's name. Play, Pause,
 // Stop and FileName change its states and raise PlayStateChange and OpenStateChange to the advised _MediaPlayerEvents sinks.
 using System;

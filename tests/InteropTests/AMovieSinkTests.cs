@@ -1,4 +1,4 @@
-// Part 005 (AMovie): DActiveMovieEvents2_SinkHelper forwards each event to its delegate. The part has
+// AMovie: DActiveMovieEvents2_SinkHelper forwards each event to its delegate. The part has
 // no event provider, so the sink is made as a provider would make it (its constructor is internal).
 using System;
 using System.Reflection;

@@ -1,4 +1,4 @@
-// Drives the gallery's video player (AxMediaPlayer, part 004) as frmGallery does. Where there is no ActiveX this runs the
+// Drives the gallery's video player (AxMediaPlayer) as frmGallery does. Where there is no ActiveX this runs the
 // chain stand-in AxHost -> Windows Media Player stand-in -> connection point -> AxMediaPlayerEventMulticaster -> event.
 // It shows a form: run it under xvfb-run.
 using System.Collections.Generic;

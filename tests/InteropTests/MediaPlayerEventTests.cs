@@ -1,4 +1,4 @@
-// Part 002 (MediaPlayer): the event providers and sink helpers against a managed connection-point source.
+// MediaPlayer: the event providers and sink helpers against a managed connection-point source.
 using System;
 using System.Collections.Generic;
 using MediaPlayer;

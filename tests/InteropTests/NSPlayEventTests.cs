@@ -1,4 +1,4 @@
-// Part 003 (NSPlay): DNSPlayEvents_EventProvider and DNSPlayEvents_SinkHelper against a managed
+// NSPlay: DNSPlayEvents_EventProvider and DNSPlayEvents_SinkHelper against a managed
 // connection-point source, for every event of DNSPlayEvents_Event.
 using System;
 using System.Linq;

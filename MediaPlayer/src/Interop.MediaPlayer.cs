@@ -318,7 +318,7 @@ namespace MediaPlayer
 	public interface IMediaPlayer
 	{
 		/// <summary>
-		/// Properties with the DispIds, types and order that 004's AxMediaPlayer wrapper uses for them.
+		/// Properties with the DispIds, types and order that the AxMediaPlayer wrapper uses for them.
 		/// </summary>
 		[DispId(1027)]
 		double CurrentPosition { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1027)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In] [DispId(1027)] set; }

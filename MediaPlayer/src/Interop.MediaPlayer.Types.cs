@@ -5,7 +5,7 @@ using System.Runtime.InteropServices;
 namespace MediaPlayer
 {
     // The types the other files of this part name but do not declare, worked out from their callers
-    // (the coclasses here, the event providers and sink helpers, and 004's AxMediaPlayer). An IID is
+    // (the coclasses here, the event providers and sink helpers, and the AxMediaPlayer wrapper). An IID is
     // given only where these sources carry it; an interface whose IID they do not carry has no
     // [ComImport]/[Guid], and a member nothing names is left out.
 
@@ -47,7 +47,7 @@ namespace MediaPlayer
     }
 
     /// <summary>
-    /// The player's event interface, as 004's AxMediaPlayerEventMulticaster implements it. DispIds
+    /// The player's event interface, as AxMediaPlayer's AxMediaPlayerEventMulticaster implements it. DispIds
     /// are those of the same-named events in NSPlay.DNSPlayEvents (whose signatures these share)
     /// or, for the rest, AMovie.DActiveMovieEvents2; DVDNotify appears in neither and has none.
     /// </summary>
@@ -276,7 +276,7 @@ namespace MediaPlayer
     }
 
     /// <summary>
-    /// The type of IMediaPlayer2.DVD; 004 only passes it on, so no member is declared.
+    /// The type of IMediaPlayer2.DVD; AxMediaPlayer only passes it on, so no member is declared.
     /// </summary>
     public interface IMediaPlayerDvd
     {
