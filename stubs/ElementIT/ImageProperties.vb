@@ -1,4 +1,4 @@
-' Stand-in for ElementIT's ImageProperties, written from BabyMonitor's callers (frmGallery.3.vb): the property items
+' Stand-in for ElementIT's ImageProperties, written from BabyMonitor's callers (frmGallery.MediaDetails.vb): the property items
 ' of a System.Drawing.Image (Image.PropertyItems), each with its value decoded by its type, and the names of the
 ' standard properties.
 Imports System.Drawing
