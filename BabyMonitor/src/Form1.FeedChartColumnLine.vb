@@ -30,7 +30,6 @@ Partial Public Class Form1
         Dim dtRefine As New DataTable
         Dim dtScratchFeeds As New DataTable
         Dim dtScratchFeedsByFeed As New DataTable
-        Dim dtScratchAttentionDummy As New DataTable
         Dim drCurrent As DataRow
 
         Dim axisDays As AxisItem

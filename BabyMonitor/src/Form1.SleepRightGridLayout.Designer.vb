@@ -88,7 +88,7 @@ Partial Public Class Form1
         Dim nap As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("nap", 51, Nothing, 9024003, 0, 0)
         Dim Appearance193 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim awakeGroup As Infragistics.Win.UltraWinGrid.UltraGridGroup = New Infragistics.Win.UltraWinGrid.UltraGridGroup("Awake", 9024001)
-        Dim asleeeep As Infragistics.Win.UltraWinGrid.UltraGridGroup = New Infragistics.Win.UltraWinGrid.UltraGridGroup("Sleep Time", 9024002)
+        Dim sleepGroup As Infragistics.Win.UltraWinGrid.UltraGridGroup = New Infragistics.Win.UltraWinGrid.UltraGridGroup("Sleep Time", 9024002)
         Dim napping As Infragistics.Win.UltraWinGrid.UltraGridGroup = New Infragistics.Win.UltraWinGrid.UltraGridGroup("Daytime Nap", 9024003)
         Dim Appearance194 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance195 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
@@ -528,9 +528,9 @@ Partial Public Class Form1
         BAND_0.Columns.AddRange(New Object() {sleep_date, _1, _2, _3, _4, _5, _6, _7, _8, _9, _10, _11, _12, _13, _14, _15, _16, _17, _18, _19, _20, _21, _22, _23, _24, _25, _26, _27, _28, _29, _30, _31, _32, _33, _34, _35, _36, _37, _38, _39, _40, _41, _42, _43, _44, _45, _46, _47, _48, _49, awake, asleep, nap})
         awakeGroup.Header.Caption = "Awake Time"
         awakeGroup.Key = "Awake"
-        asleeeep.Key = "Sleep Time"
+        sleepGroup.Key = "Sleep Time"
         napping.Key = "Daytime Nap"
-        BAND_0.Groups.AddRange(New Infragistics.Win.UltraWinGrid.UltraGridGroup() {awakeGroup, asleeeep, napping})
+        BAND_0.Groups.AddRange(New Infragistics.Win.UltraWinGrid.UltraGridGroup() {awakeGroup, sleepGroup, napping})
         Appearance194.TextHAlignAsString = "Center"
         BAND_0.Header.Appearance = Appearance194
         Appearance195.BackColor = System.Drawing.Color.Lavender
