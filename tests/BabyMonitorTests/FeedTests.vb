@@ -14,8 +14,8 @@ Public Class FeedTests
         Execute("INSERT INTO tblBaby (amount, candour_after, feed_time, time_from_last_feed, feed_type, solid_name) VALUES (" & amount & ", '', '" & time.ToString("yyyy-MM-dd HH:mm:ss") & "', " & fromLast & ", '" & type & "', '')")
     End Sub
 
-    ' Raises a protected On... method as the user's action does (a combo's committed choice,
-    ' a double-click on a grid cell, a timer's tick).
+    ' Raises a protected On... method as the user's action does (a double-click on a grid cell,
+    ' a timer's tick).
     Private Shared Sub Raise(ByVal c As Object, ByVal method As String, ByVal e As EventArgs)
         c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
     End Sub
@@ -27,7 +27,7 @@ Public Class FeedTests
 
     Private Shared Sub Choose(ByVal f As Form1, ByVal feedType As String)
         f.uceFeedChoose.Value = feedType
-        Raise(f.uceFeedChoose, "OnSelectionChangeCommitted", EventArgs.Empty)
+        Commit(f.uceFeedChoose)
     End Sub
 
     Private Shared Function OpenFeeding() As Form1
@@ -229,7 +229,7 @@ Public Class FeedTests
             Click(f.lblInstanceCharts)
             Assert.True(f.uceFeedType.Visible)
             f.uceFeedType.Value = "Feed amounts by day"
-            Raise(f.uceFeedType, "OnSelectionChangeCommitted", EventArgs.Empty)
+            Commit(f.uceFeedType)
             Dim byDay As DataTable = Chart(f, "ucFeed").DataSource
             Assert.Equal(1, byDay.Rows.Count)
             Assert.Equal(210.0, CDbl(byDay.Rows(0)(1)))

@@ -16,8 +16,7 @@ Public Class HomeTests
     ' Double-clicks a grid row: the row becomes the active one, then its cell is double-clicked.
     Private Shared Sub DoubleClickRow(ByVal grid As UltraGrid, ByVal row As UltraGridRow)
         grid.ActiveRow = row
-        Dim view As DataGridView = CType(GetType(UltraGridBase).GetField("View", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), DataGridView)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view, New Object() {New DataGridViewCellEventArgs(0, row.Index)})
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(View(grid), New Object() {New DataGridViewCellEventArgs(0, row.Index)})
     End Sub
 
     ' Answers a message box with its OK button; gives the form's type name.
