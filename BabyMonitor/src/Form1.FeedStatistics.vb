@@ -121,9 +121,10 @@ Partial Public Class Form1
         End If
         If AmountOfFeedTimesYesterday <> 0 Then
             i = Format((AmountOfTimeBetweenFeedsForYesterday / AmountOfFeedTimesYesterday), "###,##0")
-            ' With no feeds yesterday there is no else branch, so this label keeps whatever it
-            ' last showed.
+            ' With no feeds yesterday the else branch resets this label to 0, like the others.
             lblFeedAvgTimesYest.Text = Truncate((i / 60), 0) & " hrs " & Format(i Mod 60, "##0") & " mins"
+        Else
+            lblFeedAvgTimesYest.Text = 0
         End If
 
         If AmountOfFeedTimeThree <> 0 Then
@@ -237,10 +238,10 @@ Partial Public Class Form1
 
         Dim mydata As New DataTable
 
-        ' Round-tripping through a date-only string drops the time of day, so the range starts at
+        ' Taking only the date part drops the time of day, so the range starts at
         ' midnight.
-        FromDate = Format(FromDate, "dd/MM/yyyy")
-        ToDate = Format(ToDate, "dd/MM/yyyy")
+        FromDate = FromDate.Date
+        ToDate = ToDate.Date
 
         Dim myDateCriteria As String
 
