@@ -110,6 +110,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnCompleteTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompleteTask.Click
+        If ugTasks.ActiveRow Is Nothing Then Exit Sub
 
         ' Any non-empty value takes the task out of the outstanding filter in GetTasks.
         ugTasks.ActiveRow.Cells("complete").Value = "Complete"
@@ -124,6 +125,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnNotComplete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNotComplete.Click
+        If ugTasks.ActiveRow Is Nothing Then Exit Sub
 
         ugTasks.ActiveRow.Cells("complete").Value = ""
         Me.Validate()
@@ -294,11 +296,11 @@ Partial Public Class Form1
                 ' Setting the path fires txtPicPathDiary_TextChanged, which also loads the
                 ' picture.
                 txtPicPathDiary.Text = ofdPic.FileName
-                imgDiaryPic.Image = Nothing
+                ClearDiaryPic()
                 imgDiaryPic.Image = System.Drawing.Image.FromFile(ofdPic.FileName)
             Else
                 txtPicPathDiary.Text = ""
-                imgDiaryPic.Image = Nothing
+                ClearDiaryPic()
             End If
         End If
     End Sub
@@ -306,13 +308,22 @@ Partial Public Class Form1
     Private Sub txtPicPathDiary_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPicPathDiary.TextChanged
         ' An empty path clears the picture instead of trying to load a file.
         If txtPicPathDiary.Text = "" Then
-            imgDiaryPic.Image = Nothing
+            ClearDiaryPic()
             Exit Sub
         End If
         ' This runs on every text change, including changes made from code, so the picture follows
         ' whatever path the box holds.
-        imgDiaryPic.Image = System.Drawing.Image.FromFile(txtPicPathDiary.Text)
+        ClearDiaryPic()
+        If System.IO.File.Exists(txtPicPathDiary.Text) Then
+            imgDiaryPic.Image = System.Drawing.Image.FromFile(txtPicPathDiary.Text)
+        End If
 
+    End Sub
+
+    Private Sub ClearDiaryPic()
+        Dim oldPic As System.Drawing.Image = imgDiaryPic.Image
+        imgDiaryPic.Image = Nothing
+        If oldPic IsNot Nothing Then oldPic.Dispose()
     End Sub
 
     Private Sub btnCalendar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

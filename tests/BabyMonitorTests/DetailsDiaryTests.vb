@@ -135,6 +135,11 @@ Public Class DetailsDiaryTests
             SaveDiary(f)
             Assert.Equal(pic, Query("SELECT picture_path FROM tblDaily WHERE daily_caption = 'Tuesday'").Rows(0)(0))
             Assert.Equal(DBNull.Value, Query("SELECT picture_path FROM tblDaily WHERE daily_caption = 'Monday'").Rows(0)(0))
+            ' A picture whose file is gone shows nothing.
+            f.ugDiary.ActiveRow = f.ugDiary.Rows(0)
+            IO.File.Delete(pic)
+            f.ugDiary.ActiveRow = f.ugDiary.Rows(1)
+            Assert.Null(f.imgDiaryPic.Image)
         End Using
     End Sub
 

@@ -170,6 +170,15 @@ Public Class HomeTests
             Assert.Equal(0, Query("SELECT ID FROM tblTasks WHERE complete <> ''").Rows.Count)
             Click(f.cbTasks)
             Assert.Equal(2, f.ugTasks.Rows.Count)
+            ' Once every task is complete the list is empty, and both buttons do nothing.
+            For Each d As String In {"Jab", "Weigh"}
+                f.ugTasks.ActiveRow = TaskRow(f, d)
+                f.btnCompleteTask.PerformClick()
+            Next
+            Assert.Equal(0, f.ugTasks.Rows.Count)
+            f.btnCompleteTask.PerformClick()
+            f.btnNotComplete.PerformClick()
+            Assert.Equal(2, Query("SELECT ID FROM tblTasks WHERE complete = 'Complete'").Rows.Count)
         End Using
     End Sub
 
