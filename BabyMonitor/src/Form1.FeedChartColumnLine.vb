@@ -50,7 +50,7 @@ Partial Public Class Form1
 
         ' The loop runs from 0 to lngDays inclusive, so both end dates get a row. For example,
         ' from the 1st to the 3rd gives lngDays = 2 and three rows. If DateTo is earlier than
-        ' DateFrom, no rows are added and the view read below has no first row.
+        ' DateFrom, no rows are added and the Y-axis maximum below stays at 0.
         lngDays = DateDiff(DateInterval.Day, DateFrom, DateTo)
 
         For i = 0 To lngDays
@@ -208,7 +208,9 @@ Partial Public Class Form1
         ' Y-axis maximum.
         dtRefine.DefaultView.Sort = "total DESC"
 
-        maxAmt = CDbl(dtRefine.DefaultView.Item(0).Item("total"))
+        If dtRefine.DefaultView.Count > 0 Then
+            maxAmt = CDbl(dtRefine.DefaultView.Item(0).Item("total"))
+        End If
 
         ' This puts the view back in date order before the series are bound to the table.
         dtRefine.DefaultView.Sort = "feed_time"
