@@ -143,7 +143,7 @@ Partial Public Class Form1
             Case "All"
                 For f = 0 To dtMyFeed.Rows.Count - 1
                     'The sql string to retrieve all values for a particular period
-                    sqlCmd = " SELECT sum(amount) FROM tblBaby WHERE feed_type='Bottle' and feed_time >= #" & Format(dtMyFeed.Rows(f)("feed_time"), "Long Date") & "# and feed_time<#" & Format(DateAdd(DateInterval.Day, 1, CDate(dtMyFeed.Rows(f)("feed_time"))), "Long Date") & "#"
+                    sqlCmd = " SELECT sum(amount) FROM tblBaby WHERE feed_type LIKE 'Bottle%' and feed_time >= #" & Format(dtMyFeed.Rows(f)("feed_time"), "Long Date") & "# and feed_time<#" & Format(DateAdd(DateInterval.Day, 1, CDate(dtMyFeed.Rows(f)("feed_time"))), "Long Date") & "#"
                     dtMyFeedBoth.Clear()
                     daFeedChart.SelectCommand.CommandText = sqlCmd
                     daFeedChart.Fill(dtMyFeedBoth)
@@ -177,7 +177,7 @@ Partial Public Class Form1
             ' types.
             Case "Bottle", "BottleB", "BottleF", "All"
                 dtMyFeed.DefaultView.Sort = "amount DESC"
-                maxRange = CDbl(dtMyFeed.DefaultView.Item(0)("amount"))
+                If dtMyFeed.DefaultView.Count > 0 Then maxRange = CDbl(dtMyFeed.DefaultView.Item(0)("amount"))
                 dtMyFeed.DefaultView.Sort = "feed_time"
             Case "Breast", "Left", "Right"
         End Select
@@ -333,13 +333,13 @@ Partial Public Class Form1
                         ' Headroom above the busiest day keeps the tallest column below the chart
                         ' edge. For example, a peak of 45 minutes gives an axis running from 0 to
                         ' 65.
-                        axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("left") + 20
+                        If dtMyFeed.DefaultView.Count > 0 Then axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("left") + 20
                     Case "Breast"
-                        dtMyFeed.DefaultView.Sort = "left DESC"
-                        axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("left") + 20
+                        dtMyFeed.DefaultView.Sort = "both DESC"
+                        If dtMyFeed.DefaultView.Count > 0 Then axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("both") + 20
                     Case "Right"
                         dtMyFeed.DefaultView.Sort = "right DESC"
-                        axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("right") + 20
+                        If dtMyFeed.DefaultView.Count > 0 Then axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("right") + 20
                 End Select
                 ' Returns the view to date order after it was sorted by value to find the maximum.
                 dtMyFeed.DefaultView.Sort = "feed_time"
@@ -366,6 +366,9 @@ Partial Public Class Form1
                 tempChartTypeAppearance.MidPointAnchors = True
                 tempChartTypeAppearance.DrawStyle = Infragistics.UltraChart.Shared.Styles.LineDrawStyle.Solid
                 layerBreast1.ChartTypeAppearance = tempChartTypeAppearance
+                dtMyFeed.DefaultView.Sort = "left DESC"
+                If dtMyFeed.DefaultView.Count > 0 Then axY2withoutline.RangeMax = dtMyFeed.DefaultView.Item(0)("left") + 20
+                dtMyFeed.DefaultView.Sort = "feed_time"
         End Select
 
         'Setup the series
@@ -403,6 +406,9 @@ Partial Public Class Form1
                 seriesR.Data.LabelColumn = "feed_time"
                 seriesR.Data.ValueColumn = "right"
             Case "All"
+                seriesLeft.Data.DataSource = dtMyFeed
+                seriesLeft.Data.LabelColumn = "feed_time"
+                seriesLeft.Data.ValueColumn = "left"
         End Select
 
         layerSeriesLeft = seriesLeft
@@ -436,6 +442,8 @@ Partial Public Class Form1
             Case "All"
                 ucFeedChartComposite.CompositeChart.Series.Add(seriesBottle)
                 layerBottle.Series.Add(seriesBottle)
+                ucFeedChartComposite.CompositeChart.Series.Add(layerSeriesLeft)
+                layerBreast1.Series.Add(layerSeriesLeft)
         End Select
 
 
