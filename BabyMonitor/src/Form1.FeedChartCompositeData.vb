@@ -40,8 +40,8 @@ Partial Public Class Form1
             ' DateDiff counts day boundaries and the loop runs from 0 to that count inclusive, so
             ' a range from the 1st to the 3rd gives nNoDays = 2 and three rows.
             nNoDays = DateDiff(DateInterval.Day, uccFeedFrom.Value, uccFeedTo.Value)
-            For i = 0 To nNoDays
-                dFeedFrom = CDate(uccFeedFrom.Text)
+            For i = 0 To Math.Abs(nNoDays)
+                dFeedFrom = CDate(IIf(nNoDays < 0, uccFeedTo.Text, uccFeedFrom.Text))
                 row = dtFeedChart.NewRow
                 ' Days are stored as "yyyy/MM/dd" strings, so sorting on feed_time as text also
                 ' puts them in date order.
@@ -178,8 +178,10 @@ Partial Public Class Form1
         yAxis.MajorGridLines.Color = Color.DarkGray
         yAxis.RangeType = Infragistics.UltraChart.Shared.Styles.AxisRangeType.Custom
         yAxis.RangeMin = 0
-        ' The left axis runs from 0 to the highest single-day bottle total in the range.
+        ' The left axis runs from 0 to the highest single-day bottle total in the range, or is
+        ' scaled automatically when that total is zero.
         yAxis.RangeMax = nMaxAmount
+        If nMaxAmount = 0 Then yAxis.RangeType = Infragistics.UltraChart.Shared.Styles.AxisRangeType.Automatic
 
         'Setup secondary y axis
         Dim y2Axis As New Infragistics.UltraChart.Resources.Appearance.AxisItem
@@ -197,6 +199,7 @@ Partial Public Class Form1
         ' The right axis uses the highest daily left breast time, found the same way as the bottle
         ' maximum. The view is then returned to date order.
         y2Axis.RangeMax = dtFeedChart.DefaultView.Item(0).Item("left")
+        If y2Axis.RangeMax = 0 Then y2Axis.RangeType = Infragistics.UltraChart.Shared.Styles.AxisRangeType.Automatic
         dtFeedChart.DefaultView.Sort = "feed_time"
 
         'Add the axes to the chart area
