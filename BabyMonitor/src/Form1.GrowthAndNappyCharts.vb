@@ -199,10 +199,11 @@ Partial Public Class Form1
     End Sub
 
     Function FillCompositeChart(ByVal myChart As Infragistics.Win.UltraWinChart.UltraChart, ByVal myDS As DataSet, ByVal xString As String)
-        ' Series and layers are cleared first, so calling this again rebuilds the chart rather
+        ' Series, layers and chart areas are cleared first, so calling this again rebuilds the chart rather
         ' than stacking a second copy on it.
         myChart.CompositeChart.Series.Clear()
         myChart.CompositeChart.ChartLayers.Clear()
+        myChart.CompositeChart.ChartAreas.Clear()
         myChart.ChartType = Infragistics.UltraChart.Shared.Styles.ChartType.Composite
 
         ' Add a chart area
@@ -233,7 +234,7 @@ Partial Public Class Form1
         layerAppearance.AxisY = yAxis
 
         Dim i As Integer
-        Dim myTable As DataTable
+        Dim myTable As DataTable = myDS.Tables(0).DefaultView.ToTable(True, myDS.Tables(0).Columns(0).ColumnName)
         Dim series1 As NumericSeries
         For i = 0 To myTable.Rows.Count - 1
 
@@ -243,9 +244,9 @@ Partial Public Class Form1
             'Add the Series to the Chart Layer.
             layerAppearance.Series.Add(series1)
 
-            ' Add the Layer the the chart
-            myChart.CompositeChart.ChartLayers.Add(layerAppearance)
         Next
+        ' Add the Layer the the chart
+        myChart.CompositeChart.ChartLayers.Add(layerAppearance)
         myChart.Axis.X.Labels.Visible = True
     End Function
     ''' <summary>
@@ -257,7 +258,8 @@ Partial Public Class Form1
         Dim numericSeries1 As NumericSeries = New NumericSeries()
 
         numericSeries1.Label = "Series1"
-        Dim dataTable As DataTable = filterds.Tables(0)
+        Dim filterColumn As String = filterds.Tables(0).Columns(0).ColumnName
+        Dim dataTable As DataTable = New DataView(filterds.Tables(0), "[" & filterColumn & "] = '" & Replace(myFilter, "'", "''") & "'", "", DataViewRowState.CurrentRows).ToTable()
         numericSeries1.Data.DataSource = dataTable
         numericSeries1.Data.LabelColumn = filterds.Tables(0).Columns(1).ColumnName.ToString
         numericSeries1.Data.ValueColumn = filterds.Tables(0).Columns(2).ColumnName.ToString
@@ -392,10 +394,10 @@ Partial Public Class Form1
         Dim myDatediff1 As Integer
         Dim myRow As DataRow
         Dim dtFeeds As New DataTable
-        ' Going through a dd/MM/yyyy string keeps only the date part, so both day counting and the
+        ' Only the date part is kept, so both day counting and the
         ' query start at midnight.
-        fromDate = Format(fromDate, "dd/MM/yyyy")
-        toDate = Format(toDate, "dd/MM/yyyy")
+        fromDate = fromDate.Date
+        toDate = toDate.Date
         Dim fromDate1 As String = Format(fromDate, "Long Date")
         Dim toDate1 As String = Format(toDate, "Long Date")
         dtFeeds.Columns.Add("feed_date", GetType(String))
