@@ -51,9 +51,9 @@ Partial Public Class Form1
                         NewRow("type_of_sleep") = "Nap"
                         NewRow("hour_of_sleep") = ugSleep.Selected.Cells(c).Column.Key
                 End Select
-                ' The date comes from the active row, not from each cell's row, so every selected
-                ' cell is stored under that one day.
-                NewRow("sleep_date") = ugSleep.ActiveRow.Cells("sleep_date").Value
+                ' The date comes from each cell's own row, so every selected
+                ' cell is stored under its own day.
+                NewRow("sleep_date") = ugSleep.Selected.Cells(c).Row.Cells("sleep_date").Value
                 DsSleep1.Tables(0).Rows.Add(NewRow)
                 Me.Validate()
                 Dim cmNY = BindingContext(DsSleep1, "tblSleep") : cmNY.EndCurrentEdit() ' make sure you are on the correct record
@@ -73,7 +73,7 @@ Partial Public Class Form1
                         NewRow("type_of_sleep") = "Nap"
                         NewRow("hour_of_sleep") = ugSleep.Selected.Cells(c).Column.Key
                 End Select
-                NewRow("sleep_date") = ugSleep.ActiveRow.Cells("sleep_date").Value
+                NewRow("sleep_date") = ugSleep.Selected.Cells(c).Row.Cells("sleep_date").Value
                 DsSleep1.Tables(0).Rows.Add(NewRow)
                 Me.Validate()
                 Dim cmNY = BindingContext(DsSleep1, "tblSleep") : cmNY.EndCurrentEdit() ' make sure you are on the correct record
@@ -179,7 +179,7 @@ Partial Public Class Form1
             ugSleep.Selected.Cells.Clear()
 
         Catch ax As Exception
-            MsgBox("jklj")
+            MsgBox(ax.ToString)
         End Try
 
     End Sub

@@ -9,9 +9,9 @@ Public Class NappySleepTests
     Private Shared ReadOnly Month1 As Date = New Date(Now.Year, Now.Month, 1)
 
     ' Presses the mouse on the cell of column key of a grid's row, drags along the row to column toKey and lets go there.
-    Private Shared Sub Drag(ByVal g As UltraGrid, ByVal row As Integer, ByVal key As String, Optional ByVal toKey As String = Nothing)
+    Private Shared Sub Drag(ByVal g As UltraGrid, ByVal row As Integer, ByVal key As String, Optional ByVal toKey As String = Nothing, Optional ByVal toRow As Integer = -1)
         Dim v As DataGridView = View(g)
-        Dim b As Drawing.Point = PointOf(v, row, v.Columns(If(toKey, key)).Index)
+        Dim b As Drawing.Point = PointOf(v, If(toRow < 0, row, toRow), v.Columns(If(toKey, key)).Index)
         Mouse(v, "OnMouseDown", MouseButtons.Left, PointOf(v, row, v.Columns(key).Index))
         Mouse(v, "OnMouseMove", MouseButtons.Left, b)
         Mouse(v, "OnMouseUp", MouseButtons.Left, b)
@@ -193,6 +193,11 @@ Public Class NappySleepTests
             Assert.Equal("Sleep", f.ugSleep.Rows(4).Cells(3).Value)
             ' The day's totals are in sight beside the slots, under their group captions.
             Assert.Equal({"Awake Time: 21½ hours", "Sleep Time: 2 hours", "Daytime Nap: 0½ hours"}, Shown(f.ugSleepRight, 4))
+            ' A selection over two days stores each slot under its own day.
+            Drag(f.ugSleep, 9, "40", "40", 10)
+            f.ToolStripMenuItem1.PerformClick()
+            dt = Query("SELECT sleep_date FROM tblSleep WHERE hour_of_sleep = 40 ORDER BY sleep_date")
+            Assert.Equal({Month1.AddDays(9), Month1.AddDays(10)}, {CDate(dt.Rows(0)(0)), CDate(dt.Rows(1)(0))})
         End Using
     End Sub
 
