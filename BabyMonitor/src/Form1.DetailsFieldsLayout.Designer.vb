@@ -189,7 +189,7 @@ Partial Class Form1
         Me.UltraLabel127.UseFlatMode = Infragistics.Win.DefaultableBoolean.[True]
         Appearance96.ForeColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(152, Byte), Integer))
         Me.UltraCheckEditor1.Appearance = Appearance96
-        Me.UltraCheckEditor1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsNyDetails1, "tblMyDetails.set_reminders", True))
+        Me.UltraCheckEditor1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DsNyDetails1, "tblMyDetails.set_reminders", True))
         Me.UltraCheckEditor1.Location = New System.Drawing.Point(707, 517)
         Me.UltraCheckEditor1.Name = "UltraCheckEditor1"
         Me.UltraCheckEditor1.Size = New System.Drawing.Size(170, 18)
@@ -214,7 +214,7 @@ Partial Class Form1
         Me.UltraNumericEditor4.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.Office2007
         Me.UltraNumericEditor4.FormatString = "00"
         Me.UltraNumericEditor4.Location = New System.Drawing.Point(705, 446)
-        Me.UltraNumericEditor4.MaxValue = 23
+        Me.UltraNumericEditor4.MaxValue = 59
         Me.UltraNumericEditor4.MinValue = 0
         Me.UltraNumericEditor4.Name = "UltraNumericEditor4"
         Me.UltraNumericEditor4.NullText = "0"
