@@ -134,6 +134,7 @@ Public Class contacts
             Exit Sub
         End If
         Dim cmContacts As BindingManagerBase = CType(Me.BindingContext(Me.DsContacts1, "tblContacts"), BindingManagerBase)
+        If cmContacts.Position < 0 Then Exit Sub
         ' This only marks the row deleted; the following Update removes it from the database.
         cmContacts.RemoveAt(cmContacts.Position)
         Me.daContacts.Update(Me.DsContacts1)

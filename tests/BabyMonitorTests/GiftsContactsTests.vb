@@ -216,6 +216,10 @@ Public Class GiftsContactsTests
                          saved = Contacts()
                          ClickRow(c.UltraGrid1, 0)
                          Answer(Sub() c.btnDelCont.PerformClick(), "Yes")
+                         ' With nothing found there is nothing to delete.
+                         c.txtSearch.Text = "ZZZ"
+                         KeyUp(c.txtSearch, Keys.Z)
+                         Answer(Sub() c.btnDelCont.PerformClick(), "Yes")
                          c.UltraButton1.PerformClick()
                          Assert.True(c.IsDisposed OrElse Not c.Visible)
                      End Sub)
