@@ -202,7 +202,7 @@
         '
         'OleDbInsertCommand
         '
-        Me.OleDbInsertCommand.CommandText = "INSERT INTO `tblTasks` (`due_date`, `description`, `due_date`) VALUES (?, ?, ?)"
+        Me.OleDbInsertCommand.CommandText = "INSERT INTO `tblTasks` (`due_date`, `description`, `end_date`) VALUES (?, ?, ?)"
         Me.OleDbInsertCommand.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("due_date", System.Data.OleDb.OleDbType.[Date], 0, "due_date"), New System.Data.OleDb.OleDbParameter("description", System.Data.OleDb.OleDbType.VarWChar, 0, "description"), New System.Data.OleDb.OleDbParameter("end_date", System.Data.OleDb.OleDbType.[Date], 0, "end_date")})
         '
