@@ -115,7 +115,7 @@ Public Class frmFeed
             daBabyFeed.SelectCommand.CommandText = "SELECT * FROM(tblBaby) WHERE ID=0"
             daBabyFeed.Fill(DsBabyFeed1)
             NewRow = DsBabyFeed1.Tables(0).NewRow
-            NewRow("feed_time") = uccDate.Value & " " & uneHour.Value & ":" & uneMin.Value
+            NewRow("feed_time") = CDate(uccDate.Value).ToShortDateString() & " " & uneHour.Value & ":" & uneMin.Value
             NewRow("amount") = uneAmount.Value
             NewRow("candour_after") = txtComment.Text
             ' This form always writes 0 here and does not work out the gap from the previous feed.
@@ -128,7 +128,7 @@ Public Class frmFeed
             Dim LDate As Date
             ' The text is parsed with the current culture. Hour and minute are not padded, so 9
             ' and 5 give "9:5".
-            LDate = CDate(uccDate.Value & " " & uneHour.Value & ":" & uneMin.Value)
+            LDate = CDate(CDate(uccDate.Value).ToShortDateString() & " " & uneHour.Value & ":" & uneMin.Value)
             DsBabyFeed1.Tables(0).Rows(0).Item("feed_time") = LDate
             DsBabyFeed1.Tables(0).Rows(0).Item("amount") = uneAmount.Value
             DsBabyFeed1.Tables(0).Rows(0).Item("candour_after") = txtComment.Text
