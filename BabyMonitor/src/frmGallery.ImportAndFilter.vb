@@ -47,6 +47,7 @@ Partial Public Class frmGallery
         ' pub_Album and pub_ImportMedia are reset above so a choice from an earlier import is not reused.
         ' pub_ImportMedia is read after the dialog closes.
         If pub_ImportMedia = False Then MsgBox("You must assign an album to import into") : Exit Sub
+        Dim bErrors As Boolean = False
         Try
             ' GetUniqueImageID already returns the highest ID plus one, and the loop adds one more
             ' before first use. With a highest existing ID of 7, StartID is 8 and the first
@@ -54,6 +55,7 @@ Partial Public Class frmGallery
             Dim StartID As Integer = GetUniqueImageID()
             Dim li As ListItem
             Dim ext As String
+            Dim bCopied As Boolean
 
             For i = 1 To lMediaCount
                 li = FileView1.GetListItem(i)
@@ -62,27 +64,32 @@ Partial Public Class frmGallery
 
                     If My.Computer.FileSystem.FileExists(li.Path) Then
                         Try
+                            bCopied = False
                             StartID += 1
                             ext = IO.Path.GetExtension(li.Path)
-                            ' The database row is written before the file is copied. If the copy
-                            ' throws, the row stays, the error is shown and the loop continues
-                            ' with the next item.
-                            AddMediaToDatabase(StartID, GalleryPath & StartID & ext, ext)
+                            ' The file is copied before the database row is written. If the row
+                            ' cannot be written, the copied file is removed, the error is shown
+                            ' and the loop continues with the next item.
                             ' The gallery file is named by its ID plus the source extension, for
                             ' example 9.jpg. FillTags, UpdateTags and FilterMedia rely on this
                             ' numeric file name to find the row.
                             My.Computer.FileSystem.CopyFile(li.Path, GalleryPath & StartID & ext)
+                            bCopied = True
+                            AddMediaToDatabase(StartID, GalleryPath & StartID & ext, ext)
                         Catch ex As Exception
-                            MsgBox(ex.ToString)
+                            bErrors = True
+                            ' AddMediaToDatabase has already shown its own error.
+                            If bCopied Then My.Computer.FileSystem.DeleteFile(GalleryPath & StartID & ext) Else MsgBox(ex.ToString)
                         End Try
                     End If
                 End If
             Next
         Catch ex As Exception
+            bErrors = True
             MsgBox(ex.ToString)
         End Try
-        ' This message is shown even when errors were reported above.
-        MsgBox("Media imported")
+        ' A different message is shown when errors were reported above.
+        If bErrors Then MsgBox("Media imported with errors") Else MsgBox("Media imported")
     End Sub
     Private Function GetUniqueImageID() As Integer
         DsGallery1.Clear()
@@ -138,6 +145,7 @@ Partial Public Class frmGallery
             DsGallery1.AcceptChanges()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
         End Try
     End Sub
 
@@ -255,8 +263,8 @@ Partial Public Class frmGallery
         If ucRecentlyAdded.Text <> "All" Then
             ' ucRecentlyAdded.Value is a number of days. A value of 7 keeps rows added in the last
             ' seven days, counted from now.
-            daGallery.SelectCommand.CommandText &= " and date_added>=#" & Format( _
-            DateAdd(DateInterval.Day, ucRecentlyAdded.Value * -1, Now), "Long Date") & "#"
+            daGallery.SelectCommand.CommandText &= " and date_added>=#" & _
+            DateAdd(DateInterval.Day, ucRecentlyAdded.Value * -1, Now).ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#"
         End If
         Dim Searchtags As Boolean = False
         Dim tagstring As String = ""
@@ -296,9 +304,9 @@ Partial Public Class frmGallery
         If FileView2.ItemCount > 0 Then
             Dim pic As String
             pic = IO.Path.GetExtension(FileView2.GetListItem(1).Path)
-            Select Case pic
-                ' This comparison is case sensitive. Only a lower-case ".avi" goes to the media
-                ' player, and every other extension is loaded as an image.
+            Select Case pic.ToLower
+                ' This comparison ignores case. Only ".avi" goes to the media player, and every
+                ' other extension is loaded as an image when it can be.
                 Case ".avi"
                     acVids.Visible = True
                     UpPreview.Visible = False
@@ -308,7 +316,11 @@ Partial Public Class frmGallery
                 Case Else
                     acVids.Visible = False
                     UpPreview.Visible = True
-                    UpPreview.Image = Image.FromFile(FileView2.GetListItem(1).Path)
+                    Try
+                        UpPreview.Image = Image.FromFile(FileView2.GetListItem(1).Path)
+                    Catch ex As Exception
+                        UpPreview.Image = Nothing
+                    End Try
             End Select
 
             LoadImageData(FileView2.GetListItem(1).DisplayName)
