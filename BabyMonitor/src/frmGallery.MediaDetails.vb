@@ -14,9 +14,9 @@ Partial Public Class frmGallery
         myclip2 = Path.GetExtension(FileView2.FirstSelectedItem.Path)
 
         myExt = myclip2
-        ' The match is exact and case-sensitive, so only ".avi" goes to the player and every other
-        ' extension is opened as an image.
-        Select Case myExt
+        ' The match ignores case, so only ".avi" goes to the player and every other extension is
+        ' opened as an image when it can be.
+        Select Case myExt.ToLower
             Case Is = ".avi"
                 acVids.Visible = True
                 UpPreview.Visible = False
@@ -25,7 +25,12 @@ Partial Public Class frmGallery
             Case Else
                 acVids.Visible = False
                 UpPreview.Visible = True
-                UpPreview.Image = System.Drawing.Image.FromFile(FileView2.FirstSelectedItem.Path)
+                If UpPreview.Image IsNot Nothing Then UpPreview.Image.Dispose()
+                Try
+                    UpPreview.Image = System.Drawing.Image.FromFile(FileView2.FirstSelectedItem.Path)
+                Catch ex As Exception
+                    UpPreview.Image = Nothing
+                End Try
         End Select
         ' The display name must start with the numeric gallery ID before its first dot, for
         ' example "42.jpg" loads record 42.
@@ -223,7 +228,7 @@ Partial Public Class frmGallery
                         DeleteFromGallery(mySplit(0))
                         ' Image.FromFile keeps the file locked until the image is disposed, so the
                         ' preview is released before the file is deleted.
-                        If UpPreview.Image IsNot Nothing Then UpPreview.Image.Dispose()
+                        If UpPreview.Image IsNot Nothing Then UpPreview.Image.Dispose() : UpPreview.Image = Nothing
                         FileIO.FileSystem.DeleteFile(myList.Path)
                     Catch ex As Exception
                         MsgBox(ex.ToString)
@@ -242,8 +247,11 @@ Partial Public Class frmGallery
         dbDeleteGallery.CommandText = " DELETE FROM tblGallery WHERE ID =" & myFile
         ' The connection is opened and closed for each deleted item.
         OleDbConnection1.Open()
-        dbDeleteGallery.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            dbDeleteGallery.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -272,7 +280,7 @@ Partial Public Class frmGallery
     Private Sub btnNewTags_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewTags.Click
         Dim myTag As New frmTags
         myTag.ShowDialog()
-        DsTags1.Clear()
+        DsTags2.Clear()
         daTags.Fill(DsTags2)
         FillTags()
     End Sub
