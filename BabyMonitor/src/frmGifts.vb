@@ -20,13 +20,18 @@ Public Class frmGifts
         ifrmEV.ShowDialog()
         ' Reloading after the dialog closes shows its changes and activates the first event again.
         GetEvents()
+        GetGiftList()
     End Sub
 
     Private Sub btnEditEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditEvent.Click
         Dim ifrmEV As New frmEvent
+        If ugEvent.ActiveRow Is Nothing Then
+            Exit Sub
+        End If
         ifrmEV.myEvent = CInt(ugEvent.ActiveRow.Cells("ID").Value)
         ifrmEV.ShowDialog()
         GetEvents()
+        GetGiftList()
     End Sub
 
     Private Sub frmGifts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -225,7 +230,7 @@ Public Class frmGifts
             If ofileDialog.CheckFileExists And ofileDialog.CheckPathExists Then
                 ' Setting the path also fires txtGiftPath_TextChanged, which loads the image too.
                 txtGiftPath.Text = ofileDialog.FileName
-                pbGiftImg.Image = Nothing
+                ClearGiftImage()
                 pbGiftImg.Image = Image.FromFile(ofileDialog.FileName)
             Else
                 txtGiftPath.Text = ""
@@ -253,7 +258,7 @@ Public Class frmGifts
     ''' unreadable path leaves the picture blank.
     ''' </summary>
     Private Sub txtGiftPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGiftPath.TextChanged
-        pbGiftImg.Image = Nothing
+        ClearGiftImage()
         Try
             If txtGiftPath.Text <> "" Then
                 pbGiftImg.Image = Image.FromFile(txtGiftPath.Text)
@@ -264,5 +269,13 @@ Public Class frmGifts
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub ClearGiftImage()
+        Dim img As Image = pbGiftImg.Image
+        pbGiftImg.Image = Nothing
+        If img IsNot Nothing Then
+            img.Dispose()
+        End If
     End Sub
 End Class

@@ -101,10 +101,13 @@ Public Class GiftsContactsTests
                       seen.Add(String.Join(",", Cells(g.ugGifts, "gift_description")))
                       ClickRow(g.ugEvent, 1)
                       seen.Add(String.Join(",", Cells(g.ugGifts, "gift_description")))
-                      ClickRow(g.ugEvent, 0)
+                      ' Saving an edited event makes the first event current again, with its gifts.
+                      Opening(Of frmEvent)(Sub() g.btnEditEvent.PerformClick(), Sub(ev) ev.btnSave.PerformClick())
+                      seen.Add(String.Join(",", Cells(g.ugGifts, "gift_description")))
+                      ClickRow(g.ugEvent, 1)
                       seen.Add(String.Join(",", Cells(g.ugGifts, "gift_description")))
                   End Sub)
-        Assert.Equal({"Teddy", "Rattle,Book", "Teddy"}, seen)
+        Assert.Equal({"Teddy", "Rattle,Book", "Teddy", "Rattle,Book"}, seen)
     End Sub
 
     <Fact>
