@@ -26,6 +26,7 @@ Public Class frmMedicalHistory
     ' -1 here; edit passes the row ID.
     myForm.NewEntry = -1
     myForm.ShowDialog()
+    myForm.Dispose()
     DsMedical1.Clear()
     daMedical.Fill(DsMedical1)
   End Sub
@@ -60,6 +61,7 @@ Public Class frmMedicalHistory
   End Sub
 
   Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
+    If ugMedical.ActiveRow Is Nothing Then Exit Sub
     Dim myForm As frmAddMedical = New frmAddMedical
     myForm.NewEntry = ugMedical.ActiveRow.Cells("ID").Value
     myForm.ShowDialog()
