@@ -165,7 +165,7 @@ Partial Class frmMedicine
         UltraGridColumn6.RowLayoutColumnInfo.SpanY = 2
         UltraGridColumn6.Width = 14
         UltraGridColumn8.AutoCompleteMode = Infragistics.Win.AutoCompleteMode.Append
-        UltraGridColumn8.RowLayoutColumnInfo.LabelPosition = Infragistics.Win.UltraWinGrid.LabelPosition.LabelOnly
+        UltraGridColumn8.RowLayoutColumnInfo.LabelPosition = Infragistics.Win.UltraWinGrid.LabelPosition.None
         UltraGridColumn8.RowLayoutColumnInfo.OriginX = 8
         UltraGridColumn8.RowLayoutColumnInfo.OriginY = 0
         UltraGridColumn8.RowLayoutColumnInfo.SpanX = 2
@@ -244,7 +244,7 @@ Partial Class frmMedicine
         UltraGridColumn30.AutoCompleteMode = Infragistics.Win.AutoCompleteMode.Append
         Appearance116.BorderColor = System.Drawing.Color.Gray
         UltraGridColumn30.CellAppearance = Appearance116
-        UltraGridColumn30.RowLayoutColumnInfo.LabelPosition = Infragistics.Win.UltraWinGrid.LabelPosition.LabelOnly
+        UltraGridColumn30.RowLayoutColumnInfo.LabelPosition = Infragistics.Win.UltraWinGrid.LabelPosition.None
         UltraGridColumn30.RowLayoutColumnInfo.OriginX = 30
         UltraGridColumn30.RowLayoutColumnInfo.OriginY = 0
         UltraGridColumn30.RowLayoutColumnInfo.SpanX = 2
