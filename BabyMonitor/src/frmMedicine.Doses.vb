@@ -9,8 +9,8 @@ Partial Public Class frmMedicine
         Dim intJ, intI, intR As Integer
         Dim dtmDate As DateTime
 
-        For intR = 1 To ugApplication.Rows.Count - 1
-            For intJ = 1 To 23
+        For intR = 0 To ugApplication.Rows.Count - 1
+            For intJ = 1 To 48
                 ugApplication.Rows(intR).Cells(intJ).Tag = ""
                 ugApplication.Rows(intR).Cells(intJ).Value = ""
 
@@ -132,12 +132,14 @@ Partial Public Class frmMedicine
             odcApplication.Parameters.Clear()
             odcApplication.Parameters.AddWithValue("ID", ugMedicine.ActiveRow.Cells("ID").Value)
             ' The connection is opened only if needed and closed after the command.
-            If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
+            Try
+                If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
 
-            odcApplication.ExecuteNonQuery()
-            odcApplication.Parameters.Clear()
-
-            OleDbConnection1.Close()
+                odcApplication.ExecuteNonQuery()
+                odcApplication.Parameters.Clear()
+            Finally
+                OleDbConnection1.Close()
+            End Try
 
         End If
 
@@ -174,17 +176,21 @@ Partial Public Class frmMedicine
 
     Private Sub DeleteEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteEntryToolStripMenuItem.Click
 
+        If ugApplication.ActiveCell.Tag Is Nothing OrElse ugApplication.ActiveCell.Tag.ToString() = "" Then Exit Sub
+
         odcApplication.CommandText = " DELETE FROM tblMedicineApplication WHERE ID=?"
         odcApplication.Parameters.Clear()
         ' The Tag holds the entry ID set when the grid was filled. Slots without an entry hold an
         ' empty Tag.
         odcApplication.Parameters.AddWithValue("ID", ugApplication.ActiveCell.Tag)
-        If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
+        Try
+            If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
 
-        odcApplication.ExecuteNonQuery()
-        odcApplication.Parameters.Clear()
-
-        OleDbConnection1.Close()
+            odcApplication.ExecuteNonQuery()
+            odcApplication.Parameters.Clear()
+        Finally
+            OleDbConnection1.Close()
+        End Try
 
         FillApplicationGrid(True, True)
 
