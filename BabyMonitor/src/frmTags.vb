@@ -41,8 +41,9 @@ Public Class frmTags
     Dim tagIn As String
     tagIn = ""
     For i = 0 To Me.UltraGrid1.Rows.Count - 1
-      ' Ticked tags are joined with no separator, so "cat" and "dog" give "catdog".
+      ' Ticked tags are joined with a comma, so "cat" and "dog" give "cat,dog".
       If Me.UltraGrid1.Rows(i).Cells("Select").Value = True Then
+        If tagIn <> "" Then tagIn = tagIn & ","
         tagIn = tagIn & Me.UltraGrid1.Rows(i).Cells("tag").Value
       End If
     Next
