@@ -63,7 +63,7 @@ Public Class frmTask
         Me.Validate()
         Dim tblTasks As BindingManagerBase = MyBase.BindingContext(DsTasks1, "tblTasks")
         tblTasks.EndCurrentEdit()
-        DsTasks1.Tables(0).Rows(0).Item("due_date") = uccDate.Value & " " & uneHour.Value & ":" & uneMin.Value
+        DsTasks1.Tables(0).Rows(0).Item("due_date") = CDate(uccDate.Value).Date.AddHours(CInt(uneHour.Value)).AddMinutes(CInt(uneMin.Value))
 
         If TaskType = "Med" Then
             DsTasks1.Tables(0).Rows(0).Item("medical_id") = uceMedicine.Value
@@ -108,6 +108,7 @@ Public Class frmTask
         If TaskType = "Med" Then
             Dim dsMedication As New DataSet
             daMedicine.Fill(dsMedication)
+            uceMedicine.Items.Clear()
             Dim i As Integer
             For i = 0 To dsMedication.Tables(0).Rows.Count - 1
                 uceMedicine.Items.Add(dsMedication.Tables(0).Rows(i).Item("ID"), dsMedication.Tables(0).Rows(i).Item("description"))
