@@ -10,7 +10,7 @@ Public Class frmNappy
             Dim dr As DataRow = DsNappy1.Tables(0).NewRow()
             ' Built as text and parsed by the current culture. Minutes are not padded, so hour 9
             ' and minute 5 give "9:5", read as 09:05.
-            dr("nappy_time") = uccDate.Value & " " & uneHour.Value & ":" & uneMin.Value
+            dr("nappy_time") = CDate(uccDate.Value).ToShortDateString() & " " & uneHour.Value & ":" & uneMin.Value
             dr("dirty") = uceDirty.Text
             dr("wet") = uceWet.Text
             dr("comments") = txtComment.Text
@@ -18,7 +18,7 @@ Public Class frmNappy
         Else
 
             Dim objTime As Date
-            objTime = uccDate.Value & " " & uneHour.Value & ":" & uneMin.Value
+            objTime = CDate(uccDate.Value).ToShortDateString() & " " & uneHour.Value & ":" & uneMin.Value
 
             ' Assumes the load filled exactly one row for this ID.
             DsNappy1.Tables(0).Rows(0)("nappy_time") = objTime
