@@ -296,11 +296,11 @@ Partial Public Class Form1
                 ' Setting the path fires txtPicPathDiary_TextChanged, which also loads the
                 ' picture.
                 txtPicPathDiary.Text = ofdPic.FileName
-                ClearDiaryPic()
+                ClearPicture(imgDiaryPic)
                 imgDiaryPic.Image = System.Drawing.Image.FromFile(ofdPic.FileName)
             Else
                 txtPicPathDiary.Text = ""
-                ClearDiaryPic()
+                ClearPicture(imgDiaryPic)
             End If
         End If
     End Sub
@@ -308,22 +308,16 @@ Partial Public Class Form1
     Private Sub txtPicPathDiary_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPicPathDiary.TextChanged
         ' An empty path clears the picture instead of trying to load a file.
         If txtPicPathDiary.Text = "" Then
-            ClearDiaryPic()
+            ClearPicture(imgDiaryPic)
             Exit Sub
         End If
         ' This runs on every text change, including changes made from code, so the picture follows
         ' whatever path the box holds.
-        ClearDiaryPic()
+        ClearPicture(imgDiaryPic)
         If System.IO.File.Exists(txtPicPathDiary.Text) Then
             imgDiaryPic.Image = System.Drawing.Image.FromFile(txtPicPathDiary.Text)
         End If
 
-    End Sub
-
-    Private Sub ClearDiaryPic()
-        Dim oldPic As System.Drawing.Image = imgDiaryPic.Image
-        imgDiaryPic.Image = Nothing
-        If oldPic IsNot Nothing Then oldPic.Dispose()
     End Sub
 
     Private Sub btnCalendar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

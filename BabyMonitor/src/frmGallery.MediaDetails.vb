@@ -25,7 +25,7 @@ Partial Public Class frmGallery
             Case Else
                 acVids.Visible = False
                 UpPreview.Visible = True
-                If UpPreview.Image IsNot Nothing Then UpPreview.Image.Dispose()
+                ClearPicture(UpPreview)
                 Try
                     UpPreview.Image = System.Drawing.Image.FromFile(FileView2.FirstSelectedItem.Path)
                 Catch ex As Exception
@@ -228,7 +228,7 @@ Partial Public Class frmGallery
                         DeleteFromGallery(mySplit(0))
                         ' Image.FromFile keeps the file locked until the image is disposed, so the
                         ' preview is released before the file is deleted.
-                        If UpPreview.Image IsNot Nothing Then UpPreview.Image.Dispose() : UpPreview.Image = Nothing
+                        ClearPicture(UpPreview)
                         FileIO.FileSystem.DeleteFile(myList.Path)
                     Catch ex As Exception
                         MsgBox(ex.ToString)

@@ -230,7 +230,7 @@ Public Class frmGifts
             If ofileDialog.CheckFileExists And ofileDialog.CheckPathExists Then
                 ' Setting the path also fires txtGiftPath_TextChanged, which loads the image too.
                 txtGiftPath.Text = ofileDialog.FileName
-                ClearGiftImage()
+                ClearPicture(pbGiftImg)
                 pbGiftImg.Image = Image.FromFile(ofileDialog.FileName)
             Else
                 txtGiftPath.Text = ""
@@ -258,7 +258,7 @@ Public Class frmGifts
     ''' unreadable path leaves the picture blank.
     ''' </summary>
     Private Sub txtGiftPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGiftPath.TextChanged
-        ClearGiftImage()
+        ClearPicture(pbGiftImg)
         Try
             If txtGiftPath.Text <> "" Then
                 pbGiftImg.Image = Image.FromFile(txtGiftPath.Text)
@@ -269,13 +269,5 @@ Public Class frmGifts
         Catch ex As Exception
 
         End Try
-    End Sub
-
-    Private Sub ClearGiftImage()
-        Dim img As Image = pbGiftImg.Image
-        pbGiftImg.Image = Nothing
-        If img IsNot Nothing Then
-            img.Dispose()
-        End If
     End Sub
 End Class

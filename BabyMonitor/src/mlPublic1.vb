@@ -12,4 +12,11 @@ Public Module mlPublic1
     'True once frmImportWhere has confirmed an album to import into.
     Public pub_ImportMedia As Boolean
 
+    'Empties a picture box and disposes its image, which Image.FromFile keeps locked until then.
+    Public Sub ClearPicture(ByVal box As PictureBox)
+        Dim oldPic As Image = box.Image
+        box.Image = Nothing
+        If oldPic IsNot Nothing Then oldPic.Dispose()
+    End Sub
+
 End Module
