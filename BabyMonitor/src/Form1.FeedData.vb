@@ -103,9 +103,13 @@ Partial Public Class Form1
         daAccumulative.Fill(DsAccumulative1)
         dt.Columns.Add("feed_time", GetType(System.String))
         dt.Columns.Add("amount", GetType(System.Double))
+        ' With no days for the chosen feeds the chart is shown empty.
+        If DsAccumulative1.Tables(0).Rows.Count = 0 Then
+            ucAccumulated.DataSource = dt
+            Exit Sub
+        End If
         ' The first point is the first day's own amount, and TotalSum runs on from it.
         dr = dt.NewRow
-        ' Row 0 must exist, so a query returning no days throws here.
         dr("feed_time") = Format(DsAccumulative1.Tables(0).Rows(0).Item("feed_time"), "short date")
         dr("amount") = DsAccumulative1.Tables(0).Rows(0).Item("amount")
         dt.Rows.Add(dr)

@@ -336,7 +336,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnEditNappy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditNappy.Click
-        If Not IsNumeric(ugNappy.ActiveRow.Cells("ID").Value) Then Exit Sub
+        If ugNappy.ActiveRow Is Nothing OrElse Not IsNumeric(ugNappy.ActiveRow.Cells("ID").Value) Then Exit Sub
 
 
         Dim frmDisplay As New frmNappy

@@ -243,6 +243,9 @@ Public Class FeedTests
             Dim all As DataTable = Chart(f, "ucAccumulated").DataSource
             Assert.Equal(yday.ToString("dd/MM/yyyy"), all.Rows(0)("feed_time"))
             Assert.Equal(270.0, all.Rows(0)("amount"))
+            ' With no feeds of the chosen type the chart is empty.
+            Choose(f, "Solids")
+            Assert.Equal(0, CType(Chart(f, "ucAccumulated").DataSource, DataTable).Rows.Count)
 
             ' With seven days of feeds a month back, the point after the seventh day is the running total from the first day.
             For d As Integer = 0 To 6

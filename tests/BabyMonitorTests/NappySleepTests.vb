@@ -132,6 +132,10 @@ Public Class NappySleepTests
         FreshDatabase()
         Execute("INSERT INTO tblNappy (wet, dirty, nappy_time, comments) VALUES ('Yes', 'No', '2026-03-01 08:00:00', 'first')")
         Using f As Form1 = OpenNappies(New Form1)
+            ' With no nappy listed, Edit does nothing.
+            TypeDate(f.uccNappyFrom, New Date(2026, 3, 2))
+            TypeDate(f.uccNappyTo, New Date(2026, 3, 2))
+            Click(f.btnEditNappy)
             TypeDate(f.uccNappyFrom, New Date(2026, 3, 1))
             TypeDate(f.uccNappyTo, New Date(2026, 3, 1))
             f.ugNappy.ActiveRow = f.ugNappy.Rows(0)
